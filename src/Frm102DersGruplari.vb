@@ -13,6 +13,7 @@ Public Class Frm102DersGruplari
     Dim OkulNo As String
     Dim GrupSayisi As Integer
     Dim DersGrup As String
+    Private lvwColumnSorter As New ListViewColumnSorter()
     Private Sub Frm102DersGruplari_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = AnaFrm.Icon
 

@@ -1,24 +1,24 @@
 Public Class Frm105PrgHazirla2
 
 
-    Dim SınavKodu, SınavTarihi, SınavGünü, SınavSaati As String
+    Friend SınavKodu, SınavTarihi, SınavGünü, SınavSaati As String
     ''' <summary>
     ''' Course key in the form seviye-ders-sınavtürü, the text stored in GridProgram slot cells.
     ''' Seviye "10", ders "Fizik" and tür "Yazılı" give "10-Fizik-Yazılı".
     ''' </summary>
     Dim SeviyeDersTür As String
-    Dim SınavDersAdı, SınavDersSeviye, SınavDersTürü As String
+    Friend SınavDersAdı, SınavDersSeviye, SınavDersTürü As String
     Dim Sıralama As Boolean
-    Dim ÇakışanÖgrenciler As String
-    Dim SınavıFazlaÖgrenciler As String
-    Dim ÇkşKontrol As Boolean
+    Friend ÇakışanÖgrenciler As String
+    Friend SınavıFazlaÖgrenciler As String
+    Friend ÇkşKontrol As Boolean
     Dim AynıDersKontrol As Boolean
     Dim SözlüKontrol As Boolean
-    Dim MaxSnvSay As Integer
-    Dim ÖgrSnvSay As Integer
+    Friend MaxSnvSay As Integer
+    Friend ÖgrSnvSay As Integer
     Dim TopSnvYeri As Integer
     Dim Sql As String
-    Dim ÇkşSay As Integer
+    Friend ÇkşSay As Integer
     ''' <summary>
     ''' The row of the selected course in GridDers, and the row and column last clicked in
     ''' GridProgram.

@@ -150,7 +150,7 @@ Partial Public Class Frm107GözcüAtama
     End Function
 
 
-    Private Sub Frm107GözcüAtama_Resize(sender As Object, e As System.EventArgs)
+    Private Sub Frm107GözcüAtama_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
         GroupBox2.Width = 580
         ' GroupBox8 gets half of the height left after the other three boxes. For example, a form
         ' of 900 with the others totalling 500 gives 200.

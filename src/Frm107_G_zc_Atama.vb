@@ -2,7 +2,7 @@ Imports ADODB
 Partial Public Class Frm107GözcüAtama
     Inherits System.Windows.Forms.Form
 
-    Private Sub Frm107GözcüAtama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Frm107GözcüAtama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         Icon = AnaFrm.Icon
         Me.Left = 0

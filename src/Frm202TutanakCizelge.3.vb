@@ -216,29 +216,30 @@ Tryagain:
 
         ' IDENTITY_H with an embedded font lets Turkish letters such as ş, ğ and İ render outside
         ' the basic single-byte encoding.
-        tahoma = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        tahoma = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
 
-        Font20b = New Font(tahoma, 20, Font.BOLD)
-        Font16b = New Font(tahoma, 16, Font.BOLD)
-        Font9b = New Font(tahoma, 9, Font.BOLD)
-        Font8b = New Font(tahoma, 8, Font.BOLD)
-        Font7b = New Font(tahoma, 7, Font.BOLD)
-        Font6b = New Font(tahoma, 6, Font.BOLD)
+        Font20b = New Font(tahoma, 20, iTextSharp.text.Font.BOLD)
+        Font16b = New Font(tahoma, 16, iTextSharp.text.Font.BOLD)
+        Font9b = New Font(tahoma, 9, iTextSharp.text.Font.BOLD)
+        Font8b = New Font(tahoma, 8, iTextSharp.text.Font.BOLD)
+        Font7b = New Font(tahoma, 7, iTextSharp.text.Font.BOLD)
+        Font6b = New Font(tahoma, 6, iTextSharp.text.Font.BOLD)
 
-        Font9 = New Font(tahoma, 9, Font.NORMAL)
-        Font8 = New Font(tahoma, 8, Font.NORMAL)
-        Font7 = New Font(tahoma, 7, Font.NORMAL)
-        Font6 = New Font(tahoma, 6, Font.NORMAL)
+        Font9 = New Font(tahoma, 9, iTextSharp.text.Font.NORMAL)
+        Font8 = New Font(tahoma, 8, iTextSharp.text.Font.NORMAL)
+        Font7 = New Font(tahoma, 7, iTextSharp.text.Font.NORMAL)
+        Font6 = New Font(tahoma, 6, iTextSharp.text.Font.NORMAL)
 
-        Font9i = New Font(tahoma, 9, Font.ITALIC)
-        Font8i = New Font(tahoma, 8, Font.ITALIC)
-        Font7i = New Font(tahoma, 7, Font.ITALIC)
-        Font6i = New Font(tahoma, 6, Font.ITALIC)
+        Font9i = New Font(tahoma, 9, iTextSharp.text.Font.ITALIC)
+        Font8i = New Font(tahoma, 8, iTextSharp.text.Font.ITALIC)
+        Font7i = New Font(tahoma, 7, iTextSharp.text.Font.ITALIC)
+        Font6i = New Font(tahoma, 6, iTextSharp.text.Font.ITALIC)
 
 
         raporum = New Document(PageSize.A4, 20, 20, 20, 20) '- birebir çözüm
 
-        Dim writers As PdfWriter = PdfWriter.GetInstance(raporum, New System.IO.FileStream(dosyafile.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New System.IO.FileStream(dosyafile.ToString(), FileMode.OpenOrCreate)
+        Dim writers As PdfWriter = PdfWriter.GetInstance(raporum, raporAkışı)
 
         ' The document is opened once, and every selected course adds its pages to this same PDF.
         If raporum.IsOpen = False Then
@@ -282,6 +283,7 @@ Tryagain:
 
         Try
             raporum.Close()
+            raporAkışı.Close()
         Catch ex As Exception
             ' iTextSharp refuses to close a document with no pages. This happens when none of the
             ' selected reports added a page for the chosen courses. The check matches that exact
@@ -316,7 +318,8 @@ Tryagain:
             ' Page 1's size is used to place the watermark on every page.
             sizeOfPage = reader.GetPageSizeWithRotation(1)
 
-            stamper = New PdfStamper(reader, New FileStream(pdfdemo, FileMode.Create))
+            Dim demoAkışı As New FileStream(pdfdemo, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
 
             Dim demoexist As Boolean = File.Exists(imgtext)
             ' Without the watermark image the generated file is deleted and nothing is opened.
@@ -355,6 +358,7 @@ Tryagain:
                 Next
 
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
 
                 demoexist = File.Exists(dosyafile)

@@ -31,7 +31,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.HorizontalAlignment = Element.ALIGN_CENTER
         Hücre.BorderWidth = 0.3
         Hücre.MinimumHeight = 30
-        Hücre.BackgroundColor = BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
         ' The title is a one-column table of its own, so its width and border stay independent of
         ' the info and grid tables below.
@@ -146,7 +146,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.MinimumHeight = Adet
         Hücre.Rowspan = 2
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "ÖĞRENCİNİN"
@@ -156,7 +156,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.MinimumHeight = Adet
         Hücre.Colspan = 3
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "KULLANILAN KAĞIT SAYISI"
@@ -166,7 +166,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.MinimumHeight = Adet
         Hücre.Colspan = 2
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "İMZA"
@@ -176,7 +176,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.MinimumHeight = Adet
         Hücre.Rowspan = 2
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "AÇIKLAMA"
@@ -186,7 +186,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.MinimumHeight = Adet
         Hücre.Rowspan = 2
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
 
         PdfTablo.AddCell(Hücre)
 
@@ -196,7 +196,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.VerticalAlignment = Element.ALIGN_MIDDLE
         Hücre.MinimumHeight = Adet
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "OKUL NO"
@@ -205,7 +205,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.VerticalAlignment = Element.ALIGN_MIDDLE
         Hücre.MinimumHeight = Adet
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "ADI SOYADI"
@@ -214,7 +214,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.VerticalAlignment = Element.ALIGN_MIDDLE
         Hücre.MinimumHeight = Adet
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "RAKAMLA"
@@ -223,7 +223,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.VerticalAlignment = Element.ALIGN_MIDDLE
         Hücre.MinimumHeight = Adet
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
 
         Yazi = "YAZIYLA"
@@ -232,7 +232,7 @@ Partial Public Class Frm202TutanakCizelge
         Hücre.VerticalAlignment = Element.ALIGN_MIDDLE
         Hücre.MinimumHeight = Adet
         Hücre.BorderWidth = 0.3
-        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+        Hücre.BackgroundColor = iTextSharp.text.BaseColor.LightGray
         PdfTablo.AddCell(Hücre)
         raporum.Add(PdfTablo)
 

@@ -371,12 +371,13 @@ DvmÖgr:
         Dim rapor As Document = New Document(iTextSharp.text.PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
 
 
-        ' The stream is handed to the writer, and closing the document closes it.
-        PdfWriter.GetInstance(rapor, New FileStream(PDF.ToString(), FileMode.OpenOrCreate))
+        ' The writer gets the stream; closing the document leaves it open, so it is closed after it.
+        Dim raporAkışı As New FileStream(PDF.ToString(), FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(rapor, raporAkışı)
 
         ' Identity-H with an embedded font is what lets Turkish letters such as İ, Ş and Ğ print.
-        ' The font file must exist at this fixed path or CreateFont throws.
-        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        ' The font file must exist in the system fonts folder or CreateFont throws.
+        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim font16b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim font09b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim font08b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -1010,9 +1011,10 @@ DvmÖgr:
         End With
 
 
-        ' Closing writes the file and releases the stream, so the file can be read back or opened
+        ' Closing writes the file and closing the stream frees it, so it can be read back or opened
         ' below.
         rapor.Close()
+        raporAkışı.Close()
 
 
         '--------------------------------- DEMO PDF KODLARI-----------------------------
@@ -1035,7 +1037,8 @@ DvmÖgr:
             ' Page 1's size is used for every page; all pages here are A4.
             mediabox = reader.GetPageSizeWithRotation(1)
             'Here we get the PDF to write
-            stamper = New PdfStamper(reader, New FileStream(dstPDF, FileMode.Create))
+            Dim demoAkışı As New FileStream(dstPDF, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             'Here we create the image
             If IO.File.Exists(imgLoc) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -1066,6 +1069,7 @@ DvmÖgr:
                 Next ic
                 ' The stamper is closed before the reader, which it still uses while writing.
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If IO.File.Exists(PDF) = True Then
                     IO.File.Delete(PDF)
@@ -1117,10 +1121,11 @@ DvmÖgr:
         Dim rapor As Document = New Document(iTextSharp.text.PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
 
 
-        PdfWriter.GetInstance(rapor, New FileStream(PDF.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PDF.ToString(), FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(rapor, raporAkışı)
 
-        ' Verdana here, while the other reports use Tahoma. The same fixed-path rule applies.
-        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont("C:\windows\fonts\verdana.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        ' Verdana here, while the other reports use Tahoma. The same fonts-folder rule applies.
+        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\verdana.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim font16b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 20, iTextSharp.text.Font.BOLD)
         Dim font09b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim font08b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -1528,6 +1533,7 @@ DvmÖgr:
 
 
         rapor.Close()
+        raporAkışı.Close()
         '--------------------------------- DEMO PDF KODLARI-----------------------------
         If DemoBoolean = False Then
             ' Same watermark step as in PDFsinavTutanagi.
@@ -1546,7 +1552,8 @@ DvmÖgr:
             reader = New PdfReader(PDF)
             mediabox = reader.GetPageSizeWithRotation(1)
             'Here we get the PDF to write
-            stamper = New PdfStamper(reader, New FileStream(dstPDF, FileMode.Create))
+            Dim demoAkışı As New FileStream(dstPDF, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             'Here we create the image
             If IO.File.Exists(imgLoc) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -1572,6 +1579,7 @@ DvmÖgr:
 
                 Next ic
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If IO.File.Exists(PDF) = True Then
                     IO.File.Delete(PDF)
@@ -1621,9 +1629,10 @@ DvmÖgr:
         Dim rapor As Document = New Document(iTextSharp.text.PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
 
 
-        PdfWriter.GetInstance(rapor, New FileStream(PDF.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PDF.ToString(), FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(rapor, raporAkışı)
 
-        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim font16b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim font09b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim font08b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -1841,6 +1850,7 @@ DvmÖgr:
 
 
         rapor.Close()
+        raporAkışı.Close()
 
 
         '--------------------------------- DEMO PDF KODLARI-----------------------------
@@ -1861,7 +1871,8 @@ DvmÖgr:
             reader = New PdfReader(PDF)
             mediabox = reader.GetPageSizeWithRotation(1)
             'Here we get the PDF to write
-            stamper = New PdfStamper(reader, New FileStream(dstPDF, FileMode.Create))
+            Dim demoAkışı As New FileStream(dstPDF, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             'Here we create the image
             If IO.File.Exists(imgLoc) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -1887,6 +1898,7 @@ DvmÖgr:
 
                 Next ic
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If IO.File.Exists(PDF) = True Then
                     IO.File.Delete(PDF)
@@ -1937,9 +1949,10 @@ DvmÖgr:
 
 
         ' The writer is kept so a line can be drawn directly on the page.
-        Dim wrtr As PdfWriter = PdfWriter.GetInstance(rapor, New FileStream(PDF.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PDF.ToString(), FileMode.OpenOrCreate)
+        Dim wrtr As PdfWriter = PdfWriter.GetInstance(rapor, raporAkışı)
 
-        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim font16b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim font09b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim font08b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -2198,6 +2211,7 @@ DvmÖgr:
 
 
         rapor.Close()
+        raporAkışı.Close()
 
 
         '--------------------------------- DEMO PDF KODLARI-----------------------------
@@ -2218,7 +2232,8 @@ DvmÖgr:
             reader = New PdfReader(PDF)
             mediabox = reader.GetPageSizeWithRotation(1)
             'Here we get the PDF to write
-            stamper = New PdfStamper(reader, New FileStream(dstPDF, FileMode.Create))
+            Dim demoAkışı As New FileStream(dstPDF, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             'Here we create the image
             If IO.File.Exists(imgLoc) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -2244,6 +2259,7 @@ DvmÖgr:
 
                 Next ic
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If IO.File.Exists(PDF) = True Then
                     IO.File.Delete(PDF)
@@ -2294,9 +2310,10 @@ DvmÖgr:
         Dim rapor As Document = New Document(iTextSharp.text.PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
 
 
-        Dim wrtr As PdfWriter = PdfWriter.GetInstance(rapor, New FileStream(PDF.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PDF.ToString(), FileMode.OpenOrCreate)
+        Dim wrtr As PdfWriter = PdfWriter.GetInstance(rapor, raporAkışı)
 
-        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim bf As iTextSharp.text.pdf.BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim font16b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim font09b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim font08b As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -2542,6 +2559,7 @@ DvmÖgr:
 
 
         rapor.Close()
+        raporAkışı.Close()
 
 
         '--------------------------------- DEMO PDF KODLARI-----------------------------
@@ -2562,7 +2580,8 @@ DvmÖgr:
             reader = New PdfReader(PDF)
             mediabox = reader.GetPageSizeWithRotation(1)
             'Here we get the PDF to write
-            stamper = New PdfStamper(reader, New FileStream(dstPDF, FileMode.Create))
+            Dim demoAkışı As New FileStream(dstPDF, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             'Here we create the image
             If IO.File.Exists(imgLoc) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -2588,6 +2607,7 @@ DvmÖgr:
 
                 Next ic
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If IO.File.Exists(PDF) = True Then
                     IO.File.Delete(PDF)

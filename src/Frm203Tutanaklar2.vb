@@ -71,16 +71,17 @@ Public Class Frm203Tutanaklar2
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20) 'left,right,top,bottom margin
         ' OpenOrCreate does not truncate. It acts like Create only because the loop above leaves
         ' no file at this path.
-        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate)
+        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, raporAkışı)
         ' IDENTITY_H with embedding lets the Turkish letters in the texts (ğ, ş, İ, ı) print from
         ' the Verdana glyphs. This font file must exist before anything is written.
-        Dim temelFont As BaseFont = BaseFont.CreateFont("C:\windows\fonts\verdana.ttf", BaseFont.IDENTITY_H, True)
-        Dim fontTıtle As Font = New Font(temelFont, 16, Font.BOLD) 'raporun başlığı  
-        Dim fontKurum As Font = New Font(temelFont, 10, Font.BOLD)
-        Dim fontTitle2 As Font = New Font(temelFont, 9, Font.BOLD)
-        Dim fontTitle3 As Font = New Font(temelFont, 7, Font.BOLD)
-        Dim fontTitle7 As Font = New Font(temelFont, 10, Font.NORMAL)
-        Dim fontTitle8 As Font = New Font(temelFont, 8, Font.NORMAL)
+        Dim temelFont As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\verdana.ttf", BaseFont.IDENTITY_H, True)
+        Dim fontTıtle As Font = New Font(temelFont, 16, iTextSharp.text.Font.BOLD) 'raporun başlığı  
+        Dim fontKurum As Font = New Font(temelFont, 10, iTextSharp.text.Font.BOLD)
+        Dim fontTitle2 As Font = New Font(temelFont, 9, iTextSharp.text.Font.BOLD)
+        Dim fontTitle3 As Font = New Font(temelFont, 7, iTextSharp.text.Font.BOLD)
+        Dim fontTitle7 As Font = New Font(temelFont, 10, iTextSharp.text.Font.NORMAL)
+        Dim fontTitle8 As Font = New Font(temelFont, 8, iTextSharp.text.Font.NORMAL)
 
         ' A new Document is never open, so Open always runs; it must come before any Add.
         If doc.IsOpen Then    'dosyayı açarsak   16.01.2021
@@ -227,9 +228,10 @@ Public Class Frm203Tutanaklar2
                 dc.Stroke()
             End If
         Next
-        ' Closing writes out and closes the file, which must happen before it is read back or
+        ' Closing the document, then its stream, writes and frees the file before it is read back or
         ' opened.
         doc.Close()
+        raporAkışı.Close()
 
         ' Stamps img.jpg under every page into MERLİFdemorapor.pdf, deletes the plain file and
         ' opens the stamped one. If img.jpg is missing, only the warning is shown and the plain
@@ -248,7 +250,8 @@ Public Class Frm203Tutanaklar2
             reader = New PdfReader(PdfDosyaAdı)
             ' Page 1's size is used to place the image on every page.
             rctg = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(DosyaYolu, FileMode.Create))
+            Dim demoAkışı As New FileStream(DosyaYolu, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             If System.IO.File.Exists(imgPath) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", 16, "UYARI")
                 System.IO.File.Delete(PdfDosyaAdı)
@@ -275,6 +278,7 @@ Public Class Frm203Tutanaklar2
                     content.AddImage(imagec)
                 Next
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 ' The plain file is deleted only after the stamper and reader are closed.
                 If System.IO.File.Exists(PdfDosyaAdı) = True Then System.IO.File.Delete(PdfDosyaAdı)
@@ -317,14 +321,15 @@ Public Class Frm203Tutanaklar2
         'kullanılacak nesneler  16.01.2021
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20) 'left,right,top,bottom margin
         ' Relies on the loop above having left no file here, as OpenOrCreate does not truncate.
-        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate))
-        Dim temelFont As BaseFont = BaseFont.CreateFont("C:\windows\fonts\verdana.ttf", BaseFont.IDENTITY_H, True)
-        Dim fontTıtle As Font = New Font(temelFont, 16, Font.BOLD) 'raporun başlığı  
-        Dim fontKurum As Font = New Font(temelFont, 10, Font.BOLD)
-        Dim fontTitle2 As Font = New Font(temelFont, 9, Font.BOLD)
-        Dim fontTitle3 As Font = New Font(temelFont, 7, Font.BOLD)
-        Dim fontTitle7 As Font = New Font(temelFont, 10, Font.NORMAL)
-        Dim fontTitle8 As Font = New Font(temelFont, 8, Font.NORMAL)
+        Dim raporAkışı As New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate)
+        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, raporAkışı)
+        Dim temelFont As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\verdana.ttf", BaseFont.IDENTITY_H, True)
+        Dim fontTıtle As Font = New Font(temelFont, 16, iTextSharp.text.Font.BOLD) 'raporun başlığı  
+        Dim fontKurum As Font = New Font(temelFont, 10, iTextSharp.text.Font.BOLD)
+        Dim fontTitle2 As Font = New Font(temelFont, 9, iTextSharp.text.Font.BOLD)
+        Dim fontTitle3 As Font = New Font(temelFont, 7, iTextSharp.text.Font.BOLD)
+        Dim fontTitle7 As Font = New Font(temelFont, 10, iTextSharp.text.Font.NORMAL)
+        Dim fontTitle8 As Font = New Font(temelFont, 8, iTextSharp.text.Font.NORMAL)
 
         'dosyayı aç 16.01.2021
         If doc.IsOpen Then    'dosyayı açarsak   16.01.2021
@@ -459,6 +464,7 @@ Public Class Frm203Tutanaklar2
             End If
         Next
         doc.Close()
+        raporAkışı.Close()
 
         ' Same stamping and opening steps as in PDFgelmeyenTut.
         If DemoBoolean = False Then
@@ -474,7 +480,8 @@ Public Class Frm203Tutanaklar2
             Dim DosyaYolu As String = Application.StartupPath & "\MERLİFdemorapor.pdf"
             reader = New PdfReader(PdfDosyaAdı)
             rctg = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(DosyaYolu, FileMode.Create))
+            Dim demoAkışı As New FileStream(DosyaYolu, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             If System.IO.File.Exists(imgPath) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", 16, "UYARI")
                 System.IO.File.Delete(PdfDosyaAdı)
@@ -495,6 +502,7 @@ Public Class Frm203Tutanaklar2
                     content.AddImage(imagec)
                 Next
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If System.IO.File.Exists(PdfDosyaAdı) = True Then System.IO.File.Delete(PdfDosyaAdı)
                 System.Diagnostics.Process.Start(DosyaYolu)
@@ -534,19 +542,20 @@ Public Class Frm203Tutanaklar2
         Dim Proadet As Integer = 6
 
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20) 'left,right,top,bottom margin
-        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PdfDosyaAdı.ToString(), FileMode.OpenOrCreate)
+        Dim writer As PdfWriter = PdfWriter.GetInstance(doc, raporAkışı)
 
         'font tanımları  16.01.2021
-        Dim temelFont As BaseFont = BaseFont.CreateFont("C:\windows\fonts\verdana.ttf", BaseFont.IDENTITY_H, True)
-        Dim fontTıtle As Font = New Font(temelFont, 14, Font.BOLD) 'raporun başlığı  
-        Dim fontKurum As Font = New Font(temelFont, 10, Font.BOLD)
-        Dim fontTitle2 As Font = New Font(temelFont, 9, Font.BOLD)
-        Dim fontTitle3 As Font = New Font(temelFont, 8, Font.BOLD)
-        Dim fontTitle4 As Font = New Font(temelFont, 7, Font.BOLD)
-        Dim fontTitle5 As Font = New Font(temelFont, 6, Font.BOLD)
-        Dim fontTitle7 As Font = New Font(temelFont, 8, Font.NORMAL)
-        Dim fontTitle8 As Font = New Font(temelFont, 7, Font.NORMAL)
-        Dim fontTitle9 As Font = New Font(temelFont, 6, Font.NORMAL)
+        Dim temelFont As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\verdana.ttf", BaseFont.IDENTITY_H, True)
+        Dim fontTıtle As Font = New Font(temelFont, 14, iTextSharp.text.Font.BOLD) 'raporun başlığı  
+        Dim fontKurum As Font = New Font(temelFont, 10, iTextSharp.text.Font.BOLD)
+        Dim fontTitle2 As Font = New Font(temelFont, 9, iTextSharp.text.Font.BOLD)
+        Dim fontTitle3 As Font = New Font(temelFont, 8, iTextSharp.text.Font.BOLD)
+        Dim fontTitle4 As Font = New Font(temelFont, 7, iTextSharp.text.Font.BOLD)
+        Dim fontTitle5 As Font = New Font(temelFont, 6, iTextSharp.text.Font.BOLD)
+        Dim fontTitle7 As Font = New Font(temelFont, 8, iTextSharp.text.Font.NORMAL)
+        Dim fontTitle8 As Font = New Font(temelFont, 7, iTextSharp.text.Font.NORMAL)
+        Dim fontTitle9 As Font = New Font(temelFont, 6, iTextSharp.text.Font.NORMAL)
 
         'dosyayı aç 16.01.2021
         If doc.IsOpen Then    'dosyayı açarsak   16.01.2021
@@ -561,7 +570,7 @@ Public Class Frm203Tutanaklar2
         Dim square As Rectangle
         ' A 200 x 200 pt gray box in the top-left corner: x 20 to 220, y 822 down to 622.
         square = New Rectangle(20, doc.PageSize.Height - 20, 220, doc.PageSize.Height - 220)
-        square.BackgroundColor = BaseColor.LIGHT_GRAY
+        square.BackgroundColor = BaseColor.LightGray
         square.BorderWidthLeft = 0.5
         square.BorderWidthRight = 0.5
         square.BorderWidthTop = 0.5
@@ -858,6 +867,7 @@ Public Class Frm203Tutanaklar2
         Next
 
         doc.Close()
+        raporAkışı.Close()
 
         ' Same stamping and opening steps as in PDFgelmeyenTut.
         If DemoBoolean = False Then
@@ -873,7 +883,8 @@ Public Class Frm203Tutanaklar2
             Dim DosyaYolu As String = Application.StartupPath & "\MERLİFdemorapor.pdf"
             reader = New PdfReader(PdfDosyaAdı)
             rctg = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(DosyaYolu, FileMode.Create))
+            Dim demoAkışı As New FileStream(DosyaYolu, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             If System.IO.File.Exists(imgPath) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", 16, "UYARI")
                 System.IO.File.Delete(PdfDosyaAdı)
@@ -894,6 +905,7 @@ Public Class Frm203Tutanaklar2
                     content.AddImage(imagec)
                 Next
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If System.IO.File.Exists(PdfDosyaAdı) = True Then System.IO.File.Delete(PdfDosyaAdı)
                 System.Diagnostics.Process.Start(DosyaYolu)

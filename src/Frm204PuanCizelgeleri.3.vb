@@ -256,18 +256,19 @@ Partial Public Class Frm204PuanCizelgeleri
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20)
         ' The loop above leaves reportpath naming a file that does not exist, so OpenOrCreate
         ' starts an empty file here.
-        PdfWriter.GetInstance(doc, New FileStream(reportpath.ToString, FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(reportpath.ToString, FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(doc, raporAkışı)
         ' Tahoma is embedded with Identity-H so Turkish letters such as İ, Ş and Ğ print
         ' correctly.
-        Dim bf As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
-        Dim Başlık16Font = New Font(bf, 16, Font.BOLD)
-        Dim Başlık9BoldFont = New Font(bf, 9, Font.BOLD)
-        Dim MetinBaslik8Font = New Font(bf, 8, Font.BOLD)
-        Dim MetinBaslik7Font = New Font(bf, 7, Font.BOLD)
-        Dim MetinNormal8Font = New Font(bf, 8, Font.NORMAL)
-        Dim MetinLast8Italic = New Font(bf, 8, Font.ITALIC)
-        Dim MetinNormal7Font = New Font(bf, 7, Font.NORMAL)
-        Dim MetinNormal6Font = New Font(bf, 6, Font.NORMAL)
+        Dim bf As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim Başlık16Font = New Font(bf, 16, iTextSharp.text.Font.BOLD)
+        Dim Başlık9BoldFont = New Font(bf, 9, iTextSharp.text.Font.BOLD)
+        Dim MetinBaslik8Font = New Font(bf, 8, iTextSharp.text.Font.BOLD)
+        Dim MetinBaslik7Font = New Font(bf, 7, iTextSharp.text.Font.BOLD)
+        Dim MetinNormal8Font = New Font(bf, 8, iTextSharp.text.Font.NORMAL)
+        Dim MetinLast8Italic = New Font(bf, 8, iTextSharp.text.Font.ITALIC)
+        Dim MetinNormal7Font = New Font(bf, 7, iTextSharp.text.Font.NORMAL)
+        Dim MetinNormal6Font = New Font(bf, 6, iTextSharp.text.Font.NORMAL)
         If Not doc.IsOpen Then
             doc.Open()
         End If
@@ -598,6 +599,7 @@ Partial Public Class Frm204PuanCizelgeleri
 
         ' The document must be closed before PdfReader opens the same file below.
         doc.Close()
+        raporAkışı.Close()
 
         If DemoBoolean = False Then
 
@@ -619,7 +621,8 @@ Partial Public Class Frm204PuanCizelgeleri
             ' Every page was created as A4, so page 1's size holds for all pages.
             pgSize = pdfReader.GetPageSizeWithRotation(1)
             ' The stamped copy goes to a separate file; reportpath is only read from.
-            pdfStamper = New PdfStamper(pdfReader, New FileStream(outputFileName, FileMode.Create))
+            Dim demoAkışı As New FileStream(outputFileName, FileMode.Create)
+            pdfStamper = New PdfStamper(pdfReader, demoAkışı)
 
             ' Without img.jpg the plain report is deleted and no file is opened.
             If Not File.Exists(logoPath) Then
@@ -651,6 +654,7 @@ Partial Public Class Frm204PuanCizelgeleri
                     cb.AddImage(Img)
                 Next
                 pdfStamper.Close()
+                demoAkışı.Close()
                 pdfReader.Close()
 
                 ' Only the stamped copy is kept and opened; the unstamped file is removed.

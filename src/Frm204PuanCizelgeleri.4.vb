@@ -19,7 +19,7 @@ Partial Public Class Frm204PuanCizelgeleri
         '** Rapor oluşturma ayarları *****
         Dim RprString As String = "ortalamapuancizelgesi"
         '**** PDF Ayarları ********************
-        Dim yazıfont As String = "C:\windows\fonts\tahoma.ttf"
+        Dim yazıfont As String = Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf"
         '**********************
         '******** Klasöredeki Dosyaya uygun numara vermek *
 10:     Ds1 = Application.StartupPath & "\" & RprString & Sayı & ".pdf"
@@ -42,7 +42,8 @@ Partial Public Class Frm204PuanCizelgeleri
         Dim document As New Document(PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
         ' When this line runs, Ds1 names no existing file, so OpenOrCreate always creates a new
         ' one.
-        PdfWriter.GetInstance(document, New FileStream(Ds1.ToString, FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(Ds1.ToString, FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(document, raporAkışı)
         '***** FOnt Özellikleri **********************
         Dim tabanFont As BaseFont = BaseFont.CreateFont(yazıfont, BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         ' All fonts share one Tahoma base embedded with Identity-H encoding, so Turkish letters
@@ -393,6 +394,7 @@ Cikis:  Try
             ' course was filtered out by CBoxSözlü. The catch then jumps to 100 and neither opens
             ' nor stamps a file.
             document.Close()
+            raporAkışı.Close()
         Catch ex As Exception
             MsgBox("Belge oluşturulamadı. (Sözlü sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo 100
@@ -415,7 +417,8 @@ Cikis:  Try
             cropBox = reader.GetPageSizeWithRotation(1)
             ' The stamped output goes to a separate file, because the reader still holds Ds1 open
             ' while stamping.
-            stamper = New PdfStamper(reader, New FileStream(dosyapdf, FileMode.Create))
+            Dim demoAkışı As New FileStream(dosyapdf, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
             ' Without the image, the unstamped Ds1 is removed and nothing is opened.
             If Not File.Exists(imagePath) Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -442,6 +445,7 @@ Cikis:  Try
                 cv.AddImage(logo)
             Next
             stamper.Close()
+            demoAkışı.Close()
             reader.Close()
             '*******************
             If File.Exists(Ds1) Then

@@ -45,10 +45,11 @@ TekrarA:
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20)
         ' Code reaches this line only when the file at Path did not exist or was just deleted, so
         ' OpenOrCreate starts from an empty file here.
-        PdfWriter.GetInstance(doc, New FileStream(Path.ToString, FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(Path.ToString, FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(doc, raporAkışı)
 
         ' ********************Logo text oluştur *************************************************
-        Dim bf As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim bf As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         ' Identity-H encoding with the embedded Tahoma file lets Turkish letters such as Ş, İ and
         ' ğ print correctly, whether or not the viewer has the font installed.
         Dim baslik As Font = New Font(bf, 16, iTextSharp.text.Font.BOLD)
@@ -511,6 +512,7 @@ TekrarA:
             ' no checked date has a SÖZLÜ course. The jump then skips the watermark and viewer
             ' steps and goes straight to restoring the cursor.
             doc.Close()
+            raporAkışı.Close()
         Catch ex As Exception
             MsgBox("Belge oluşturulamadı. (Sınav yok)", vbInformation, "UYARI")
             GoTo TekrarL
@@ -537,7 +539,8 @@ TekrarA:
             ' All pages come from the same A4 document, so the size of page 1 is used to place the
             ' image on every page.
             rect = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(result, FileMode.Create))
+            Dim demoAkışı As New FileStream(result, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
 
             ' Without img.jpg no report is shown at all, and the unstamped file is removed as
             ' well.
@@ -579,6 +582,7 @@ TekrarA:
                 Next
 
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
 
                 ' The unstamped file is deleted only after stamper and reader are closed. Only the

@@ -39,11 +39,12 @@ Partial Public Class Frm204PuanCizelgeleri
         Dim belge As New Document(PageSize.A4, 20, 20, 20, 20)
         ' OpenOrCreate does not truncate an existing file. It relies on the loop above, which has
         ' either deleted this path or picked a name that was not there.
-        PdfWriter.GetInstance(belge, New FileStream(DosyaYolu.ToString(), FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(DosyaYolu.ToString(), FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(belge, raporAkışı)
 
         ' IDENTITY_H with embedding on lets Turkish letters such as İ, Ğ and Ş print from the
         ' Tahoma glyphs. Every font below shares this BaseFont.
-        Dim bf As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, True)
+        Dim bf As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, True)
         Dim fontbaslik As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim fonttablobaslik As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim fonttablobaslik8 As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -432,6 +433,7 @@ Partial Public Class Frm204PuanCizelgeleri
         ' stamping and opening the file.
         Try
             belge.Close()
+            raporAkışı.Close()
         Catch ex As Exception
             MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo ÇıkınSub
@@ -456,7 +458,8 @@ Partial Public Class Frm204PuanCizelgeleri
             viewRect = reader.GetPageSizeWithRotation(1)
 
             ' FileMode.Create overwrites the stamped output left by an earlier run.
-            stamper = New PdfStamper(reader, New FileStream(outputFile, FileMode.Create))
+            Dim demoAkışı As New FileStream(outputFile, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
 
 
             ' Without img.jpg, the message is shown and the unstamped file is deleted, so neither
@@ -488,6 +491,7 @@ Partial Public Class Frm204PuanCizelgeleri
                 Next
 
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
 
                 ' The unstamped source is removed, so only the stamped copy remains.

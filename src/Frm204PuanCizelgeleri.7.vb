@@ -30,10 +30,11 @@ SWDosyaAdı:
         'Belgeyi Oluşturuyoruz. PDF dosyasını burada oluşturuyoruz.
         Dim booklet As Document = New Document(PageSize.A4, 20.0F, 20.0F, 20.0F, 20.0F)
         ' RaporKonum1 is a name the loop above has just freed or found unused.
-        PdfWriter.GetInstance(booklet, New IO.FileStream(RaporKonum1.ToString, IO.FileMode.OpenOrCreate))
+        Dim raporAkışı As New IO.FileStream(RaporKonum1.ToString, IO.FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(booklet, raporAkışı)
 
         'Yazı Stillerini Yazdırıyoruz
-        Dim helvetica As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", "Identity-H", True)
+        Dim helvetica As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", "Identity-H", True)
 
         ' The third argument is the iTextSharp style: 0 normal, 1 bold, 2 italic.
         Dim FrontFont As Font = New Font(helvetica, 16, 1)
@@ -460,6 +461,7 @@ SWDosyaAdı:
             ' KONUŞMA or DİNLEME-KONUŞMA course. This case is reported as having no exam, and the
             ' opening and watermark steps are skipped.
             booklet.Close()
+            raporAkışı.Close()
         Catch ex As Exception
             MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo SonrakiAdım
@@ -485,7 +487,8 @@ SWDosyaAdı:
             ' The size of page 1 is used for every page. All pages made here are A4, so one
             ' position fits each of them.
             pagerect = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(MyGecici, FileMode.Create))
+            Dim demoAkışı As New FileStream(MyGecici, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
 
             ' Without img.jpg, no report is shown and the PDF just built is deleted.
             If File.Exists(imgYol) = False Then
@@ -523,6 +526,7 @@ SWDosyaAdı:
             ' Closing the stamper writes MERLİFdemorapor.pdf. Only after that is the unstamped
             ' file deleted and the stamped copy opened.
             stamper.Close()
+            demoAkışı.Close()
             reader.Close()
 
             If File.Exists(RaporKonum1) = True Then

@@ -314,9 +314,10 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
         ' Margins of 20 let the header start near the top, while the body pages were laid out with
         ' a 102 top margin, leaving room for it.
         pdfDoc = New iTextSharp.text.Document(iTextSharp.text.PageSize.A4.Rotate, 20.0F, 20.0F, 20.0F, 20.0F)
-        pdfyazar = iTextSharp.text.pdf.PdfWriter.GetInstance(pdfDoc, New System.IO.FileStream(DosyaAdı, IO.FileMode.OpenOrCreate))
+        Dim raporAkışı As New System.IO.FileStream(DosyaAdı, IO.FileMode.OpenOrCreate)
+        pdfyazar = iTextSharp.text.pdf.PdfWriter.GetInstance(pdfDoc, raporAkışı)
 
-        arial = iTextSharp.text.pdf.BaseFont.CreateFont("C:\windows\fonts\arial.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
+        arial = iTextSharp.text.pdf.BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\arial.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
         font0 = New iTextSharp.text.Font(arial, 18, iTextSharp.text.Font.BOLD)
         font1 = New iTextSharp.text.Font(arial, 8, iTextSharp.text.Font.BOLD)
         font2 = New iTextSharp.text.Font(arial, 7, iTextSharp.text.Font.BOLD)
@@ -353,6 +354,7 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
 
         yPageReader.Close()
         pdfDoc.Close()
+        raporAkışı.Close()
 
         ' When DemoBoolean is False the result is copied to a second file with an image placed
         ' under every page's content.
@@ -371,7 +373,8 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
             ' The size of page 1 is used to centre the image on all pages.
             pagesize = reader.GetPageSizeWithRotation(1)
 
-            stamper = New iTextSharp.text.pdf.PdfStamper(reader, New System.IO.FileStream(DosyaAdı1, IO.FileMode.Create))
+            Dim demoAkışı As New System.IO.FileStream(DosyaAdı1, IO.FileMode.Create)
+            stamper = New iTextSharp.text.pdf.PdfStamper(reader, demoAkışı)
             dosya = System.IO.File.Exists(HD)
             If dosya = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -398,6 +401,7 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
                     waterContent.AddImage(watermarkImg)
                 Next
                 stamper.Close()
+                demoAkışı.Close()
                 yPageReader.Close()
                 If System.IO.File.Exists(DosyaAdı) Then System.IO.File.Delete(DosyaAdı)
                 Process.Start(DosyaAdı1)
@@ -413,7 +417,7 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
     ''' onto the current page.
     ''' </summary>
     Private Sub PDF_üst_baslik(ByVal xSayfaSayısı As Integer)
-        Dim bf As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
+        Dim bf As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
         Dim Font12B As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim Font8 As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.NORMAL)
         Dim Font8B As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
@@ -601,9 +605,10 @@ l4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
         ' The 102-point top margin keeps room on each page for the header AddHeaderToPDF draws
         ' later.
         pdfDoc = New iTextSharp.text.Document(iTextSharp.text.PageSize.A4.Rotate(), 20.0F, 20.0F, 102.0F, 20.0F)
-        iTextSharp.text.pdf.PdfWriter.GetInstance(pdfDoc, New System.IO.FileStream(DosyaAdı.ToString, IO.FileMode.OpenOrCreate))
+        Dim raporAkışı As New System.IO.FileStream(DosyaAdı.ToString, IO.FileMode.OpenOrCreate)
+        iTextSharp.text.pdf.PdfWriter.GetInstance(pdfDoc, raporAkışı)
 
-        Dim bf As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
+        Dim bf As iTextSharp.text.pdf.BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, True)
         Dim Font8 As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 7, iTextSharp.text.Font.NORMAL)
         Dim Font7 As iTextSharp.text.Font = New iTextSharp.text.Font(bf, 6, iTextSharp.text.Font.NORMAL)
 
@@ -666,6 +671,7 @@ l4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
 
         ' The document must be closed before AddHeaderToPDF reads the file.
         pdfDoc.Close()
+        raporAkışı.Close()
         AddHeaderToPDF(DosyaAdı)
         dosya = System.IO.File.Exists(DosyaAdı)
         If dosya = True Then

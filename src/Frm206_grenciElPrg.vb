@@ -353,7 +353,7 @@ bos:
                     ' The text is converted to Date using the current culture's date rules.
                     Dim tarih As Date = rs.Fields("sınavtarihi").Value & ""
                     Dim s1, s2, s3 As String 'yıl,ay,gün
-                    s1 = Year(tarih).ToString : s2 = Month(tarih).ToString : s3 = Day(tarih).ToString
+                    s1 = Year(tarih).ToString : s2 = Month(tarih).ToString : s3 = DateAndTime.Day(tarih).ToString
                     If Len(s2) = 1 Then s2 = "0" & s2
                     If Len(s3) = 1 Then s3 = "0" & s3
 
@@ -436,12 +436,13 @@ bos:
         Dim document = New iTextSharp.text.Document(PageSize.A4, 20, 20, 20, 20)
         ' The loop leaves sPath either absent or just deleted, so OpenOrCreate starts from an
         ' empty file.
-        Dim writer = PdfWriter.GetInstance(document, New FileStream(sPath.ToString, System.IO.FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(sPath.ToString, System.IO.FileMode.OpenOrCreate)
+        Dim writer = PdfWriter.GetInstance(document, raporAkışı)
         Dim Bf As iTextSharp.text.pdf.BaseFont
 
         ' Tahoma with IDENTITY_H and embedding, so Turkish letters such as Ğ, İ and Ş print. The
-        ' path expects the standard Windows fonts folder.
-        Bf = iTextSharp.text.pdf.BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, iTextSharp.text.pdf.BaseFont.EMBEDDED)
+        ' file is taken from the system fonts folder.
+        Bf = iTextSharp.text.pdf.BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, iTextSharp.text.pdf.BaseFont.EMBEDDED)
 
         ' The third argument is the iTextSharp style: 0 normal, 1 bold, 2 italic.
         Dim FontHeader1 As New iTextSharp.text.Font(Bf, 16, 1) 'kalın
@@ -795,6 +796,7 @@ bos:
         End With
 
         document.Close()
+        raporAkışı.Close()
 
         'demo ise raporu yine oluştur farklı isimle sonra raporsuz üretilen raporu sil ve raporlu indir
 
@@ -812,7 +814,8 @@ bos:
             Dim spath3 As String = System.Windows.Forms.Application.StartupPath & "\MERLİFdemorapor.pdf"
             reader = New PdfReader(sPath)
             pageRect = reader.GetPageSizeWithRotation(1)
-            stamper = New PdfStamper(reader, New FileStream(spath3, FileMode.Create))
+            Dim demoAkışı As New FileStream(spath3, FileMode.Create)
+            stamper = New PdfStamper(reader, demoAkışı)
 
             Dim Resim_Var As Boolean
 
@@ -839,6 +842,7 @@ bos:
                     over.AddImage(img)
                 Next i
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
 
                 Resim_Var = System.IO.File.Exists(sPath)

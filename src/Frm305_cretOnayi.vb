@@ -172,10 +172,11 @@ PrDosyası:
             doc = New iTextSharp.text.Document(PageSize.A4, 20, 20, 20, 20)
         End If
 
-        PdfWriter.GetInstance(doc, New System.IO.FileStream(xSayfaAdi.ToString(), System.IO.FileMode.OpenOrCreate))
+        Dim raporAkışı As New System.IO.FileStream(xSayfaAdi.ToString(), System.IO.FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(doc, raporAkışı)
         ' Identity-H with an embedded Tahoma lets Turkish letters such as ş, ğ and İ render in the
-        ' PDF. The font is read from this fixed path.
-        Dim bf As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", "Identity-H", True)
+        ' PDF. The font is read from the system fonts folder.
+        Dim bf As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", "Identity-H", True)
 
         Dim ŞH As New iTextSharp.text.Font(bf, 16, iTextSharp.text.Font.BOLD)
         Dim Ş9Kal As New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
@@ -450,6 +451,7 @@ PrDosyası:
 
         ' #################################################################################################################################################
         doc.Close()
+        raporAkışı.Close()
 
         If merlifmodülPssw.DemoBoolean = False Then
             ' an existing document
@@ -473,7 +475,8 @@ PrDosyası:
             reader = New iTextSharp.text.pdf.PdfReader(xSayfaAdi)
             xSayfaBoyut = reader.GetPageSizeWithRotation(1)
 
-            stamper = New iTextSharp.text.pdf.PdfStamper(reader, New System.IO.FileStream(xSonuc, System.IO.FileMode.Create))
+            Dim demoAkışı As New System.IO.FileStream(xSonuc, System.IO.FileMode.Create)
+            stamper = New iTextSharp.text.pdf.PdfStamper(reader, demoAkışı)
             If System.IO.File.Exists(xResimAdisHer) = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", vbCritical, "UYARI")
 
@@ -504,6 +507,7 @@ PrDosyası:
 
                 'dosya kapatılıp, stamper kapatılıyor
                 stamper.Close()
+                demoAkışı.Close()
                 reader.Close()
                 If System.IO.File.Exists(xSayfaAdi) Then
 

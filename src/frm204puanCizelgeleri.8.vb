@@ -50,11 +50,12 @@ Tekrar1:
         Dim doc As New Document(PageSize.A4, 20, 20, 20, 20) ' sayfa boyutu ayarlar yapiliyor ve x-y kordinatlari
         ' At this point no file exists at PDf1, because it was either absent or deleted above, so
         ' OpenOrCreate writes a new file.
-        PdfWriter.GetInstance(doc, New FileStream(PDf1.ToString, FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(PDf1.ToString, FileMode.OpenOrCreate)
+        PdfWriter.GetInstance(doc, raporAkışı)
 
-        ' Tahoma is loaded from the Windows fonts folder with IDENTITY_H and embedded, so Turkish
+        ' Tahoma is loaded from the system fonts folder with IDENTITY_H and embedded, so Turkish
         ' letters such as Ğ, İ and Ş print correctly on another machine.
-        Dim pdfFont1 As BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, iTextSharp.text.pdf.BaseFont.EMBEDDED)
+        Dim pdfFont1 As BaseFont = iTextSharp.text.pdf.BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", iTextSharp.text.pdf.BaseFont.IDENTITY_H, iTextSharp.text.pdf.BaseFont.EMBEDDED)
         Dim boldFont As iTextSharp.text.Font = New iTextSharp.text.Font(pdfFont1, 16, iTextSharp.text.Font.BOLD) 'Yazı büyüklüklerini ve kalınlıklarını saklıyoruz
         Dim boldFont9 As iTextSharp.text.Font = New iTextSharp.text.Font(pdfFont1, 9, iTextSharp.text.Font.BOLD) 'Yazı büyüklüklerini ve kalınlıklarını saklıyoruz
         Dim boldFont8 As iTextSharp.text.Font = New iTextSharp.text.Font(pdfFont1, 8, iTextSharp.text.Font.BOLD) 'Yazı büyüklüklerini ve kalınlıklarını saklıyoruz
@@ -101,7 +102,7 @@ Yenile:
                         cell3.HorizontalAlignment = Element.ALIGN_CENTER 'hücre yatay ortalar
                         cell3.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
                         cell3.MinimumHeight = 30 'hücrenin yüksekliği girilen sayı kadar olur
-                        cell3.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell3.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         table.AddCell(cell3) 'hücre tabloya atılıyor
 
                         doc.Add(table) 'Tablo Dökümana Ekleniyor
@@ -201,7 +202,7 @@ Yenile:
                         cell0.MinimumHeight = RowHight
                         cell0.Rowspan = 2
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         ' The two header rows are filled left to right, skipping slots already
@@ -216,7 +217,7 @@ Yenile:
                         cell0.MinimumHeight = RowHight
                         cell0.Colspan = 3
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "KULLANILAN KAĞIT SAYISI"
@@ -227,7 +228,7 @@ Yenile:
                         cell0.Colspan = 2
 
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
 
@@ -238,7 +239,7 @@ Yenile:
                         cell0.MinimumHeight = RowHight
                         cell0.Rowspan = 2
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "AÇIKLAMA"
@@ -248,7 +249,7 @@ Yenile:
                         cell0.MinimumHeight = RowHight
                         cell0.Rowspan = 2
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "SINIFI"
@@ -257,7 +258,7 @@ Yenile:
                         cell0.VerticalAlignment = 5
                         cell0.MinimumHeight = RowHight
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "OKUL NO"
@@ -266,7 +267,7 @@ Yenile:
                         cell0.VerticalAlignment = 5
                         cell0.MinimumHeight = RowHight
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "ADI SOYADI"
@@ -275,7 +276,7 @@ Yenile:
                         cell0.VerticalAlignment = 5
                         cell0.MinimumHeight = RowHight
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "RAKAMLA"
@@ -284,7 +285,7 @@ Yenile:
                         cell0.VerticalAlignment = 5
                         cell0.MinimumHeight = RowHight
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         SütunMetin = "YAZIYLA"
@@ -293,7 +294,7 @@ Yenile:
                         cell0.VerticalAlignment = 5
                         cell0.MinimumHeight = RowHight
                         cell0.BorderWidth = 0.3 'hücreyi kenarlıkları ince yapar
-                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LIGHT_GRAY
+                        cell0.BackgroundColor = iTextSharp.text.BaseColor.LightGray
                         mYtable.AddCell(cell0)
 
                         doc.Add(mYtable) 'Tablo Dökümana Ekleniyor
@@ -411,6 +412,7 @@ Yenile:
         Next trht
 
         doc.Close()
+        raporAkışı.Close()
 
         '**********************************************
         'RAPORLARI DEMO OLARAK ÇALIŞIRKEN BASTIRMIYORUZ
@@ -437,7 +439,8 @@ Yenile:
             pageSize = pdfReader.GetPageSizeWithRotation(1) 'sayfa 1 alınıyorki tümsayfalar aynı boyutta olacak
 
             ' create a stream to affect output
-            pdfStamper = New PdfStamper(pdfReader, New FileStream(SourcePDFpath, FileMode.Create))
+            Dim demoAkışı As New FileStream(SourcePDFpath, FileMode.Create)
+            pdfStamper = New PdfStamper(pdfReader, demoAkışı)
             ' The stamper and its output file already exist here. When img.jpg is missing, the
             ' unstamped PDF is deleted and nothing is opened.
             Dim Fayvar As Boolean = System.IO.File.Exists(imageFile)
@@ -472,6 +475,7 @@ Yenile:
                 ' close the pdfStamper
                 '*************** RESTORE
                 pdfStamper.Close()
+                demoAkışı.Close()
                 pdfReader.Close()
 
                 Fayvar = System.IO.File.Exists(PDf1)

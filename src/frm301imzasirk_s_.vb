@@ -277,10 +277,11 @@ DevamAlaEtiketi:
 
         Dim myDoc As New Document(PageSize.A4, 20, 20, 20, 20)
 
-        Dim PdfWr As PdfWriter = PdfWriter.GetInstance(myDoc, New FileStream(YüklemeYolu.ToString, FileMode.OpenOrCreate))
+        Dim raporAkışı As New FileStream(YüklemeYolu.ToString, FileMode.OpenOrCreate)
+        Dim PdfWr As PdfWriter = PdfWriter.GetInstance(myDoc, raporAkışı)
         ' Identity-H encoding with an embedded font lets Turkish letters such as İ, Ş and Ğ print
         ' correctly.
-        Dim bfLarge As BaseFont = BaseFont.CreateFont("C:\windows\fonts\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
+        Dim bfLarge As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
         Dim FontGenişlik As iTextSharp.text.Font = New iTextSharp.text.Font(bfLarge, 16, iTextSharp.text.Font.BOLD)
         Dim FontSaatGenişlik As iTextSharp.text.Font = New iTextSharp.text.Font(bfLarge, 9, iTextSharp.text.Font.BOLD)
         Dim FontAyraç As iTextSharp.text.Font = New iTextSharp.text.Font(bfLarge, 8, iTextSharp.text.Font.BOLD)
@@ -560,6 +561,7 @@ DevamAlaEtiketi:
         Next
         GridGörevlerTemp = Nothing
         myDoc.Close()
+        raporAkışı.Close()
 
         If DemoBoolean = False Then
             '----DEMO KONTROLÜ -------------------------------------
@@ -577,7 +579,8 @@ DevamAlaEtiketi:
 
             xPdfReader = New ITextSharp.text.pdf.PdfReader(YüklemeYolu)
             xPageSize = xPdfReader.GetPageSizeWithRotation(1)
-            xPdfStamper = New ITextSharp.text.pdf.PdfStamper(xPdfReader, New FileStream(imZaCyKLı, FileMode.Create))
+            Dim demoAkışı As New FileStream(imZaCyKLı, FileMode.Create)
+            xPdfStamper = New ITextSharp.text.pdf.PdfStamper(xPdfReader, demoAkışı)
             Dim resim As Boolean = File.Exists(imgPath)
             If resim = False Then
                 MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
@@ -602,6 +605,7 @@ DevamAlaEtiketi:
                 Next
 
                 xPdfStamper.Close()
+                demoAkışı.Close()
                 xPdfReader.Close()
 
                 If File.Exists(YüklemeYolu) Then

@@ -1,0 +1,93 @@
+Imports System.Reflection
+Imports lorvabex
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Plays the user for the tests: starts the program once, and answers each modal dialog a job opens
+''' (message boxes and file dialogs) from a queue the test fills, on a timer of the UI thread.
+''' </summary>
+Public Module Surucu
+
+    ''' <summary>DialogResult for a message box, a path String for a file dialog. Empty queue: OK / Yes.</summary>
+    Public Cevaplar As New Queue(Of Object)
+    ''' <summary>The text of every message box seen.</summary>
+    Public Mesajlar As New List(Of String)
+    Private WithEvents Saat As Timer
+    Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+
+    ''' <summary>Runs the program's start path once: the main form's Load, then Frm0Giris.</summary>
+    Public Function AnaForm() As AnaFrm
+        If Saat Is Nothing Then
+            Saat = New Timer With {.Interval = 100}
+            Saat.Start()
+        End If
+        Dim f = lorvabex.My.MyProject.Forms.AnaFrm
+        If Not f.Visible Then f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Empties the given tables the way the program does, and remakes them.</summary>
+    Public Sub Temizle(ParamArray tablolar As String())
+        AnaForm()
+        For Each t In tablolar
+            TabloSil(t)
+        Next
+        TablolarınKontrolü()
+        Cevaplar.Clear()
+        Mesajlar.Clear()
+    End Sub
+
+    Public Function Satırlar(sql As String) As List(Of Dictionary(Of String, String))
+        Dim r As New ADODB.Recordset, l As New List(Of Dictionary(Of String, String))
+        r.Open(sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        Do While Not r.EOF
+            Dim d As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+            For Each alan In {"sınıf", "okulno", "adsoyad", "seviye", "ders", "sınavtürü", "sınavadı", "sınavkodu", "sınavtarihi",
+                              "sınavsaati", "kod", "tarih", "gün", "saat", "görevadı", "dersadı", "dersseviye", "nöbetci",
+                              "salonadı", "kapasite", "sınavsalonu", "kilit", "branş", "görev", "kadro", "okuladı", "yıl"}
+                Try
+                    d(alan) = r.Fields(alan).Value & ""
+                Catch
+                End Try
+            Next
+            l.Add(d)
+            r.MoveNext()
+        Loop
+        r.Close()
+        Return l
+    End Function
+
+    Public Sub Ekle(tablo As String, ParamArray alanDeger As String())
+        Dim r As New ADODB.Recordset
+        r.Open("select * from " & tablo, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+        r.AddNew()
+        For i = 0 To alanDeger.Length - 1 Step 2
+            r.Fields(alanDeger(i)).Value = alanDeger(i + 1)
+        Next
+        r.Update()
+        r.Close()
+    End Sub
+
+    Private Sub Saat_Tick(sender As Object, e As EventArgs) Handles Saat.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim tip = f.GetType()
+            If tip.Name = "MessageBoxForm" Then
+                Mesajlar.Add(tip.GetField("msgbox_text", Gizli).GetValue(f))
+                f.DialogResult = If(Cevaplar.Count > 0 AndAlso TypeOf Cevaplar.Peek() Is DialogResult, Cevaplar.Dequeue(), DialogResult.Yes)
+            ElseIf tip.Name = "DialogForm" Then
+                Dim sahip = tip.GetField("owner", Gizli).GetValue(f)
+                If TypeOf sahip Is FileDialog Then
+                    Dim yol As String = Cevaplar.Dequeue()
+                    GetType(FileDialog).GetField("fileNameComboBox", Gizli).GetValue(sahip).Text = yol
+                    CType(GetType(FileDialog).GetField("openSaveButton", Gizli).GetValue(sahip), Button).PerformClick()
+                End If
+            ElseIf tip.Name = "Frm0Giris" OrElse tip.Name = "AutoMessage" Then
+                ' Without a window manager Mono raises no Activated, so AutoMessage would not close by itself.
+                f.Close()
+            End If
+        Next
+    End Sub
+
+End Module
