@@ -13,12 +13,18 @@ Public Module Surucu
     Public Cevaplar As New Queue(Of Object)
     ''' <summary>The text of every message box seen.</summary>
     Public Mesajlar As New List(Of String)
+    ''' <summary>While True, every other modal form is closed and its type name kept in Açılanlar.</summary>
+    Public HepsiniKapat As Boolean
+    Public Açılanlar As New List(Of String)
     Private WithEvents Saat As Timer
     Private Const Gizli As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
     ''' <summary>Runs the program's start path once: the main form's Load, then Frm0Giris.</summary>
     Public Function AnaForm() As AnaFrm
         If Saat Is Nothing Then
+            ' The program reads its dd.MM.yyyy dates in the current culture, as on a Turkish Windows.
+            Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("tr-TR")
+            Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
             Saat = New Timer With {.Interval = 100}
             Saat.Start()
         End If
@@ -83,6 +89,9 @@ Public Module Surucu
                     GetType(FileDialog).GetField("fileNameComboBox", Gizli).GetValue(sahip).Text = yol
                     CType(GetType(FileDialog).GetField("openSaveButton", Gizli).GetValue(sahip), Button).PerformClick()
                 End If
+            ElseIf HepsiniKapat AndAlso f.Modal AndAlso f.Visible Then
+                Açılanlar.Add(tip.Name)
+                f.Close()
             ElseIf tip.Name = "Frm0Giris" OrElse tip.Name = "AutoMessage" Then
                 ' Without a window manager Mono raises no Activated, so AutoMessage would not close by itself.
                 f.Close()
