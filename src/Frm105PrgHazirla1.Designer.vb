@@ -454,7 +454,7 @@ Partial Class Frm105PrgHazirla1
         '
         'Column19
         '
-        Me.Column19.FillWeight = 40.0!
+        Me.Column19.FillWeight = 50.0!
         Me.Column19.HeaderText = "MAX SINAV SAY"
         Me.Column19.MinimumWidth = 6
         Me.Column19.Name = "Column19"

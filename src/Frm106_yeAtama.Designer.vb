@@ -306,28 +306,30 @@ Partial Class Frm106ÜyeAtama
         '
         Me.LblAday.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.LblAday.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.LblAday.Location = New System.Drawing.Point(6, 12)
+        Me.LblAday.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LblAday.Location = New System.Drawing.Point(3, 16)
         Me.LblAday.Name = "LblAday"
-        Me.LblAday.Size = New System.Drawing.Size(420, 42)
+        Me.LblAday.Size = New System.Drawing.Size(432, 41)
         Me.LblAday.TabIndex = 0
         Me.LblAday.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         '
         'LBLsecilen
         '
-        Me.LBLsecilen.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.LBLsecilen.Location = New System.Drawing.Point(432, 12)
+        Me.LBLsecilen.Dock = System.Windows.Forms.DockStyle.Right
+        Me.LBLsecilen.Location = New System.Drawing.Point(435, 16)
         Me.LBLsecilen.Name = "LBLsecilen"
-        Me.LBLsecilen.Size = New System.Drawing.Size(100, 42)
+        Me.LBLsecilen.Size = New System.Drawing.Size(100, 41)
         Me.LBLsecilen.TabIndex = 1
         Me.LBLsecilen.Text = "SEÇİLEN: 0"
         Me.LBLsecilen.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'BtnKaydet
         '
-        Me.BtnKaydet.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.BtnKaydet.Location = New System.Drawing.Point(538, 14)
+        Me.BtnKaydet.Dock = System.Windows.Forms.DockStyle.Right
+        Me.BtnKaydet.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
+        Me.BtnKaydet.Location = New System.Drawing.Point(535, 16)
         Me.BtnKaydet.Name = "BtnKaydet"
-        Me.BtnKaydet.Size = New System.Drawing.Size(194, 38)
+        Me.BtnKaydet.Size = New System.Drawing.Size(200, 41)
         Me.BtnKaydet.TabIndex = 2
         Me.BtnKaydet.Text = "SEÇİLENLERİ KOMİSYON ÜYESİ OLARAK KAYDET"
         Me.BtnKaydet.UseVisualStyleBackColor = True
