@@ -31,7 +31,7 @@ Module DisaAktarma
 
     ''' <summary>
     ''' Writes the title (lines joined with CR LF) and the grid to DisaAktarma.xls in the program's
-    ''' folder, as Frm305 ExcelAktar1 does: the title merged over rows 1–4, the column headers on row
+    ''' folder, as Frm305 ExcelAktar1 does: the title merged over rows 1–4, the visible column headers on row
     ''' 5 and the cell values below. An existing file is replaced only after the user confirms.
     ''' </summary>
     Sub Excel_Disa_Aktar(grid As DataGridView, title As String)
@@ -68,7 +68,7 @@ Module DisaAktarma
         End With
 
         For x As Integer = 0 To grid.Columns.Count - 1
-            xlSayfa.Cells(5, x + 1) = grid.Columns(x).HeaderText
+            If grid.ColumnHeadersVisible Then xlSayfa.Cells(5, x + 1) = grid.Columns(x).HeaderText
         Next
         For i As Integer = 0 To grid.Rows.Count - 1
             For ii As Integer = 0 To grid.Columns.Count - 1

@@ -25,6 +25,13 @@ Public Module Surucu
             ' The program reads its dd.MM.yyyy dates in the current culture, as on a Turkish Windows.
             Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("tr-TR")
             Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
+            ' Under dotnet test the program's StartupPath is the shared test host's folder: the database is
+            ' kept beside the tests instead, and the demo watermark the reports stamp is put beside the host.
+            Dim burası = Path.GetDirectoryName(GetType(Surucu).Assembly.Location)
+            mdbYolu = Path.Combine(burası, "veritabani.mrlf")
+            If Not File.Exists(Path.Combine(Application.StartupPath, "img.jpg")) Then
+                File.Copy(Path.Combine(burası, "img.jpg"), Path.Combine(Application.StartupPath, "img.jpg"))
+            End If
             Saat = New Timer With {.Interval = 100}
             Saat.Start()
         End If
