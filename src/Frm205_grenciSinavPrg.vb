@@ -500,7 +500,7 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
             Dim BirlesenByte As Integer = 1
             ' Because dates are sorted, columns sharing a date label are adjacent and are merged
             ' into one cell with a matching colspan; Column is advanced past the merged ones.
-            For Column As Integer = 0 To .ColumnCount - 2 Step 1
+            For Column As Integer = 0 To .ColumnCount - 1 Step 1
                 If Column > 3 Then
                     Yazi = .Rows(0).Cells(Column).Value
                     For Column1 As Integer = Column + 1 To .ColumnCount - 1 Step 1

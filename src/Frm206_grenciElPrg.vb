@@ -407,6 +407,9 @@ bos:
 
     Private Sub BtnYazdir_Click(sender As Object, e As EventArgs) Handles BtnYazdir.Click
         If DemoBoolean = False Then MsgBox("Demo kullanımda raporları kullanamazsınız.", vbCritical, "UYARI") : Exit Sub
+        PDFElProgrami()
+    End Sub
+    Sub PDFElProgrami()
         Cursor = Cursors.WaitCursor
 
         Dim dno As Integer = 0

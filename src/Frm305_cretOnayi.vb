@@ -133,13 +133,16 @@ Public Class Frm305ÜcretOnayi
     End Sub
 
     Private Sub BtnYazdir_Click(sender As Object, e As EventArgs) Handles BtnYazdir.Click
-        Dim xSayfaAdi As String
-        Dim xdır As Integer
         ' Reports stop here, with a message, when DemoBoolean is False.
         If merlifmodülPssw.DemoBoolean = False Then
             MsgBox("Demo kullanımda raporları kullanamazsınız.", vbCritical + vbOKOnly, "UYARI")
             Exit Sub
         End If
+        PDFÜcretOnayi()
+    End Sub
+    Sub PDFÜcretOnayi()
+        Dim xSayfaAdi As String
+        Dim xdır As Integer
         Me.Cursor = Cursors.WaitCursor
         Dim Dosya As String
         Dim IsimSayısı As Integer = 0

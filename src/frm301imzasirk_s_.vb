@@ -248,6 +248,9 @@ DevamAlaEtiketi:
             MsgBox("Demo kullanımda raporları kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
             Exit Sub
         End If
+        PDFİmzaSirküsü()
+    End Sub
+    Sub PDFİmzaSirküsü()
 
         Cursor = Cursors.WaitCursor
         Dim I As Integer = 0
