@@ -4,7 +4,6 @@
 Public Class Frm102aciklama1
 
     Private Sub Frm102aciklama1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-okul dan indirilen excel dosyasını HİÇBİR DEĞİŞİKLİK YAPMADAN programa çekin." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 2. satırdan başlar." & vbCrLf &
@@ -16,9 +15,5 @@ Public Class Frm102aciklama1
             "     J (10.) sütun: Ders Adı" & vbCrLf &
             "- I sütunu boş olan satırda öğrenci listesi biter ve satır yeniden sınıf başlığı olarak denetlenir." & vbCrLf &
             "- Sınav türü YAZILI, sınav adı Kurum Bilgilerindeki sınav adı olarak yazılır. Okul no boşsa 0 yazılır."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,6 @@
 Public Class Frm102aciklama2
 
     Private Sub Frm102aciklama2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-okul dan indirilen excel dosyasını aşağıdaki gibi DÜZENLEYEREK sıralayın." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 1. satırdan başlar. Başlık satırı koymayın: A sütunu dolu her satır bir kayıt olarak alınır." & vbCrLf &
@@ -16,9 +15,5 @@ Public Class Frm102aciklama2
             "     D (4.) sütun: Seviye" & vbCrLf &
             "     E (5.) sütun: Ders Adı" & vbCrLf &
             "- Sınav türü YAZILI, sınav adı Kurum Bilgilerindeki sınav adı olarak yazılır. Okul no boşsa 0 yazılır."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,6 @@
 Public Class Frm102aciklama3
 
     Private Sub Frm102aciklama3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-mesem Beceri Sınavları Aday listesini excel olarak indirip değiştirmeden programa çekin. KALFALIK ya da USTALIK seçeneğini işaretleyin." & vbCrLf &
             "" & vbCrLf &
             "KALFALIK listesi:" & vbCrLf &
@@ -23,9 +22,5 @@ Public Class Frm102aciklama3
             "" & vbCrLf &
             "- Seviye KALFALIK ya da USTALIK olur ve sınıf adının sonuna eklenir." & vbCrLf &
             "- Sınav türü UYGULAMA, sınav adı Kurum Bilgilerindeki sınav adı olarak yazılır. Okul no boşsa 0 yazılır."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,6 @@
 Public Class Frm102aciklama4
 
     Private Sub Frm102aciklama4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-mesem den indirilen sorumluluk listesini değiştirmeden programa çekin." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 3. satırdan başlar. A ve B sütunlarının ikisi de dolu olan satırlar alınır, diğerleri atlanır." & vbCrLf &
@@ -15,9 +14,5 @@ Public Class Frm102aciklama4
             "     K (11.) sütun: Ders Adı" & vbCrLf &
             "- ""Aynı derslerin dallarını dikkate alma"" işaretli değilse seviye I-J (9. ve 10. sütun) olarak alınır." & vbCrLf &
             "- Sınav türü YAZILI, sınav adı Kurum Bilgilerindeki sınav adı olarak yazılır. Okul no boşsa 0 yazılır."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

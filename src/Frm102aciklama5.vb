@@ -4,7 +4,6 @@
 Public Class Frm102aciklama5
 
     Private Sub Frm102aciklama5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-mesem den indirilen İş Pedagojisi aday listesini değiştirmeden programa çekin. İŞ PEDAGOJİ seçeneğini işaretleyin." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 4. satırdan başlar. B sütunu boş olan satırlar atlanır." & vbCrLf &
@@ -13,9 +12,5 @@ Public Class Frm102aciklama5
             "     F (6.) sütun: Ders Adı" & vbCrLf &
             "- Seviye İŞ PEDAGOJİSİ, sınıf ""İş Pedagojisi İŞ PEDAGOJİSİ"" olarak yazılır." & vbCrLf &
             "- Sınav türü UYGULAMA, sınav adı Kurum Bilgilerindeki sınav adı olarak yazılır. Okul no boşsa 0 yazılır."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

@@ -4,7 +4,6 @@
 Public Class Frm103AciklamaMebbis
 
     Private Sub Frm103AciklamaMebbis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "MEBBİS den indirilen personel listesini değiştirmeden programa çekin." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 3. satırdan başlar." & vbCrLf &
@@ -14,9 +13,5 @@ Public Class Frm103AciklamaMebbis
             "- F sütunu boş ya da ""("" içermeyen satırlar ve J sütunu boş olan satırlar atlanır." & vbCrLf &
             "- Adı soyadı, görevi ya da kadro durumu boş kalan ilk satırda okuma biter." & vbCrLf &
             "- Öğretmen kodları 101 den başlayarak sırayla verilir."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

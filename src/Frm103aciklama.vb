@@ -4,7 +4,6 @@
 Public Class Frm103aciklama
 
     Private Sub Frm103aciklama_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.Icon = AnaFrm.Icon
         TxtAciklama.Text = "e-okul dan indirilen personel listesini değiştirmeden programa çekin." & vbCrLf &
             "" & vbCrLf &
             "- Okuma 2. satırdan başlar. A sütunu boş olan satırlar atlanır." & vbCrLf &
@@ -14,9 +13,5 @@ Public Class Frm103aciklama
             "     K (11.) sütun: Branşı" & vbCrLf &
             "- Adı soyadı, görevi ya da kadro durumu boş olan ilk satırda okuma biter." & vbCrLf &
             "- Öğretmen kodları 101 den başlayarak sırayla verilir."
-    End Sub
-
-    Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
-        Me.Close()
     End Sub
 End Class

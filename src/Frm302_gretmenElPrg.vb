@@ -21,18 +21,6 @@ Public Class Frm302ÖgretmenElPrg
         Cursor = Cursors.Default
     End Sub
     ''' <summary>
-    ''' Builds a Command whose ? marks take the values in order, as Frm102Yeni_grenci does.
-    ''' </summary>
-    Private Function SorguKomutu(ByVal Sorgu As String, ByVal ParamArray Degerler() As String) As ADODB.Command
-        Dim Komut As New ADODB.Command
-        Komut.ActiveConnection = conn
-        Komut.CommandText = Sorgu
-        For Each Deger In Degerler
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-        Next
-        Return Komut
-    End Function
-    ''' <summary>
     ''' Lists Ögretmenler in table order: SIRA, SEÇ, KODU, ADI SOYADI, BRANŞI and the duty count,
     ''' then shows the first teacher's duties.
     ''' </summary>
@@ -125,15 +113,6 @@ Public Class Frm302ÖgretmenElPrg
         End With
     End Sub
     ''' <summary>
-    ''' Text key yyyyMMdd,HHmm from a "dd.MM.yyyy" date and an "HH:mm" time, so text order is time
-    ''' order. An unreadable date gives "", which sorts first.
-    ''' </summary>
-    Function SıralamaAnahtarı(ByVal xTarih As String, ByVal xSaat As String) As String
-        Dim xGün As Date
-        If Date.TryParseExact(xTarih, "d.M.yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, xGün) = False Then Return ""
-        Return xGün.ToString("yyyyMMdd") & "," & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
-    End Function
-    ''' <summary>
     ''' Enables printing only when at least one teacher is checked.
     ''' </summary>
     Public Sub SeçimKontrol()
@@ -182,19 +161,7 @@ Public Class Frm302ÖgretmenElPrg
     ''' </summary>
     Public Function PDFOlustur() As String
         Cursor = Cursors.WaitCursor
-        Dim ısayi As Integer = 0
-        Dim DosyaAdı As String
-        Do
-            ' A file that cannot be deleted (open in a viewer) moves on to the next number.
-            DosyaAdı = Application.StartupPath & "\ögretmenelprogrami" & ısayi & ".pdf"
-            Try
-                If File.Exists(DosyaAdı) Then File.Delete(DosyaAdı)
-            Catch ex As Exception
-                ısayi += 1
-                Continue Do
-            End Try
-            Exit Do
-        Loop
+        Dim DosyaAdı As String = RaporDosyaAdı("ögretmenelprogrami")
 
         Dim pdfDoc As New Document(PageSize.A4, 20, 20, 20, 20)
         Dim fs As New FileStream(DosyaAdı, FileMode.Create)
@@ -307,54 +274,7 @@ Public Class Frm302ÖgretmenElPrg
             Next
         End With
 
-        pdfDoc.Close()
-        fs.Close()
-
-        Dim SonDosya As String = DosyaAdı
-        ' When DemoBoolean is False the report is copied to MERLİFdemorapor.pdf with img.jpg under
-        ' every page, and the plain file is deleted.
-        If DemoBoolean = False Then
-            Dim HD As String = Application.StartupPath & "\img.jpg"
-            Dim DosyaAdı1 As String = Application.StartupPath & "\MERLİFdemorapor.pdf"
-            If File.Exists(HD) = False Then
-                MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", vbCritical, "UYARI")
-                File.Delete(DosyaAdı)
-                SonDosya = ""
-            Else
-                Dim reader As New PdfReader(DosyaAdı)
-                Dim pagesize As iTextSharp.text.Rectangle = reader.GetPageSizeWithRotation(1)
-                Dim fs1 As New FileStream(DosyaAdı1, FileMode.Create)
-                Dim stamper As New PdfStamper(reader, fs1)
-                Dim watermarkImg As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(HD)
-                Dim x, y As Single
-                ' Scaled down to fit when larger than the page, and centred.
-                If watermarkImg.Width > pagesize.Width OrElse watermarkImg.Height > pagesize.Height Then
-                    watermarkImg.ScaleToFit(pagesize.Width, pagesize.Height)
-                    x = (pagesize.Width - watermarkImg.ScaledWidth) / 2
-                    y = (pagesize.Height - watermarkImg.ScaledHeight) / 2
-                Else
-                    x = (pagesize.Width - watermarkImg.Width) / 2
-                    y = (pagesize.Height - watermarkImg.Height) / 2
-                End If
-                watermarkImg.SetAbsolutePosition(x, y)
-                For i As Integer = 1 To reader.NumberOfPages
-                    stamper.GetUnderContent(i).AddImage(watermarkImg)
-                Next
-                stamper.Close()
-                fs1.Close()
-                reader.Close()
-                File.Delete(DosyaAdı)
-                SonDosya = DosyaAdı1
-            End If
-        End If
-
-        If SonDosya <> "" Then
-            ' A missing PDF viewer must not lose the written file.
-            Try
-                Process.Start(SonDosya)
-            Catch ex As Exception
-            End Try
-        End If
+        Dim SonDosya As String = PdfBitir(pdfDoc, fs, DosyaAdı)
         Cursor = Cursors.Default
         Return SonDosya
     End Function

@@ -15,18 +15,6 @@ Public Class Frm303GörevSayilari
         Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
-    ''' Builds a Command whose ? marks take the values in order, as Frm102Yeni_grenci does.
-    ''' </summary>
-    Private Function SorguKomutu(ByVal Sorgu As String, ByVal ParamArray Degerler() As String) As ADODB.Command
-        Dim Komut As New ADODB.Command
-        Komut.ActiveConnection = conn
-        Komut.CommandText = Sorgu
-        For Each Deger In Degerler
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-        Next
-        Return Komut
-    End Function
-    ''' <summary>
     ''' Lists Ögretmenler in table order: SIRA, KODU, ADI SOYADI, BRANŞI, the committee and gözcü
     ''' counts and their sum.
     ''' </summary>
@@ -87,48 +75,20 @@ Public Class Frm303GörevSayilari
     ''' </summary>
     Public Function PDFOlustur() As String
         Me.Cursor = Cursors.WaitCursor
-        Dim ısayi As Integer = 0
-        Dim DosyaAdı As String
-        Do
-            ' A file that cannot be deleted (open in a viewer) moves on to the next number.
-            DosyaAdı = Application.StartupPath & "\görevsayilari" & ısayi & ".pdf"
-            Try
-                If File.Exists(DosyaAdı) Then File.Delete(DosyaAdı)
-            Catch ex As Exception
-                ısayi += 1
-                Continue Do
-            End Try
-            Exit Do
-        Loop
+        Dim DosyaAdı As String = RaporDosyaAdı("görevsayilari")
 
         Dim pdfDoc As New Document(PageSize.A4, 20, 20, 20, 20)
         Dim fs As New FileStream(DosyaAdı, FileMode.Create)
         PdfWriter.GetInstance(pdfDoc, fs)
         Dim bf As BaseFont = BaseFont.CreateFont(Environment.GetFolderPath(Environment.SpecialFolder.Fonts) & "\tahoma.ttf", BaseFont.IDENTITY_H, BaseFont.EMBEDDED)
-        Dim FontBaşlık As New iTextSharp.text.Font(bf, 14, iTextSharp.text.Font.BOLD)
-        Dim Font9B As New iTextSharp.text.Font(bf, 9, iTextSharp.text.Font.BOLD)
         Dim Font8B As New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.BOLD)
         Dim Font8 As New iTextSharp.text.Font(bf, 8, iTextSharp.text.Font.NORMAL)
         pdfDoc.Open()
 
         KurumBilgileriYükleme()
-        Dim Yazi As String
         Dim Hucre As PdfPCell
-
-        Dim Tablo As New PdfPTable(1)
-        Tablo.TotalWidth = pdfDoc.PageSize.Width - pdfDoc.LeftMargin - pdfDoc.RightMargin
-        Tablo.LockedWidth = True
-        Yazi = KurumBaşlık & vbNewLine & vbNewLine & KurumÖgretimYılı & " ÖĞRETİM YILI " & KurumDönem & " DÖNEMİ " & KurumSınavAdı & " SINAVLARI"
-        Hucre = New PdfPCell(New Phrase(Yazi, Font9B))
-        Hucre.HorizontalAlignment = Element.ALIGN_CENTER
-        Hucre.BorderWidth = 0
-        Tablo.AddCell(Hucre)
-        Hucre = New PdfPCell(New Phrase("ÖĞRETMEN GÖREV SAYILARI", FontBaşlık))
-        Hucre.HorizontalAlignment = Element.ALIGN_CENTER
-        Hucre.BorderWidth = 0
-        Hucre.MinimumHeight = 30
-        Tablo.AddCell(Hucre)
-        pdfDoc.Add(Tablo)
+        Dim Tablo As PdfPTable
+        RaporBaşlığıEkle(pdfDoc, bf, "ÖĞRETMEN GÖREV SAYILARI")
 
         With GridÖgretmen
             Tablo = New PdfPTable(.ColumnCount)
@@ -164,54 +124,7 @@ Public Class Frm303GörevSayilari
             pdfDoc.Add(Tablo)
         End With
 
-        pdfDoc.Close()
-        fs.Close()
-
-        Dim SonDosya As String = DosyaAdı
-        ' When DemoBoolean is False the report is copied to MERLİFdemorapor.pdf with img.jpg under
-        ' every page, and the plain file is deleted.
-        If DemoBoolean = False Then
-            Dim HD As String = Application.StartupPath & "\img.jpg"
-            Dim DosyaAdı1 As String = Application.StartupPath & "\MERLİFdemorapor.pdf"
-            If File.Exists(HD) = False Then
-                MsgBox("Programı DEMO olarak çalıştırdığınız için raporlar bölümünü kullanamazsınız.", MsgBoxStyle.Critical, "UYARI")
-                File.Delete(DosyaAdı)
-                SonDosya = ""
-            Else
-                Dim reader As New PdfReader(DosyaAdı)
-                Dim pagesize As iTextSharp.text.Rectangle = reader.GetPageSizeWithRotation(1)
-                Dim fs1 As New FileStream(DosyaAdı1, FileMode.Create)
-                Dim stamper As New PdfStamper(reader, fs1)
-                Dim watermarkImg As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(HD)
-                Dim x, y As Single
-                ' Scaled down to fit when larger than the page, and centred.
-                If watermarkImg.Width > pagesize.Width OrElse watermarkImg.Height > pagesize.Height Then
-                    watermarkImg.ScaleToFit(pagesize.Width, pagesize.Height)
-                    x = (pagesize.Width - watermarkImg.ScaledWidth) / 2
-                    y = (pagesize.Height - watermarkImg.ScaledHeight) / 2
-                Else
-                    x = (pagesize.Width - watermarkImg.Width) / 2
-                    y = (pagesize.Height - watermarkImg.Height) / 2
-                End If
-                watermarkImg.SetAbsolutePosition(x, y)
-                For i As Integer = 1 To reader.NumberOfPages
-                    stamper.GetUnderContent(i).AddImage(watermarkImg)
-                Next
-                stamper.Close()
-                fs1.Close()
-                reader.Close()
-                File.Delete(DosyaAdı)
-                SonDosya = DosyaAdı1
-            End If
-        End If
-
-        If SonDosya <> "" Then
-            ' A missing PDF viewer must not lose the written file.
-            Try
-                Process.Start(SonDosya)
-            Catch ex As Exception
-            End Try
-        End If
+        Dim SonDosya As String = PdfBitir(pdfDoc, fs, DosyaAdı)
         Me.Cursor = Cursors.Default
         Return SonDosya
     End Function

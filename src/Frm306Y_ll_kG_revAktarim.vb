@@ -20,16 +20,6 @@ Public Class Frm306YıllıkGörevAktarim
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Function SorguKomutu(ByVal Sorgu As String, ByVal ParamArray Degerler() As String) As ADODB.Command
-        Dim Komut As New ADODB.Command
-        Komut.ActiveConnection = conn
-        Komut.CommandText = Sorgu
-        For Each Deger In Degerler
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-        Next
-        Return Komut
-    End Function
-
     ''' <summary>Number of distinct exams in which the teacher has the given duty.</summary>
     Function GörevSay(xKod As String, xAdSoyad As String, xGörevAdı As String) As Integer
         Dim Sorgu As String = "SELECT COUNT(*) FROM (SELECT DISTINCT sınavkodu FROM ÖgretmenGörevleri where kod=? and adsoyad=? and görevadı=?)"
