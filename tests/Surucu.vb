@@ -110,4 +110,35 @@ Public Module Surucu
         Next
     End Sub
 
+    Private ReadOnly Bekleyenler As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+
+    ''' <summary>
+    ''' Runs iş on the next modal form of type T once it shows (its Load has run), as the user would
+    ''' work in it; a form iş leaves open is then closed. Queue it before the click that opens the form.
+    ''' An exception in iş lands in Mesajlar.
+    ''' </summary>
+    Public Sub Sonraki(Of T As Form)(iş As Action(Of T))
+        Bekleyenler.Add(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) iş(CType(f, T))))
+    End Sub
+
+    Private Sub Sonraki_Tick(sender As Object, e As EventArgs) Handles Saat.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim sıra = Bekleyenler.FindIndex(Function(b) b.Key Is f.GetType())
+            If sıra < 0 OrElse Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim iş = Bekleyenler(sıra).Value
+            Bekleyenler.RemoveAt(sıra)
+            ' Posted, not run here: Mono fires no tick while one runs, so dialogs that iş opens would
+            ' not be answered.
+            f.BeginInvoke(New MethodInvoker(
+                Sub()
+                    Try
+                        iş(f)
+                    Catch ex As Exception
+                        Mesajlar.Add(ex.ToString())
+                    End Try
+                    If Not f.IsDisposed AndAlso f.Visible AndAlso f.DialogResult = DialogResult.None Then f.Close()
+                End Sub))
+        Next
+    End Sub
+
 End Module
