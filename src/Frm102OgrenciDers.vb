@@ -207,18 +207,6 @@ hatayakala:
         If DR = Windows.Forms.DialogResult.OK Then Yenile()
     End Sub
 
-    Private Function SorguKomutu(ByVal Sorgu As String, ByVal ParamArray Degerler() As String) As ADODB.Command
-        Dim Komut As New ADODB.Command
-        Komut.ActiveConnection = conn
-        Komut.CommandText = Sorgu
-        For Each Deger In Degerler
-            ' Values bind to the ? marks by position; a variable-length parameter needs a size of
-            ' at least 1.
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-        Next
-        Return Komut
-    End Function
-
     Private Sub BtnSil_Click(sender As Object, e As EventArgs) Handles BtnSil.Click
         If MsgBox("Seçili Öğrenciler silinecek. Emin misiniz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Silme Onayı") = MsgBoxResult.Yes Then
             Me.Cursor = Cursors.WaitCursor

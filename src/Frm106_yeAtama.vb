@@ -42,22 +42,6 @@ Public Class Frm106ÜyeAtama
     End Sub
 
     ''' <summary>
-    ''' Binds each value, in order, to the next ? in the query, as SorguKomutu in Frm102YeniÖgrenci
-    ''' does.
-    ''' </summary>
-    Private Function SorguKomutu(ByVal Sorgu As String, ByVal ParamArray Degerler() As String) As ADODB.Command
-        Dim Komut As New ADODB.Command
-        Komut.ActiveConnection = conn
-        Komut.CommandText = Sorgu
-        For Each Deger In Degerler
-            Deger = Deger & ""
-            ' A variable-length parameter needs a positive size, so an empty value gets 1.
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-        Next
-        Return Komut
-    End Function
-
-    ''' <summary>
     ''' Lists the exams of SınavProgramı in date and hour order, with the number of committee members
     ''' each already has. A member belongs to an exam when date, hour, course, level and type match,
     ''' as in Frm108's KomisyonÜyesiAl.

@@ -3,7 +3,7 @@ Imports iTextSharp.text
 Imports iTextSharp.text.pdf
 
 ''' <summary>
-''' What the new report and tool forms share: the parameterised command their SQL runs with, the
+''' What the new forms share: the parameterised command their SQL runs with, the
 ''' date-time sort key of their grids, and the beginning and end of their PDF reports.
 ''' </summary>
 Module RaporOrtak
@@ -16,7 +16,7 @@ Module RaporOrtak
         Komut.ActiveConnection = conn
         Komut.CommandText = Sorgu
         For Each Deger In Degerler
-            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
+            Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger & ""))
         Next
         Return Komut
     End Function

@@ -46,14 +46,10 @@ Module merlifmodülPssw
         Tarih.Open("select * from Tarihler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         Do While Not Tarih.EOF
             For Each Tablo In {"Ögrenciler", "ÖgretmenGörevleri", "SınavProgramı"}
-                Dim Komut As New ADODB.Command
-                Komut.ActiveConnection = conn
-                Komut.CommandText = "update " & Tablo & " set sınavkodu=? where sınavtarihi=? and sınavsaati=?"
-                For Each Deger In {Tarih.Fields("kod").Value & "", Tarih.Fields("tarih").Value & "", Tarih.Fields("saat").Value & ""}
-                    Komut.Parameters.Append(Komut.CreateParameter("", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(Len(Deger), 1), Deger))
-                Next
                 Dim Sonuç As New ADODB.Recordset
-                Sonuç.Open(Komut, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                Sonuç.Open(SorguKomutu("update " & Tablo & " set sınavkodu=? where sınavtarihi=? and sınavsaati=?",
+                                      Tarih.Fields("kod").Value & "", Tarih.Fields("tarih").Value & "", Tarih.Fields("saat").Value & ""),
+                           , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             Next
             Tarih.MoveNext()
         Loop
