@@ -159,11 +159,14 @@ Public Class Frm104TarihGirisi
                         Dim s1 = Mid(rs.Fields("saat").Value & "", 1, 2)
                         Dim s2 = Mid(rs.Fields("saat").Value & "", 4, 2)
 
-                        ' The sort key is "yyyyMMdd,HHmm". It is fixed width, so string order
+                        ' The sort key is "yyyyMMdd-HHmm". It is fixed width, so string order
                         ' equals time order. Month 3 and day 7 become "03" and "07", and a saat of
                         ' "09:30" gives "0930". Saat is read as characters 1-2 and 4-5, so it
-                        ' needs a two-digit hour and minute with one separator between them.
-                        .Rows(satırsayısı - 1).Cells(8).Value = sy + sa + sg + "," + s1 + s2
+                        ' needs a two-digit hour and minute with one separator between them. Not a
+                        ' comma: under Mono the grid sorts keys that read as numbers by their
+                        ' difference cut to an integer, and with the Turkish decimal comma keys a day
+                        ' apart can differ by less than one.
+                        .Rows(satırsayısı - 1).Cells(8).Value = sy + sa + sg + "-" + s1 + s2
                     End If
 
                     satırsayısı = satırsayısı + 1
@@ -216,14 +219,14 @@ Public Class Frm104TarihGirisi
 
     '------------------------------**Yeni tarih girişi-----------------------------
     Private Sub BtnYeni_Click(sender As Object, e As EventArgs) Handles BtnYeni.Click
-' Me.DialogResult is the loop flag. After each saved entry the new-entry dialog opens again, until
-' it is closed without OK.
+' After each saved entry the new-entry dialog opens again, until it is closed without OK. The loop
+' does not set Me.DialogResult: under Mono a result set on this modal list closes it.
 YENİ:
         Dim frm As New Frm104YeniTarihGirisi("")
         Dim dr As DialogResult = frm.ShowDialog()
         If dr = DialogResult.OK Then
             TarihYükle() '****
-            Me.DialogResult = DialogResult.Yes
+            GoTo YENİ
         Else
             Me.DialogResult = DialogResult.None
         End If

@@ -46,7 +46,7 @@ Public Class Frm105PrgHazirla1
 
     ''' <summary>
     ''' One row per Tarihler row (session): kod, tarih, gün, saat, then the exam and student counts
-    ''' (filled by OturumSay), kaçsınav and otodgt. Column 9 holds a yyyyMMdd,HHmm key, so the list
+    ''' (filled by OturumSay), kaçsınav and otodgt. Column 9 holds a yyyyMMdd-HHmm key, so the list
     ''' is in date and hour order.
     ''' </summary>
     Public Sub TarihYükle()
@@ -72,7 +72,7 @@ Public Class Frm105PrgHazirla1
                         ' The date is parsed with the current culture, as in the other forms.
                         Dim xTarih As Date = Convert.ToDateTime(rs0.Fields("tarih").Value & "")
                         Dim xSaat As String = rs0.Fields("saat").Value & ""
-                        .Rows(n - 1).Cells(9).Value = xTarih.ToString("yyyyMMdd") & "," & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
+                        .Rows(n - 1).Cells(9).Value = xTarih.ToString("yyyyMMdd") & "-" & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
                     End If
                     rs0.MoveNext()
                 Loop

@@ -199,8 +199,8 @@ Public Class Frm106OtomatikGörevAtama
                         Sa2 = Mid(rs.Fields("sınavsaati").Value & "", 4, 2)
                         ' This builds a fixed-width sort key: year, then month and day padded to
                         ' two digits, a comma, then characters 1-2 and 4-5 of the exam time. For
-                        ' example, month 3, day 7 and time "09:30" give "YYYY0307,0930".
-                        No = G2 + G3 + G4 + "," + Sa1 + Sa2
+                        ' example, month 3, day 7 and time "09:30" give "YYYY0307-0930".
+                        No = G2 + G3 + G4 + "-" + Sa1 + Sa2
                         .Rows(Row1 - 1).Cells(13).Value = No
                     End If
 devam1:

@@ -97,7 +97,7 @@ Public Class Frm106ÜyeAtama
                         ' The date is parsed with the current culture, as in the other forms.
                         Dim xTarih As Date = Convert.ToDateTime(rs0.Fields("sınavtarihi").Value & "")
                         Dim xSaat As String = rs0.Fields("sınavsaati").Value & ""
-                        .Rows(n - 1).Cells(10).Value = xTarih.ToString("yyyyMMdd") & "," & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
+                        .Rows(n - 1).Cells(10).Value = xTarih.ToString("yyyyMMdd") & "-" & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
                     End If
                     rs0.MoveNext()
                 Loop

@@ -113,7 +113,7 @@ Partial Public Class Frm107GözcüAtama
                         ' characters 1-2 and 4-5 of saat. This expects saat to hold hours and
                         ' minutes with a separator third. Padding keeps text order equal to time
                         ' order, so month 9 becomes "09" and sorts before "10".
-                        .Rows(sat - 1).Cells(8).Value = xYıl + xAy + xGün + "," + xSaat + xDakika
+                        .Rows(sat - 1).Cells(8).Value = xYıl + xAy + xGün + "-" + xSaat + xDakika
                     End If
                     rs.MoveNext()
                 Loop

@@ -275,7 +275,7 @@ Public Class Frm108SinavSalonuAtama
                         End If
                         Dim xSSaat As String = Mid(rs.Fields("sınavsaati").Value & "", 1, 2)
                         Dim xSDakika As String = Mid(rs.Fields("sınavsaati").Value & "", 4, 2)
-                        .Rows(xOrtakKayitSayisi - 1).Cells(12).Value = xSYil + xSAy + xSGun + "," + xSSaat + xSDakika
+                        .Rows(xOrtakKayitSayisi - 1).Cells(12).Value = xSYil + xSAy + xSGun + "-" + xSSaat + xSDakika
                     End If
                     rs.MoveNext()
                 Loop

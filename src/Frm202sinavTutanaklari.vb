@@ -112,7 +112,7 @@ Public Class Frm202sinavTutanaklari
                         ' the key Y0305,0930.
                         Dim slthS As String = Mid(rs.Fields.Item("saat").Value & "", 1, 2)
                         Dim slthD As String = Mid(rs.Fields.Item("saat").Value & "", 4, 2)
-                        .Rows(RowInd - 1).Cells(7).Value = strhY & strhA & strhG & "," & slthS & slthD
+                        .Rows(RowInd - 1).Cells(7).Value = strhY & strhA & strhG & "-" & slthS & slthD
                     End If
 
                     rs.MoveNext()
@@ -122,7 +122,7 @@ Public Class Frm202sinavTutanaklari
             ' same recordset variable.
             rs.Close()
             rs = Nothing
-            ' Sorts on the hidden yyyyMMdd,HHmm key, which compares correctly as text.
+            ' Sorts on the hidden yyyyMMdd-HHmm key, which compares correctly as text.
             .Sort(.Columns(7), System.ComponentModel.ListSortDirection.Ascending)
             ' The running numbers were given in load order. They are renumbered after the sort so
             ' SR runs 1, 2, 3 from top to bottom.

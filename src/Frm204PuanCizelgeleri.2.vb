@@ -68,11 +68,11 @@ Partial Public Class Frm204PuanCizelgeleri
                     If Len(xGün) = 1 Then xGün = "0" + xGün
                     xSaa = Mid(rs.Fields("saat").Value & "", 1, 2)
                     xDak = Mid(rs.Fields("saat").Value & "", 4, 2)
-                    ' Builds a sort key of the form yyyyMMdd,HHmm. Month 3 and day 5 become "03"
+                    ' Builds a sort key of the form yyyyMMdd-HHmm. Month 3 and day 5 become "03"
                     ' and "05", and saat "09:30" gives "09" and "30", so sorting the text matches
                     ' time order. This assumes saat has two hour digits, one separator, then two
                     ' minute digits.
-                    .Rows(i - 1).Cells(7).Value = xYil + xAy + xGün + "," + xSaa + xDak
+                    .Rows(i - 1).Cells(7).Value = xYil + xAy + xGün + "-" + xSaa + xDak
                     rs.MoveNext()
                 Loop
             End If

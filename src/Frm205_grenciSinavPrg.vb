@@ -255,8 +255,8 @@ sonSayfa:       rs.Close()
                     ' Expects the time as HH?MM: characters 1-2 are hours and 4-5 are minutes.
                     Dim xSaat As String = Mid(rs.Fields("saat").Value & "", 1, 2)
                     Dim xDakika As String = Mid(rs.Fields("saat").Value & "", 4, 2)
-                    ' Key format yyyyMMdd,HHmm; month 3, day 7, time 09:30 give "…0307,0930".
-                    .Rows(xSıra - 1).Cells(4).Value = xYıl & xAy & xGün & "," & xSaat & xDakika
+                    ' Key format yyyyMMdd-HHmm; month 3, day 7, time 09:30 give "…0307-0930".
+                    .Rows(xSıra - 1).Cells(4).Value = xYıl & xAy & xGün & "-" & xSaat & xDakika
                 End If
                 rs.MoveNext()
             Loop

@@ -362,10 +362,10 @@ bos:
                     ' minute. Any other layout gives a different key.
                     s4 = Microsoft.VisualBasic.Mid(rs.Fields("sınavsaati").Value & "", 1, 2)
                     s5 = Microsoft.VisualBasic.Mid(rs.Fields("sınavsaati").Value & "", 4, 2)
-                    ' The sort key is yyyyMMdd,HHmm with month, day, hour and minute zero-padded
+                    ' The sort key is yyyyMMdd-HHmm with month, day, hour and minute zero-padded
                     ' to a fixed width, so sorting the text gives time order. For example, month 3
                     ' day 5 becomes "0305" and time "09:30" becomes "0930".
-                    .Rows(a - 1).Cells(9).Value = s1 & s2 & s3 & "," & s4 & s5 'yıl,ay,gün,saat,dakika
+                    .Rows(a - 1).Cells(9).Value = s1 & s2 & s3 & "-" & s4 & s5 'yıl,ay,gün,saat,dakika
 bos:
                     rs.MoveNext()
                 Loop

@@ -21,13 +21,13 @@ Module RaporOrtak
         Return Komut
     End Function
     ''' <summary>
-    ''' Text key yyyyMMdd,HHmm from a "dd.MM.yyyy" date and an "HH:mm" time, so text order is time
+    ''' Text key yyyyMMdd-HHmm from a "dd.MM.yyyy" date and an "HH:mm" time, so text order is time
     ''' order. An unreadable date gives "", which sorts first.
     ''' </summary>
     Function SıralamaAnahtarı(ByVal xTarih As String, ByVal xSaat As String) As String
         Dim xGün As Date
         If Date.TryParseExact(xTarih, "d.M.yyyy", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, xGün) = False Then Return ""
-        Return xGün.ToString("yyyyMMdd") & "," & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
+        Return xGün.ToString("yyyyMMdd") & "-" & Mid(xSaat, 1, 2) & Mid(xSaat, 4, 2)
     End Function
     ''' <summary>
     ''' StartupPath\&lt;Ad&gt;&lt;n&gt;.pdf for the first n from 0 whose old file is not there or

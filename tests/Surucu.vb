@@ -22,12 +22,8 @@ Public Module Surucu
     ''' <summary>Runs the program's start path once: the main form's Load, then Frm0Giris.</summary>
     Public Function AnaForm() As AnaFrm
         If Saat Is Nothing Then
-            ' The program reads its dd.MM.yyyy dates in the current culture, as on a Turkish Windows. The
-            ' numbers stay invariant: Mono's grid sorter parses "yyyyMMdd,HHmm" keys as decimals under tr-TR
-            ' and truncates their difference, so two sessions of one day would compare equal.
-            Dim tr = CType(New Globalization.CultureInfo("tr-TR").Clone(), Globalization.CultureInfo)
-            tr.NumberFormat = Globalization.CultureInfo.InvariantCulture.NumberFormat
-            Globalization.CultureInfo.DefaultThreadCurrentCulture = tr
+            ' The program reads its dd.MM.yyyy dates in the current culture, as on a Turkish Windows.
+            Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("tr-TR")
             Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
             ' Under dotnet test the program's StartupPath is the shared test host's folder: the database is
             ' kept beside the tests instead, and the demo watermark the reports stamp is put beside the host.
