@@ -220,7 +220,7 @@ Public Class Frm104TarihGirisi
     '------------------------------**Yeni tarih girişi-----------------------------
     Private Sub BtnYeni_Click(sender As Object, e As EventArgs) Handles BtnYeni.Click
 ' After each saved entry the new-entry dialog opens again, until it is closed without OK. The loop
-' does not set Me.DialogResult: under Mono a result set on this modal list closes it.
+' does not set Me.DialogResult, which would close this modal list.
 YENİ:
         Dim frm As New Frm104YeniTarihGirisi("")
         Dim dr As DialogResult = frm.ShowDialog()
