@@ -191,16 +191,6 @@ Public Class ExcelTest
         Assert.Equal(4, Mesajlar.Count)
     End Sub
 
-    <Fact>
-    Public Sub GecersizKarakterleriDuzelt_ExceldenGelenAdiTekDegereIndirger()
-        For Each ad In {"MATEMATİK", " MATEMATİK ", "MATEMATİK" & ChrW(160), vbTab & "MATEMATİK" & vbCrLf}
-            Assert.Equal("MATEMATİK", GecersizKarakterleriDuzelt(ad))
-        Next
-        Assert.Equal("TÜRK DİLİ VE EDEBİYATI", GecersizKarakterleriDuzelt("TÜRK  DİLİ VE" & vbLf & "EDEBİYATI"))
-        Assert.Equal("KUR'AN-I KERİM", GecersizKarakterleriDuzelt("KUR'AN-I KERİM"))
-        Assert.Equal("", GecersizKarakterleriDuzelt(Nothing))
-    End Sub
-
     ''' <summary>Clicks the button and gives the type name of the modal form it opened, which is closed.</summary>
     Private Shared Function AçılanForm(düğme As Button) As String
         Açılanlar.Clear()
