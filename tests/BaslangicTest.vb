@@ -3,14 +3,27 @@ Imports lorvabex
 Public Class BaslangicTest
 
     <Fact>
-    Public Sub ProgramAcilir_TablolarKurulur_LisansReddedilir_DemoGosterilir()
+    Public Sub ProgramAcilir_TablolarKurulur_KurumYuklenir_LisansReddedilir_DemoGosterilir()
         Dim ana = AnaForm()
+        Dim tablolar = {"kurum", "kurumamirleri", "Ögrenciler", "Ögretmenler", "otoders", "ÖgretmenGörevleri", "Tarihler",
+                        "SınavProgramı", "salonlar", "MüdürYardımcıları", "yıllıkgörev", "programaçıklama"}
+        Temizle("kurum")
+        Ekle("kurum", "kurumkodu", "123456", "okuladı", "DENEME MESLEKİ VE TEKNİK ANADOLU LİSESİ", "sınavadı", "SORUMLULUK")
+        For Each tablo In tablolar.Skip(1)
+            TabloSil(tablo)
+        Next
+        KurumOkulAdı = ""
+
+        ' The start path again, as the main form's Load runs it.
+        GetType(AnaFrm).GetMethod("AnaFrm_Load", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ana, {ana, EventArgs.Empty})
+
         Assert.True(File.Exists(mdbYolu))
-        For Each tablo In {"kurum", "kurumamirleri", "Ögrenciler", "Ögretmenler", "otoders", "ÖgretmenGörevleri", "Tarihler",
-                           "SınavProgramı", "salonlar", "MüdürYardımcıları", "yıllıkgörev", "programaçıklama"}
+        For Each tablo In tablolar
             TabloKontrol(tablo)
             Assert.True(TblKontrol, tablo)
         Next
+        Assert.Equal("DENEME MESLEKİ VE TEKNİK ANADOLU LİSESİ", KurumOkulAdı)
+        Assert.Equal("123456", KrmKodu)
         Assert.False(merlifmodülPssw.DemoBoolean)
         Assert.Equal("", UidKodu)
         Assert.True(ana.LBLdemo.Visible)
