@@ -27,7 +27,7 @@ Public Module Surucu
             Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
             ' Under dotnet test the program's StartupPath is the shared test host's folder: the database is
             ' kept beside the tests instead, and the demo watermark the reports stamp is put beside the host.
-            Dim burası = Path.GetDirectoryName(GetType(Surucu).Assembly.Location)
+            Dim burası = AppDomain.CurrentDomain.BaseDirectory
             mdbYolu = Path.Combine(burası, "veritabani.mrlf")
             If Not File.Exists(Path.Combine(Application.StartupPath, "img.jpg")) Then
                 File.Copy(Path.Combine(burası, "img.jpg"), Path.Combine(Application.StartupPath, "img.jpg"))
