@@ -122,11 +122,15 @@ devam1:
         nSınıf = CBsinif.Text
         nOkulno = TxtOkulno.Text
         nAdSoyad = TxtAdSoyad.Text
-        nDers = CBdersadi.Text
-        nSeviye = CBseviye.Text
-        nSınavTürü = CBsinavturu.Text
-        nSınavAdı = CBsinavadi.Text
-        If nSınıf = "" Or nOkulno = "" Or nAdSoyad = "" Or nDers = "" Or nSeviye = "" Or nSınavTürü = "" Or nSınavAdı = "" Then
+        ' Opened for editing (class given, combo locked), the opened course stays the key of the lookup
+        ' and of Kayıtgüncelle; a new entry looks up the course typed in.
+        If CBsinif.Enabled Then
+            nDers = CBdersadi.Text
+            nSeviye = CBseviye.Text
+            nSınavTürü = CBsinavturu.Text
+            nSınavAdı = CBsinavadi.Text
+        End If
+        If nSınıf = "" Or nOkulno = "" Or nAdSoyad = "" Or CBdersadi.Text = "" Or CBseviye.Text = "" Or CBsinavturu.Text = "" Or CBsinavadi.Text = "" Then
             MsgBox("Lütfen tüm alanlara giriş yapınız.", MsgBoxStyle.Critical, "UYARI")
             Exit Sub
         End If

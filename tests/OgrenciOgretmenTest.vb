@@ -12,7 +12,7 @@ Public Class OgrenciOgretmenTest
     ' ---------- Students ----------
 
     <Fact>
-    Public Sub YeniOgrenciler_DersleriyleEklenir()
+    Public Sub YeniOgrencilerEklenir_DuzenleSeciliDersiDegistirir()
         Temizle("Ögrenciler")
         ÖğrenciMerkezinde(
             Sub(hub)
@@ -27,9 +27,18 @@ Public Class OgrenciOgretmenTest
                         End Sub)
                     hub.BtnYeni.PerformClick()
                 Next
+                Assert.Equal({"10-A|101|ALİ KAYA|10|FİZİK|YAZILI|SORUMLULUK", "10-A|101|ALİ KAYA|10|MATEMATİK|YAZILI|SORUMLULUK",
+                              "11-B|205|AYŞE ER|11|KİMYA|YAZILI|SORUMLULUK"}, Öğrenciler())
+                hub.GridÖgrenciler.CurrentCell = hub.GridÖgrenciler.Rows(SatırNo(hub.GridÖgrenciler, 6, "KİMYA")).Cells(2)
+                Sonraki(Of Frm102YeniÖgrenci)(
+                    Sub(f)
+                        f.CBsinavturu.Text = "UYGULAMA" : f.CBsinavadi.Text = "TEK DERS"
+                        f.BtnKaydet.PerformClick()
+                    End Sub)
+                hub.BtnDüzenle.PerformClick()
             End Sub)
         Assert.Equal({"10-A|101|ALİ KAYA|10|FİZİK|YAZILI|SORUMLULUK", "10-A|101|ALİ KAYA|10|MATEMATİK|YAZILI|SORUMLULUK",
-                      "11-B|205|AYŞE ER|11|KİMYA|YAZILI|SORUMLULUK"}, Öğrenciler())
+                      "11-B|205|AYŞE ER|11|KİMYA|UYGULAMA|TEK DERS"}, Öğrenciler())
     End Sub
 
     <Fact>
