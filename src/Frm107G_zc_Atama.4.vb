@@ -8,8 +8,8 @@ Partial Public Class Frm107GözcüAtama
 
     ''' <summary>
     ''' Walks every exam slot in GridTarih and, for each course in it, adds invigilators until the
-    ''' count from OtoGözcüSayısı is reached. Candidates come from GridOto, read from position
-    ''' OtoYer onward.
+    ''' count from OtoGözcüSayısı is reached. Candidates come from GridOto, read once round from
+    ''' position OtoYer.
     ''' </summary>
     Sub OtoGözcüDagıtım()
         ' OtoYer is a row position in GridOto, not a teacher. GridOto is rebuilt and re-sorted for
@@ -29,7 +29,6 @@ Partial Public Class Frm107GözcüAtama
 
         With GridTarih
             For trh = 0 To .Rows.Count - 1
-                ÖgrtBitti = False
                 RowindTRH = trh
                 .Rows(RowindTRH).Selected = True
                 .CurrentCell = .Rows(RowindTRH).Cells(1)
@@ -42,12 +41,13 @@ Partial Public Class Frm107GözcüAtama
                 Application.DoEvents()
                 If GridDers.Rows.Count > 0 Then
                     Cursor = Cursors.WaitCursor
-                    ' GridÇakışma is filled once per slot here, before any course of the slot gets
-                    ' invigilators. OtoÇakışmaKontrol reads it.
+                    ' GridÇakışma is filled here, before any course of the slot gets invigilators,
+                    ' and again after each one saved. OtoÇakışmaKontrol reads it.
                     SinavGörevliGöster(SınavTarihi, SınavSaati)
                     ' The upper bound is fixed on entry, so the DersYükle call at the end of each
                     ' pass must leave the same rows in the same order.
                     For y = 0 To GridDers.Rows.Count - 1
+                        ÖgrtBitti = False
                         SınavDersAdı = GridDers.Rows(y).Cells(2).Value
                         SınavDersSeviye = GridDers.Rows(y).Cells(3).Value
                         SınavDersTürü = GridDers.Rows(y).Cells(4).Value
@@ -71,9 +71,8 @@ Partial Public Class Frm107GözcüAtama
 l0:
                                     sy += 1
                                     If sy > 50 Then Exit For
-                                    ' Leaves the course loop altogether, so the remaining courses
-                                    ' of this slot get nobody.
-                                    If ÖgrtBitti = True Then GoTo l2
+                                    ' Nobody of this course is free: the next course is tried.
+                                    If ÖgrtBitti = True Then Exit For
 
                                     SeçilenleriTemizle()
                                     Application.DoEvents()
@@ -92,6 +91,9 @@ l0:
 
                                     Application.DoEvents()
                                     GözcüKaydet()
+                                    ' The new duty joins GridÇakışma, so the search passes over this
+                                    ' teacher for the rest of the slot.
+                                    SinavGörevliGöster(SınavTarihi, SınavSaati)
                                     Application.DoEvents()
                                     ÖgretmenGörevAl()
                                     Application.DoEvents()
@@ -106,7 +108,6 @@ l1:
                         DersYükle()
                         Application.DoEvents()
                     Next
-l2:
                 End If
                 Sayımlar()
                 Cursor = Cursors.Default
@@ -309,9 +310,9 @@ l2:
     End Sub
 
     ''' <summary>
-    ''' Picks the next candidate from OtoYer onward that passes the branch filter and is not in
-    ''' GridÇakışma, leaving it in ÖgretmenKod, ÖgretmenAd and ÖgretmenBranş. Passing the last row
-    ''' sets ÖgrtBitti, and the fields then still hold the last row examined.
+    ''' Picks the next candidate, once round GridOto from OtoYer, that passes the branch filter and
+    ''' is not in GridÇakışma, leaving it in ÖgretmenKod, ÖgretmenAd and ÖgretmenBranş. When nobody
+    ''' qualifies it sets ÖgrtBitti and leaves ÖgretmenAd empty.
     ''' </summary>
     Sub OtoÖgretmenAl()
         Deneme = 0
@@ -327,11 +328,7 @@ l2:
 
             ' If the current teacher already clashes, one row is skipped before searching.
             If ÇakışmaKontrolü(SınavTarihi, SınavSaati) = True Then
-                row += 1
-                If row > .Rows.Count - 1 Then
-                    ÖgrtBitti = True
-                    Exit Sub
-                End If
+                row = (row + 1) Mod .Rows.Count
             End If
 
 l0:
@@ -350,11 +347,13 @@ l0:
             ' The teacher is not listed at this slot, so this row is the pick.
             If OtoÇkşKontrol = False Then Exit Sub
 l1:
-            row += 1
-            If row > .Rows.Count - 1 Then
+            Deneme += 1
+            If Deneme = .Rows.Count Then
                 ÖgrtBitti = True
+                ÖgretmenAd = ""
                 Exit Sub
             End If
+            row = (row + 1) Mod .Rows.Count
             GoTo l0
         End With
 

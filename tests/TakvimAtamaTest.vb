@@ -495,6 +495,33 @@ Public Class TakvimAtamaTest
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub OtomatikGozcu_AdaylarBirKezDolasilir_BosAdaysizDersSonrakiniDurdurmaz()
+        Kur()
+        For Each ders In {"FİZİK", "KİMYA", "BİYOLOJİ"}
+            Yerleşik(ders, "1", Pzt, "09:00")
+        Next
+        ' BORA and CEM sit on committees at this hour. Least loaded first: FİZİK and KİMYA list BORA, CEM, ADA;
+        ' BİYOLOJİ lists DENİZ, BORA, ADA. ADA takes FİZİK, so KİMYA has nobody free, and BİYOLOJİ's free
+        ' DENİZ stands above the row the search starts from.
+        Öğretmen("1", "BORA", "FİZİK", "KİMYA", "BİYOLOJİ")
+        Öğretmen("2", "ADA", "FİZİK", "KİMYA", "BİYOLOJİ")
+        Öğretmen("3", "CEM", "FİZİK", "KİMYA")
+        Öğretmen("4", "DENİZ", "BİYOLOJİ")
+        For Each ö In {New String() {"1", "BORA", "1"}, New String() {"3", "CEM", "1"}, New String() {"3", "CEM", "7"},
+                       New String() {"2", "ADA", "7"}, New String() {"2", "ADA", "8"}, New String() {"2", "ADA", "9"}}
+            Ekle("ÖgretmenGörevleri", "kod", ö(0), "adsoyad", ö(1), "dersadı", "TARİH", "sınavkodu", ö(2), "sınavtarihi", If(ö(2) = "1", Pzt, ""),
+                 "sınavsaati", If(ö(2) = "1", "09:00", ""), "görevadı", "KOMİSYON ÜYESİ")
+        Next
+        Dim f As New Frm107GözcüAtama
+        f.Show()
+        f.BtnOtoDagit.PerformClick()
+        Assert.Equal({"BİYOLOJİ|DENİZ", "FİZİK|ADA"}, Satırlar("select * from ÖgretmenGörevleri where görevadı='GÖZCÜ' order by dersadı").
+                     Select(Function(r) r("dersadı") & "|" & r("adsoyad")))
+        Assert.Equal(6, Görevler("KOMİSYON ÜYESİ").Count)
+        f.Close()
+    End Sub
+
 #End Region
 
 End Class
