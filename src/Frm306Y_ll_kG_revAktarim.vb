@@ -4,18 +4,24 @@ Imports ADODB
 ''' Carries this exam period's duty counts per teacher into yıllıkgörev for the current year, where
 ''' Frm106OtomatikGörevAtama and Frm107GözcüAtama read them as the "AKTİF YIL GÖREV SAYISI". The
 ''' counts are taken as in Frm107 ÖgretmenGörevSay2: distinct exam codes per görevadı. Each teacher
-''' has one row per year; a transfer replaces it, so running it again does not add the counts twice.
+''' has one row per exam period of the year, and the readers add the year's rows up; a transfer
+''' replaces the row of this period, so running it again does not add the counts twice.
 ''' </summary>
 Public Class Frm306YıllıkGörevAktarim
     ' Year(Now) as text, the same value the readers pass as yıl.
     Dim Yıl As String
+    ' The exam period from kurum, starting with sınavadı and split by " / ": the readers add every
+    ' column from the fifth on with Val, and this text must add nothing there.
+    Dim SınavDönemi As String
 
     Private Sub Frm306YıllıkGörevAktarim_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Cursor = Cursors.WaitCursor
         Me.Icon = AnaFrm.Icon
         Yıl = Year(Now).ToString
+        KurumBilgileriYükleme()
+        SınavDönemi = KurumSınavAdı & " / " & KurumDönem & " / " & KurumÖgretimYılı
         LBLbilgi.Text = "Bu sınav döneminin görev sayıları " & Yıl & " yılı görev bilgilerine aktarılacaktır." & vbNewLine &
-            "Öğretmenin " & Yıl & " yılı kaydı varsa yenisi ile değiştirilir."
+            "Öğretmenin bu dönem (" & SınavDönemi & ") için kaydı varsa yenisi ile değiştirilir; yılın diğer dönemleri kalır."
         ÖgretmenYükle()
         Me.Cursor = Cursors.Default
     End Sub
@@ -71,13 +77,14 @@ Public Class Frm306YıllıkGörevAktarim
             For S As Integer = 0 To .Rows.Count - 1
                 Dim kod As String = .Rows(S).Cells(1).Value & ""
                 Dim ad As String = .Rows(S).Cells(2).Value & ""
-                ' The teacher's row for this year is removed first, so the new counts replace it.
+                ' The teacher's row for this period is removed first, so the new counts replace it.
                 rs1 = New ADODB.Recordset
-                rs1.Open(SorguKomutu("delete from yıllıkgörev where yıl=? and kod=? and adsoyad=?", Yıl, kod, ad), , CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                rs1.Open(SorguKomutu("delete from yıllıkgörev where yıl=? and sınavdönemi=? and kod=? and adsoyad=?", Yıl, SınavDönemi, kod, ad), , CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
                 rs1 = New ADODB.Recordset
-                rs1.Open(SorguKomutu("select * from yıllıkgörev where yıl=? and kod=? and adsoyad=?", Yıl, kod, ad), , CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
+                rs1.Open(SorguKomutu("select * from yıllıkgörev where yıl=? and sınavdönemi=? and kod=? and adsoyad=?", Yıl, SınavDönemi, kod, ad), , CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
                 rs1.AddNew()
                 rs1.Fields("yıl").Value = Yıl
+                rs1.Fields("sınavdönemi").Value = SınavDönemi
                 rs1.Fields("kod").Value = kod
                 rs1.Fields("adsoyad").Value = ad
                 rs1.Fields("branş").Value = .Rows(S).Cells(3).Value & ""

@@ -56,7 +56,7 @@ Module merlifmodul
                       "sınavgünü", "sınavsaati", "sınavsalonu", "kilit"},
         New String() {"salonlar", "salonadı", "kapasite"},
         New String() {"MüdürYardımcıları", "sınavtarihi", "sınavgünü", "nöbetci"},
-        New String() {"yıllıkgörev", "yıl", "kod", "adsoyad", "branş", "üyesayısı", "gözcüsayısı"},
+        New String() {"yıllıkgörev", "yıl", "kod", "adsoyad", "branş", "üyesayısı", "gözcüsayısı", "sınavdönemi"},
         New String() {"programaçıklama", "sıra", "v1"}}
 
     Public Sub BaglantıAc()

@@ -45,8 +45,10 @@ Public Class AraclarTest
     End Sub
 
     <Fact>
-    Public Sub YillikGorevAktarimi_Tekrarlaninca_SayilarToplanmaz_YenisiYazilir()
+    Public Sub YillikGorevAktarimi_DonemdeTekrarYenisiniYazar_YeniDonemYilaEklenir()
         GörevleriKur()
+        Temizle("kurum")
+        Ekle("kurum", "sınavadı", "SORUMLULUK", "Dönem", "HAZİRAN", "ögretimyılı", "2025-2026")
         Ekle("yıllıkgörev", "yıl", (Year(Now) - 1).ToString, "kod", "1", "adsoyad", "AYŞE KAYA", "üyesayısı", "5", "gözcüsayısı", "5")
         Aktar()
         Ekle("ÖgretmenGörevleri", "kod", "1", "adsoyad", "AYŞE KAYA", "sınavkodu", "4", "görevadı", "GÖZCÜ")
@@ -54,6 +56,14 @@ Public Class AraclarTest
         Assert.Single(Satırlar("select * from yıllıkgörev where yıl='" & Yıl & "' and kod='1'"))
         Assert.Single(Satırlar("select * from yıllıkgörev where yıl='" & (Year(Now) - 1).ToString & "'"))
         Assert.Equal("4", GözcüEkranıSayıları()("AYŞE KAYA"))
+        ' The next period of the year: the period's duties are cleared, ALİ gets one.
+        conn.Execute("update kurum set Dönem='EYLÜL'")
+        Temizle("ÖgretmenGörevleri")
+        Ekle("ÖgretmenGörevleri", "kod", "2", "adsoyad", "ALİ ÇELİK", "sınavkodu", "1", "görevadı", "GÖZCÜ")
+        Aktar()
+        Aktar()
+        Dim s = GözcüEkranıSayıları()
+        Assert.Equal({"4", "1"}, {s("AYŞE KAYA"), s("ALİ ÇELİK")})
     End Sub
 
     <Fact>
