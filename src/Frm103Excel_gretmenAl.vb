@@ -135,11 +135,11 @@ Hata:
             If xlSheet.Range(xlSheet.Cells(Satır, 6), xlSheet.Cells(Satır, 6)).Value = Nothing Then GoTo 50
             Dim dl As String = xlSheet.Range(xlSheet.Cells(Satır, 6), xlSheet.Cells(Satır, 6)).Value
             Dim n As Int32 = dl.Length
-            ' The name is the text before the first "(". The space before the bracket is kept, so
-            ' "AD SOYAD (X)" gives "AD SOYAD ". A cell with no "(" skips the whole row.
+            ' The name is the text before the first "(", without the space before the bracket, so
+            ' "AD SOYAD (X)" gives "AD SOYAD". A cell with no "(" skips the whole row.
             For i As Integer = 1 To n
                 If Mid(dl, i, 1) = "(" Then
-                    ÖgrtAd = Mid(dl, 1, i - 1)
+                    ÖgrtAd = Trim(Mid(dl, 1, i - 1))
                     GoTo 25
                 End If
             Next

@@ -88,14 +88,14 @@ Public Class ExcelTest
               "SEVGİ AYDIN||||||Öğretmen||SÖZLEŞMELİ||FİZİK")
         Sayfa(k, "mebbis", "PERSONEL LİSTESİ", "S.No|||||Adı Soyadı||||Görevi|||Branşı",
               "1|||||AHMET KOÇ (12345678901)||||Öğretmen/Matematik|||Matematik",
-              "2|||||ZEYNEP ARSLAN (23456789012)||||Sözleşmeli Öğretmen|||Fizik")
+              "2|||||ZEYNEP ARSLAN (23456789012)||||Sözleşmeli Öğretmen|||Fizik", "3|||||SEVGİ AYDIN (34567890123)||||Öğretmen/Fizik|||Fizik")
         Dim dosya = Kaydet(k, "ogretmenler.xlsx")
 
         Dim beklenen As New Dictionary(Of String(), String()) From {
             {{"eokul", "Frm103aciklama", "RBtneOkul"},
              {"7|SEVGİ AYDIN|Öğretmen|KADROLU|FİZİK", "101|MEHMET ÖZTÜRK|Öğretmen|KADROLU|MATEMATİK"}},
             {{"mebbis", "Frm103AciklamaMebbis", "RBtnMebbis"},
-             {"7|SEVGİ AYDIN|Öğretmen|KADROLU|FİZİK", "101|AHMET KOÇ |Matematik|KADROLU|Matematik", "102|ZEYNEP ARSLAN |Sözleşmeli Öğretmen|SÖZLEŞMELİ|Fizik"}}}
+             {"7|SEVGİ AYDIN|Öğretmen|KADROLU|FİZİK", "101|AHMET KOÇ|Matematik|KADROLU|Matematik", "102|ZEYNEP ARSLAN|Sözleşmeli Öğretmen|SÖZLEŞMELİ|Fizik"}}}
 
         For Each b In beklenen
             Temizle("Ögretmenler")
