@@ -31,9 +31,15 @@ Public Class AutoMessage
     End Sub
 
     Private Sub AutoMessage_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
-        ' The loop runs on the UI thread and DoEvents lets the ring repaint between steps; the
-        ' last step, where i equals Sayac, closes the form.
+        ' The loop runs on the UI thread and DoEvents lets the ring repaint between steps. Timer1
+        ' counts seconds, and each second lets 300 more steps through, so xSayac is the seconds
+        ' the message stays; the last step, where i equals Sayac, closes the form.
         For i As Integer = 0 To Sayac
+            Do While mSayac * 300 < i AndAlso Not Me.IsDisposed
+                Application.DoEvents()
+                System.Threading.Thread.Sleep(1)
+            Loop
+            If Me.IsDisposed Then Exit Sub
             Me.CircleBar1.Value = i
             Application.DoEvents()
             If Not (i < Sayac) Then Me.Close()
