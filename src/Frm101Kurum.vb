@@ -52,58 +52,67 @@ Public Class Frm101Kurum
 
         rs = New ADODB.Recordset
         TabloyaBaglan(conn, rs, "kurum")
-        ' Every existing row is deleted before one new row is added, so the table holds a single
-        ' row after each save.
-        If (rs.EOF And rs.BOF) Then
-        Else
-            rs.MoveFirst()
-            Do Until rs.EOF = True
-                rs.Delete(ADODB.AffectEnum.adAffectCurrent)
-                rs.Update()
-                rs.MoveNext()
-            Loop
-        End If
+        conn.BeginTrans()
+        Try
+            ' Every existing row is deleted before one new row is added, so the table holds a single
+            ' row after each save.
+            If (rs.EOF And rs.BOF) Then
+            Else
+                rs.MoveFirst()
+                Do Until rs.EOF = True
+                    rs.Delete(ADODB.AffectEnum.adAffectCurrent)
+                    rs.Update()
+                    rs.MoveNext()
+                Loop
+            End If
 
-        rs.AddNew()
+            rs.AddNew()
 
-        rs.Fields("kurumkodu").Value = KrmKodu
-        rs.Fields("ili").Value = Kurumili
-        rs.Fields("okuladı").Value = KurumOkulAdı
-        rs.Fields("müdür").Value = KurumMüdür
-        rs.Fields("resmibaslık").Value = KurumBaşlık
-        rs.Fields("ögretimyılı").Value = KurumÖgretimYılı
-        rs.Fields("Dönem").Value = KurumDönem
-        rs.Fields("sınavadı").Value = KurumSınavAdı
-        rs.Fields("kurumkombaşkanı").Value = KurumKomBaşkanı
-        rs.Fields("kurumkombaşkanıgörev").Value = KurumKomBaşkanıGörev
-        rs.Fields("DüzenAdSoyad").Value = KurumDüzenAdSoyad
-        rs.Fields("Düzenünvan").Value = KurumDüzenÜnvan
+            rs.Fields("kurumkodu").Value = KrmKodu
+            rs.Fields("ili").Value = Kurumili
+            rs.Fields("okuladı").Value = KurumOkulAdı
+            rs.Fields("müdür").Value = KurumMüdür
+            rs.Fields("resmibaslık").Value = KurumBaşlık
+            rs.Fields("ögretimyılı").Value = KurumÖgretimYılı
+            rs.Fields("Dönem").Value = KurumDönem
+            rs.Fields("sınavadı").Value = KurumSınavAdı
+            rs.Fields("kurumkombaşkanı").Value = KurumKomBaşkanı
+            rs.Fields("kurumkombaşkanıgörev").Value = KurumKomBaşkanıGörev
+            rs.Fields("DüzenAdSoyad").Value = KurumDüzenAdSoyad
+            rs.Fields("Düzenünvan").Value = KurumDüzenÜnvan
 
-        rs.Update()
-        TabloKapat(rs)
+            rs.Update()
+            TabloKapat(rs)
 
-        ' The officials table follows the same rule and is left with exactly one row.
-        rs = New ADODB.Recordset
-        TabloyaBaglan(conn, rs, "kurumamirleri")
-        If (rs.EOF And rs.BOF) Then
-        Else
-            rs.MoveFirst()
-            Do Until rs.EOF = True
-                rs.Delete(ADODB.AffectEnum.adAffectCurrent)
-                rs.Update()
-                rs.MoveNext()
-            Loop
-        End If
+            ' The officials table follows the same rule and is left with exactly one row.
+            rs = New ADODB.Recordset
+            TabloyaBaglan(conn, rs, "kurumamirleri")
+            If (rs.EOF And rs.BOF) Then
+            Else
+                rs.MoveFirst()
+                Do Until rs.EOF = True
+                    rs.Delete(ADODB.AffectEnum.adAffectCurrent)
+                    rs.Update()
+                    rs.MoveNext()
+                Loop
+            End If
 
-        rs.AddNew()
+            rs.AddNew()
 
-        rs.Fields("ilçe").Value = Amirilçe
-        rs.Fields("şubemüdürü").Value = AmirŞubeMüdürü
-        rs.Fields("imemüdürü").Value = AmirMEM
-        rs.Fields("kaymakam").Value = AmirKaymakam
-        rs.Fields("ekderssaati").Value = AmirEkdersSaati
+            rs.Fields("ilçe").Value = Amirilçe
+            rs.Fields("şubemüdürü").Value = AmirŞubeMüdürü
+            rs.Fields("imemüdürü").Value = AmirMEM
+            rs.Fields("kaymakam").Value = AmirKaymakam
+            rs.Fields("ekderssaati").Value = AmirEkdersSaati
 
-        rs.Update()
+            rs.Update()
+            conn.CommitTrans()
+        Catch
+            If rs.EditMode <> ADODB.EditModeEnum.adEditNone Then rs.CancelUpdate()
+            conn.RollbackTrans()
+            TabloKapat(rs)
+            Throw
+        End Try
         TabloKapat(rs)
 
 

@@ -33,6 +33,17 @@ Namespace ADODB
         adParamInput = 1
     End Enum
 
+    Public Enum ObjectStateEnum
+        adStateClosed = 0
+        adStateOpen = 1
+    End Enum
+
+    Public Enum EditModeEnum
+        adEditNone = 0
+        adEditInProgress = 1
+        adEditAdd = 2
+    End Enum
+
     Friend Module SqlText
         Private Const Capitals As String = "ÖÜÇŞĞİ"
         Private Const Smalls As String = "öüçşği"
@@ -93,6 +104,18 @@ Namespace ADODB
 
         Public Sub Execute(sql As String)
             Run(sql, Nothing, Nothing)
+        End Sub
+
+        Public Sub BeginTrans()
+            Execute("begin")
+        End Sub
+
+        Public Sub CommitTrans()
+            Execute("commit")
+        End Sub
+
+        Public Sub RollbackTrans()
+            Execute("rollback")
         End Sub
 
         ' Runs one statement with its ? values in order. Given a list, reads all the rows into it and returns the column names.
@@ -264,6 +287,19 @@ Namespace ADODB
             Next
         End Sub
 
+        Public ReadOnly Property State As ObjectStateEnum
+            Get
+                Return If(Cn Is Nothing, ObjectStateEnum.adStateClosed, ObjectStateEnum.adStateOpen)
+            End Get
+        End Property
+
+        Public ReadOnly Property EditMode As EditModeEnum
+            Get
+                If Adding Then Return EditModeEnum.adEditAdd
+                Return If(Dirty.Count = 0, EditModeEnum.adEditNone, EditModeEnum.adEditInProgress)
+            End Get
+        End Property
+
         Public ReadOnly Property EOF As Boolean
             Get
                 Return Pos >= Rows.Count
@@ -332,6 +368,13 @@ Namespace ADODB
                 Cn.Run("update " & Table & " set " & String.Join(", ", cols.ConvertAll(Function(c) c & "=?")) &
                        " where rowid=?", values, Nothing)
             End If
+            Adding = False
+            Dirty.Clear()
+        End Sub
+
+        ' Drops a row begun with AddNew; changed fields of a stored row are not written, though they keep their new values here.
+        Public Sub CancelUpdate()
+            If Adding Then Rows.RemoveAt(Pos)
             Adding = False
             Dirty.Clear()
         End Sub
