@@ -260,7 +260,7 @@ Public Class Frm102DersGruplari
                     DersAdi = .Rows(I).Cells(5).Value
                     Seviye = .Rows(I).Cells(6).Value
                     SınavTürü = .Rows(I).Cells(7).Value
-                    If (.Rows(I).Cells(7).Value <> "") Then
+                    If (.Rows(I).Cells(8).Value <> "") Then
                         ' Any existing group is removed first so the new suffix goes onto the bare
                         ' course name instead of stacking, as in "KAYNAK 1.GRUP 2.GRUP". This also
                         ' has to run before rs is opened below, because DersGrupSil reassigns and
