@@ -256,6 +256,7 @@ A:      rs0.Close()
         If MsgBox("Seçili sınavların sınav türleri " & SeçSınavTürü & " olarak EKLENECEK. Devam edelim mi?", MsgBoxStyle.Question + vbYesNo, "ONAY") = MsgBoxResult.Yes Then
             Dim Form As New Form
             Form = Frm102OgrenciDers
+            Dim Eklenen As String = ""
 
             With GridSınavlar
                 For cc As Integer = 0 To .Rows.Count - 1
@@ -273,9 +274,9 @@ A:      rs0.Close()
                                 Dim Msg As String = Seviye & "-" & DersAdı & " dersi, sınav türü " & SeçSınavTürü & " olarak kayıtlı. Tekrar eklemek mükerrer (tekrarlanan) kayıta sebep olur." & vbCrLf &
                                                     "BU DERS EKLENMEYECEK."
                                 MsgBox(Msg, MsgBoxStyle.Critical, "UYARI")
-                                ' Jumping to x ends the whole loop, so ticked exams after the
-                                ' duplicate are not copied either.
-                                GoTo x
+                                ' Jumping to d skips only this exam; later ticked exams are
+                                ' still copied.
+                                GoTo d
                             End If
                         Next
 
@@ -308,16 +309,20 @@ A:      rs0.Close()
                         End If
 c:                      rs1.Close()
                         rs1 = Nothing
+                        Eklenen = Seviye & "-" & DersAdı
+d:
                     End If
                 Next
 x:
             End With
             SınavYükle()
 
-            ' Seviye and DersAdı still hold the last ticked row, so the message names only that
+            ' Eklenen holds the last exam actually added, so the message names only that
             ' exam.
-            Dim Msg2 As New AutoMessage("BİLGİ", Seviye & "-" & DersAdı & " sınavı, " & SeçSınavTürü & " olarak EKLENDİ.", 0, 2)
-            Dim DlgRslt2 As System.Windows.Forms.DialogResult = Msg2.ShowDialog()
+            If Eklenen <> "" Then
+                Dim Msg2 As New AutoMessage("BİLGİ", Eklenen & " sınavı, " & SeçSınavTürü & " olarak EKLENDİ.", 0, 2)
+                Dim DlgRslt2 As System.Windows.Forms.DialogResult = Msg2.ShowDialog()
+            End If
         End If
     End Sub
     ''' <summary>

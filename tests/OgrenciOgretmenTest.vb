@@ -117,6 +117,28 @@ Public Class OgrenciOgretmenTest
     End Sub
 
     <Fact>
+    Public Sub SinavTuruEkle_KayitliOlanAtlanir_SonrakiSecilenEklenir()
+        İkiÖğrenci()
+        Ekle("Ögrenciler", "sınıf", "10-A", "okulno", "101", "adsoyad", "ALİ KAYA", "seviye", "10", "ders", "FİZİK", "sınavtürü", "UYGULAMA", "sınavadı", "SORUMLULUK")
+        ÖğrenciMerkezinde(
+            Sub(hub)
+                Sonraki(Of Frm102SinavTuruDegistir)(
+                    Sub(f)
+                        For Each ders In {"FİZİK", "KİMYA"}
+                            Tıkla(f.GridSınavlar, f.GridSınavlar.Rows.Cast(Of DataGridViewRow)().First(Function(r) r.Cells(3).Value = ders And r.Cells(4).Value = "YAZILI").Index, 1)
+                        Next
+                        f.ListSinavTurleri.SelectedItem = "UYGULAMA"
+                        f.BtnEkle.PerformClick()
+                        f.BtnKapat.PerformClick()
+                    End Sub)
+                hub.BtnSinavTuru.PerformClick()
+            End Sub)
+        Assert.Equal({"10-A|101|ALİ KAYA|10|FİZİK|UYGULAMA|SORUMLULUK", "10-A|101|ALİ KAYA|10|FİZİK|YAZILI|SORUMLULUK", "10-A|101|ALİ KAYA|10|MATEMATİK|YAZILI|SORUMLULUK",
+                      "11-B|205|AYŞE ER|11|KİMYA|UYGULAMA|SORUMLULUK", "11-B|205|AYŞE ER|11|KİMYA|YAZILI|SORUMLULUK"}, Öğrenciler())
+        Assert.Contains("10-FİZİK dersi, sınav türü UYGULAMA olarak kayıtlı. Tekrar eklemek mükerrer (tekrarlanan) kayıta sebep olur." & vbCrLf & "BU DERS EKLENMEYECEK.", Mesajlar)
+    End Sub
+
+    <Fact>
     Public Sub MesemDersGruplari_OgrencilerGruplaraAyrilir()
         Temizle("Ögrenciler")
         For Each no In {"1", "2", "3"}
