@@ -42,9 +42,8 @@ Public Class Frm103ExcelögretmenAl
         ' The sheet is looked up by its name. An unknown name raises an error, which goes to Hata.
         xlSheet = xlWorkbook.Worksheets(ExSayfa)
         rg = xlSheet.UsedRange
-        ' This is the row count of UsedRange. It equals the last row number only when the used
-        ' range starts at row 1.
-        myLastRow = rg.Rows.Count
+        ' The last row number of UsedRange, counted from the row where it starts.
+        myLastRow = rg.Row + rg.Rows.Count - 1
         myLastColumn = rg.Columns.Count
 
         Dim Sayaç As Integer = 0
@@ -88,8 +87,8 @@ Public Class Frm103ExcelögretmenAl
             If .Rows.Count > 0 Then BtnDataAktar.Enabled = True
         End With
 
-        ' SaveChanges is True, so the opened workbook is written back when it closes.
-        xlWorkbook.Close(True, Nothing, Nothing)
+        ' SaveChanges is False, so the opened workbook is closed without being written back.
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
         xlSheet = Nothing
         xlWorkbook = Nothing
@@ -101,6 +100,9 @@ Public Class Frm103ExcelögretmenAl
 
 Hata:
         RealHata(Err.Number, Err.Description)
+        Me.Cursor = Cursors.Default
+        If xlWorkbook IsNot Nothing Then xlWorkbook.Close(False)
+        If xlApp IsNot Nothing Then xlApp.Quit()
     End Sub
 
     Public Sub GösterMebbis()
@@ -118,7 +120,7 @@ Hata:
         xlWorkbook = xlApp.Workbooks.Open(ExDosya)
         xlSheet = xlWorkbook.Worksheets(ExSayfa)
         rg = xlSheet.UsedRange
-        myLastRow = rg.Rows.Count
+        myLastRow = rg.Row + rg.Rows.Count - 1
         myLastColumn = rg.Columns.Count
 
         Dim Sayaç As Integer = 0
@@ -149,6 +151,8 @@ Hata:
             If xlSheet.Range(xlSheet.Cells(Satır, 10), xlSheet.Cells(Satır, 10)).Value = Nothing Then GoTo 50
             Dim gr As String = xlSheet.Range(xlSheet.Cells(Satır, 10), xlSheet.Cells(Satır, 10)).Value
             Dim n1 As Int32 = gr.Length
+            ÖgrtGörev = ""
+            ÖgrtKadro = ""
             For i As Integer = 1 To n1
                 ' Each pass compares a longer prefix of the cell, so a match happens only when the
                 ' first i characters equal the text exactly. For "Öğretmen/Matematik" the match is
@@ -189,7 +193,7 @@ Hata:
             If .Rows.Count > 0 Then BtnDataAktar.Enabled = True
         End With
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
         xlSheet = Nothing
         xlWorkbook = Nothing
@@ -201,6 +205,9 @@ Hata:
 
 Hata:
         RealHata(Err.Number, Err.Description)
+        Me.Cursor = Cursors.Default
+        If xlWorkbook IsNot Nothing Then xlWorkbook.Close(False)
+        If xlApp IsNot Nothing Then xlApp.Quit()
     End Sub
 
     Private Sub List1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles List1.SelectedIndexChanged
@@ -236,6 +243,8 @@ Hata:
         Exit Sub
 Hata:
         RealHata(Err.Number, Err.Description)
+        If xlWorkBook IsNot Nothing Then xlWorkBook.Close(False)
+        If xlApp IsNot Nothing Then xlApp.Quit()
     End Sub
     Private Sub Text2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Text2.TextChanged
         BtnGöster.Enabled = False
@@ -263,9 +272,9 @@ Hata:
                     rs.Fields("kadro").Value = .Rows(I).Cells(4).Value
                     rs.Fields("branş").Value = .Rows(I).Cells(5).Value
                     rs.Update()
-                    rs.Close()
-                    rs = Nothing
                 End If
+                rs.Close()
+                rs = Nothing
             Next
         End With
         Me.Cursor = Cursors.Default

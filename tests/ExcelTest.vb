@@ -88,7 +88,8 @@ Public Class ExcelTest
               "SEVGİ AYDIN||||||Öğretmen||SÖZLEŞMELİ||FİZİK")
         Sayfa(k, "mebbis", "PERSONEL LİSTESİ", "S.No|||||Adı Soyadı||||Görevi|||Branşı",
               "1|||||AHMET KOÇ (12345678901)||||Öğretmen/Matematik|||Matematik",
-              "2|||||ZEYNEP ARSLAN (23456789012)||||Sözleşmeli Öğretmen|||Fizik", "3|||||SEVGİ AYDIN (34567890123)||||Öğretmen/Fizik|||Fizik")
+              "2|||||ZEYNEP ARSLAN (23456789012)||||Sözleşmeli Öğretmen|||Fizik", "3|||||SEVGİ AYDIN (34567890123)||||Öğretmen/Fizik|||Fizik",
+              "4|||||ALİ VURAL (45678901234)||||Müdür Yardımcısı|||Tarih")
         Dim dosya = Kaydet(k, "ogretmenler.xlsx")
 
         Dim beklenen As New Dictionary(Of String(), String()) From {

@@ -10,6 +10,10 @@ Imports NPOI.HSSF.UserModel
 
 Namespace Microsoft.Office.Interop.Excel
 
+    Public Enum XlFileFormat
+        xlExcel8 = 56
+    End Enum
+
     Public Enum XlWindowState
         xlMaximized = -4137
     End Enum
@@ -117,8 +121,8 @@ Namespace Microsoft.Office.Interop.Excel
         End Sub
 
         ' The file name's extension gives the format: .xls is HSSF, any other XSSF. A workbook is not
-        ' converted from one to the other.
-        Public Sub SaveAs(Filename As Object)
+        ' converted from one to the other, so xlExcel8 needs an .xls name.
+        Public Sub SaveAs(Filename As Object, Optional FileFormat As Object = Nothing)
             Dim dosya As String = CStr(Filename)
             Dim xls As Boolean = LCase(Path.GetExtension(dosya)) = ".xls"
             If xls <> (TypeOf Kitap Is HSSFWorkbook) Then Throw New NotSupportedException("Bu çalışma kitabı " & Path.GetExtension(dosya) & " olarak kaydedilemez.")
@@ -207,19 +211,25 @@ Namespace Microsoft.Office.Interop.Excel
             Return New Range(Me, a.FirstRow + 1, a.FirstColumn + 1, a.LastRow + 1, a.LastColumn + 1)
         End Function
 
-        ' It runs from A1 to the last used row and column, so Rows.Count is the last used row number.
+        ' As in Excel, it runs from the first used row and column to the last, so Rows.Count is the last
+        ' used row number only when row 1 is used.
         Public ReadOnly Property UsedRange As Range
             Get
+                Dim ilkSatır As Integer = 0
                 Dim sonSatır As Integer = 1
+                Dim ilkSütun As Integer = Integer.MaxValue
                 Dim sonSütun As Integer = 1
                 For i As Integer = 0 To Sayfa.LastRowNum
                     Dim satır = Sayfa.GetRow(i)
                     If satır IsNot Nothing AndAlso satır.LastCellNum > 0 Then
+                        If ilkSatır = 0 Then ilkSatır = i + 1
                         sonSatır = i + 1
+                        ilkSütun = Math.Min(ilkSütun, satır.FirstCellNum + 1)
                         sonSütun = Math.Max(sonSütun, CInt(satır.LastCellNum))
                     End If
                 Next
-                Return New Range(Me, 1, 1, sonSatır, sonSütun)
+                If ilkSatır = 0 Then Return New Range(Me, 1, 1, 1, 1)
+                Return New Range(Me, ilkSatır, ilkSütun, sonSatır, sonSütun)
             End Get
         End Property
 
@@ -323,6 +333,13 @@ Namespace Microsoft.Office.Interop.Excel
                     Return Nothing
             End Select
         End Function
+
+        ' The number of this range's first row.
+        Public ReadOnly Property Row As Integer
+            Get
+                Return R1
+            End Get
+        End Property
 
         Public ReadOnly Property Rows As Range
             Get
