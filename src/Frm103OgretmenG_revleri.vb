@@ -36,9 +36,10 @@ Public Class Frm103OgretmenGörevleri
             ' The reload must come after GörevSil, because it clears the list whose checked items
             ' GörevSil reads.
             GörevAL(ÖgrtKod, ÖgrtAd)
-            ' This needs a selected teacher row. MultiSelect is off, so item 0 is the current
-            ' teacher.
-            LVögretmenler.SelectedItems.Item(0).SubItems(3).Text = ÖgrtGörevSay(ÖgrtKod, ÖgrtAd)
+            ' The count goes on the teacher row whose code and name match the current teacher.
+            For Each TLI As ListViewItem In LVögretmenler.Items
+                If TLI.SubItems(1).Text = ÖgrtKod And TLI.SubItems(2).Text = ÖgrtAd Then TLI.SubItems(3).Text = ÖgrtGörevSay(ÖgrtKod, ÖgrtAd)
+            Next
             BtnSil.Enabled = False
             CHtümünüSec.Checked = False
         End If
@@ -69,7 +70,7 @@ Public Class Frm103OgretmenGörevleri
 
     Public Sub ÖgretmenGörevSil()
         rs1 = New ADODB.Recordset
-        Sql = "select * from ÖgretmenGörevleri where adsoyad='" + Replace(ÖgrtAd, "'", "''") + "'"
+        Sql = "select * from ÖgretmenGörevleri where kod='" + Replace(ÖgrtKod, "'", "''") + "' and adsoyad='" + Replace(ÖgrtAd, "'", "''") + "'"
         rs1.Open(Sql, conn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
         If rs1.EOF And rs1.BOF Then
         Else
@@ -163,6 +164,8 @@ Public Class Frm103OgretmenGörevleri
                         Exit For
                     End If
                 Next
+                ÖgrtKod = .SelectedItems.Item(0).SubItems(1).Text
+                ÖgrtAd = .SelectedItems.Item(0).SubItems(2).Text
             End If
         End With
         Cursor = Cursors.Default

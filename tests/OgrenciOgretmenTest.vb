@@ -282,8 +282,11 @@ Public Class OgrenciOgretmenTest
             Ekle("ÖgretmenGörevleri", "kod", "22222222222", "adsoyad", "FATMA DEMİR", "görevadı", görev, "dersadı", "KİMYA",
                  "dersseviye", "11", "sınavtürü", "YAZILI", "sınavtarihi", "12.02.2024", "sınavgünü", "PAZARTESİ", "sınavsaati", "09:00")
         Next
-        Ekle("ÖgretmenGörevleri", "kod", "11111111111", "adsoyad", "AHMET YILMAZ", "görevadı", "GÖZCÜ", "dersadı", "KİMYA",
-             "dersseviye", "11", "sınavtürü", "YAZILI", "sınavtarihi", "12.02.2024", "sınavgünü", "PAZARTESİ", "sınavsaati", "09:00")
+        ' The same task of AHMET, and of another teacher with FATMA's name but not her code, is not hers to delete.
+        For Each ö In {New String() {"11111111111", "AHMET YILMAZ"}, New String() {"33333333333", "FATMA DEMİR"}}
+            Ekle("ÖgretmenGörevleri", "kod", ö(0), "adsoyad", ö(1), "görevadı", "GÖZCÜ", "dersadı", "KİMYA",
+                 "dersseviye", "11", "sınavtürü", "YAZILI", "sınavtarihi", "12.02.2024", "sınavgünü", "PAZARTESİ", "sınavsaati", "09:00")
+        Next
         Dim önce, sonra As String
         ÖğretmenMerkezinde(
             Sub(hub)
@@ -301,7 +304,7 @@ Public Class OgrenciOgretmenTest
             End Sub)
         Assert.Equal("KOMİSYON ÜYESİ,GÖZCÜ", önce)
         Assert.Equal("KOMİSYON ÜYESİ/1", sonra)
-        Assert.Equal({"AHMET YILMAZ GÖZCÜ", "FATMA DEMİR KOMİSYON ÜYESİ"},
+        Assert.Equal({"AHMET YILMAZ GÖZCÜ", "FATMA DEMİR GÖZCÜ", "FATMA DEMİR KOMİSYON ÜYESİ"},
                      Satırlar("select * from ÖgretmenGörevleri").Select(Function(d) d("adsoyad") & " " & d("görevadı")).OrderBy(Function(s) s))
     End Sub
 
