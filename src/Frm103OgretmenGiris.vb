@@ -161,7 +161,12 @@ hatayakala:
     ''' </summary>
     Sub Kayıtgüncelle()
         ' --- Öğretmen güncellenir
-        Sql = "update Ögretmenler set kod='" + SqlMetin(ÖgrtKod) + "', adsoyad='" + SqlMetin(ÖgrtAd) + "', branş='" + SqlMetin(ÖgrtBranş) + "', görev='" + SqlMetin(ÖgrtGörev) + "', kadro='" + SqlMetin(ÖgrtKadro) + "' where adsoyad='" + SqlMetin(ÖgrtAd) + "'"
+        Dim EskiKod As String = ÖgrtKod, EskiAd As String = ÖgrtAd
+        If GridÖgretmenler.CurrentCell IsNot Nothing Then
+            EskiKod = GridÖgretmenler.Rows(GridÖgretmenler.CurrentCell.RowIndex).Cells(2).Value & ""
+            EskiAd = GridÖgretmenler.Rows(GridÖgretmenler.CurrentCell.RowIndex).Cells(3).Value & ""
+        End If
+        Sql = "update Ögretmenler set kod='" + SqlMetin(ÖgrtKod) + "', adsoyad='" + SqlMetin(ÖgrtAd) + "', branş='" + SqlMetin(ÖgrtBranş) + "', görev='" + SqlMetin(ÖgrtGörev) + "', kadro='" + SqlMetin(ÖgrtKadro) + "' where kod='" + SqlMetin(EskiKod) + "' and adsoyad='" + SqlMetin(EskiAd) + "'"
         rs0 = New ADODB.Recordset
         rs0.Open(Sql, conn, 2, 3)
         ÖgretmenYükle()
