@@ -6,6 +6,7 @@ Public Class Frm103YeniÖgretmen
     Dim nÖgrtGörev As String
     Dim nÖgrtKadro As String
     Dim nÖgrtBranş As String
+    Dim eskiAd As String = ""
     Dim Sql As String = ""
 
     Public Sub New(ByVal xÖgrtKod As String, ByVal xÖgrtAd As String,
@@ -17,6 +18,7 @@ Public Class Frm103YeniÖgretmen
         ' InitializeComponent() çağrısından sonra bir başlatma bildirimi ekleyin.
         nÖgrtKod = xÖgrtKod
         nÖgrtAd = xÖgrtAd
+        eskiAd = xÖgrtAd
         nÖgrtGörev = xÖgrtGörev
         nÖgrtKadro = xÖgrtKadro
         nÖgrtBranş = xÖgrtBranş
@@ -61,7 +63,7 @@ Public Class Frm103YeniÖgretmen
         Else
             ' The name is the lookup key, not the code; single quotes are doubled so a name like
             ' O'Neil stays inside the SQL string literal.
-            Sql = "select * from Ögretmenler where adsoyad='" & Replace(nÖgrtAd, "'", "''") & "'"
+            Sql = "select * from Ögretmenler where adsoyad='" & Replace(If(eskiAd = "", nÖgrtAd, eskiAd), "'", "''") & "'"
 
             rs1 = New ADODB.Recordset
             rs1.Open(Sql, conn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
@@ -110,13 +112,13 @@ Public Class Frm103YeniÖgretmen
     End Sub
 
     Sub Kayıtgüncelle()
-        ' The name is both a SET value and the WHERE key, so every row with this name gets the
-        ' same code, duty, status and subject.
+        ' The original name is the WHERE key, so every row with that name gets the
+        ' same code, name, duty, status and subject.
         Sql = "update Ögretmenler set kod='" & Replace(nÖgrtKod, "'", "''") & "', " &
                 "adsoyad='" & Replace(nÖgrtAd, "'", "''") & "', " &
                 "branş='" & Replace(nÖgrtBranş, "'", "''") & "', " &
                 "görev='" & Replace(nÖgrtGörev, "'", "''") & "', " &
-                "kadro='" & Replace(nÖgrtKadro, "'", "''") & "' where adsoyad='" & Replace(nÖgrtAd, "'", "''") & "'"
+                "kadro='" & Replace(nÖgrtKadro, "'", "''") & "' where adsoyad='" & Replace(If(eskiAd = "", nÖgrtAd, eskiAd), "'", "''") & "'"
         rs0 = New ADODB.Recordset
         rs0.Open(Sql, conn, CursorTypeEnum.adOpenDynamic, LockTypeEnum.adLockOptimistic)
 

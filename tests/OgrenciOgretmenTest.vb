@@ -224,8 +224,16 @@ Public Class OgrenciOgretmenTest
                         f.BtnKaydet.PerformClick()
                     End Sub)
                 hub.BtnDüzenle.PerformClick()
+                ' A changed name updates the opened teacher's row too.
+                hub.GridÖgretmenler.CurrentCell = hub.GridÖgretmenler.Rows(SatırNo(hub.GridÖgretmenler, 3, "AHMET YILMAZ")).Cells(2)
+                Sonraki(Of Frm103YeniÖgretmen)(
+                    Sub(f)
+                        f.TXTadsoyad.Text = "AHMET YILMAZER"
+                        f.BtnKaydet.PerformClick()
+                    End Sub)
+                hub.BtnDüzenle.PerformClick()
             End Sub)
-        Assert.Equal({"11111111111|AHMET YILMAZ|ÖĞRETMEN|KADROLU|MATEMATİK", "22222222222|FATMA DEMİR|ÖĞRETMEN|SÖZLEŞMELİ|FİZİK"},
+        Assert.Equal({"11111111111|AHMET YILMAZER|ÖĞRETMEN|KADROLU|MATEMATİK", "22222222222|FATMA DEMİR|ÖĞRETMEN|SÖZLEŞMELİ|FİZİK"},
                      Öğretmenler())
         Assert.Contains("FATMA DEMİR adlı öğretmen kayıt edilmiş. Değitirilsin mi?", Mesajlar)
     End Sub
