@@ -180,6 +180,8 @@ Public Class Frm104YeniTarihGirisi
       Catch ex As Exception
          ' On an error, DialogResult is never set, so the dialog stays open.
          RealHata(Err.Number, Err.Description)
+         If rs IsNot Nothing AndAlso rs.State = ADODB.ObjectStateEnum.adStateOpen Then rs.Close()
+         rs = Nothing
          Me.Cursor = Cursors.Default
       End Try
 
