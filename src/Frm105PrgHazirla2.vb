@@ -1035,7 +1035,7 @@ iptal:
         ColindexTBL = e.ColumnIndex
 
         If RowindexTBL < 0 Then Exit Sub
-        If ColindexTBL < 2 Then Exit Sub
+        If ColindexTBL < 3 Then Exit Sub
 
         With GridProgram
             ' An empty cell leaves SeviyeDersTür as it was. The course chosen earlier in GridDers
