@@ -366,7 +366,7 @@ devam1:
 
                 End If
                 RowindDRS = e.RowIndex
-                .CurrentCell = .Rows(RowindDRS).Cells(e.ColumnIndex)
+                If e.ColumnIndex >= 0 Then .CurrentCell = .Rows(RowindDRS).Cells(e.ColumnIndex)
                 .Rows(RowindDRS).Selected = True
                 DersSecimi(RowindDRS)
                 SeçimKontrol()
