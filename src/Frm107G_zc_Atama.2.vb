@@ -166,7 +166,7 @@ Partial Public Class Frm107GözcüAtama
 
     Private Sub GridÖgretmen_CellClick(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles GridÖgretmen.CellClick
         With GridÖgretmen
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
                 ' Column 1 is toggled in code on each click, so Value changes without waiting for
                 ' the cell edit to commit.
