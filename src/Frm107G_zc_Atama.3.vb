@@ -105,7 +105,7 @@ SonrakiKayıta:
 
         With GridDers
 
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
 
                 ' The checkbox value is flipped in code on a click in column 1, rather than
