@@ -6,6 +6,7 @@ Partial Public Class Frm107GözcüAtama
         ' reread from the current row only after OK.
         Dim FRM107Sil As New Frm107GözcüSil(SınavKodu, SınavTarihi, SınavGünü, SınavSaati)
         Dim Sonuç As DialogResult = FRM107Sil.ShowDialog()
+        FRM107Sil.Dispose()
         If Sonuç = DialogResult.OK Then
             With GridTarih
                 RowindTRH = .CurrentCell.RowIndex
