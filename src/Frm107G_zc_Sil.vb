@@ -104,9 +104,9 @@ Public Class Frm107GözcüSil
             For k As Integer = 0 To .Rows.Count - 1
                 If .Rows(k).Cells(1).Value = True Then
 
-                    ' A row is matched on lesson, level, exam type, teacher and duty, so
-                    ' reordering grid columns changes what is deleted.
-                    sorgu = "delete from ÖgretmenGörevleri where dersadı='" & Replace(.Rows(k).Cells(2).Value & "", "'", "''") & "' and dersseviye='" & Replace(.Rows(k).Cells(3).Value & "", "'", "''") & "' and sınavtürü='" & Replace(.Rows(k).Cells(4).Value & "", "'", "''") & "' and adsoyad='" & Replace(.Rows(k).Cells(6).Value & "", "'", "''") & "' and görevadı='" & Replace(.Rows(k).Cells(7).Value & "", "'", "''") & "'"
+                    ' A row is matched on this session's date and time plus lesson, level, exam type,
+                    ' teacher and duty, so reordering grid columns changes what is deleted.
+                    sorgu = "delete from ÖgretmenGörevleri where sınavtarihi='" & Replace(SnvTrh, "'", "''") & "' and sınavsaati='" & Replace(SnvSat, "'", "''") & "' and dersadı='" & Replace(.Rows(k).Cells(2).Value & "", "'", "''") & "' and dersseviye='" & Replace(.Rows(k).Cells(3).Value & "", "'", "''") & "' and sınavtürü='" & Replace(.Rows(k).Cells(4).Value & "", "'", "''") & "' and adsoyad='" & Replace(.Rows(k).Cells(6).Value & "", "'", "''") & "' and görevadı='" & Replace(.Rows(k).Cells(7).Value & "", "'", "''") & "'"
                     rs = New ADODB.Recordset
                     rs.Open(sorgu, conn, 2, 3)
 

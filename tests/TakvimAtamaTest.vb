@@ -305,13 +305,15 @@ Public Class TakvimAtamaTest
         Assert.Contains(gözcüler(1)("adsoyad"), {"NUR EL", "ALP ER"})
         Assert.Equal("3 " & Salı & " 09:00", gözcüler(1)("sınavkodu") & " " & gözcüler(1)("sınavtarihi") & " " & gözcüler(1)("sınavsaati"))
 
-        ' Frm107GözcüSil removes the ticked proctor of session 1; "all proctors" the rest, members stay.
+        ' Frm107GözcüSil removes the ticked proctor of session 1, not his duty in session 2; "all proctors" the rest, members stay.
+        Ekle("ÖgretmenGörevleri", "kod", "1", "adsoyad", "EMRE AK", "dersadı", "FİZİK", "dersseviye", "10", "sınavtürü", "YAZILI",
+             "sınavkodu", "2", "sınavtarihi", Pzt, "sınavgünü", "Pazartesi", "sınavsaati", "11:00", "görevadı", "GÖZCÜ")
         Dim sil As New Frm107GözcüSil("1", Pzt, "Pazartesi", "09:00")
         sil.Show()
         Assert.Equal(1, sil.GridGözcüler.Rows.Count)
         Tıkla(sil.GridGözcüler, 1, 0)
         sil.BtnGözcüSil.PerformClick()
-        Assert.Equal({"KİMYA"}, Görevler("GÖZCÜ").Select(Function(r) r("dersadı")))
+        Assert.Equal({"FİZİK 11:00", "KİMYA 09:00"}, Görevler("GÖZCÜ").Select(Function(r) r("dersadı") & " " & r("sınavsaati")))
         f.BtnTümGözcüleriSil.PerformClick()
         Assert.Empty(Görevler("GÖZCÜ"))
         Assert.Equal({"ZEYNEP SU"}, Görevler("KOMİSYON ÜYESİ").Select(Function(r) r("adsoyad")))
