@@ -216,7 +216,7 @@ Partial Public Class Frm107GözcüAtama
     Sub TarihRenkBeyaz()
         With GridTarih
             For S = 0 To .Rows.Count - 1
-                If Val(.Rows(S).Cells(7).Value) <= 0 Then
+                If Val(.Rows(S).Cells(7).Value) < Val(.Rows(S).Cells(6).Value) Then
                     .Rows(S).DefaultCellStyle.BackColor = Color.White
                 End If
             Next
