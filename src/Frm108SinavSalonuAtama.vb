@@ -545,7 +545,7 @@ Public Class Frm108SinavSalonuAtama
         Dim xTarih, xSaat As String
 
         With GridDers
-            For i = 0 To .Rows.Count - 2
+            For i = 0 To .Rows.Count - 1
                 xTarih = .Rows(i).Cells(2).Value
                 xSaat = .Rows(i).Cells(4).Value
                 For j = i To .Rows.Count - 1
