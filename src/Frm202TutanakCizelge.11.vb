@@ -317,6 +317,7 @@ Partial Public Class Frm202TutanakCizelge
             Dim Rapor4Uyeler As New iTextSharp.text.pdf.PdfPTable(Colon)
             Rapor4Uyeler.TotalWidth = raporum.PageSize.Width - raporum.LeftMargin - raporum.RightMargin
             Rapor4Uyeler.SpacingBefore = 15
+            Rapor4Uyeler.LockedWidth = True
 
             ' İLK SATIR
 
