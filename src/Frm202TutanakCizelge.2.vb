@@ -247,9 +247,12 @@ sonrakidevam:
                     Dim i As Integer = dt.Rows.Count + 1
                     Dim dizi() As String = {i.ToString}
                     ' The school number goes into a Double column so the sort is numeric: 9 comes
-                    ' before 12, where text would put "12" before "9". CDbl needs a numeric value
-                    ' here, and an empty or non-numeric school number raises an exception.
-                    dt.Rows.Add(i, rs.Fields("sınıf").Value & "", CDbl(rs.Fields("okulno").Value & ""), rs.Fields("adsoyad").Value & "")
+                    ' before 12, where text would put "12" before "9". An empty or non-numeric
+                    ' school number is left empty in the NO column.
+                    Dim okulnoSayı As Double
+                    Dim okulnoDeğer As Object = DBNull.Value
+                    If Double.TryParse(rs.Fields("okulno").Value & "", okulnoSayı) Then okulnoDeğer = okulnoSayı
+                    dt.Rows.Add(i, rs.Fields("sınıf").Value & "", okulnoDeğer, rs.Fields("adsoyad").Value & "")
                 End If
                 rs.MoveNext()
             Loop
