@@ -342,6 +342,7 @@ Partial Public Class Frm202TutanakCizelge
             Dim newTable2 As New PdfPTable(K_Sutunsayısı)
 
             newTable2.TotalWidth = raporum.PageSize.Width - raporum.LeftMargin - raporum.RightMargin
+            newTable2.LockedWidth = True
             newTable2.SpacingBefore = 35
             For J = 0 To K_Sutunsayısı - 1
                 If J > GridÜye.Rows.Count - 1 Then
