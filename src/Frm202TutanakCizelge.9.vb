@@ -435,7 +435,7 @@ Partial Public Class Frm202TutanakCizelge
         cell.HorizontalAlignment = Element.ALIGN_CENTER
         cell.VerticalAlignment = Element.ALIGN_MIDDLE
         cell.MinimumHeight = 25
-        cell.Rowspan = 7
+        cell.Rowspan = 5
         cell.BorderWidth = 0.3
         tablom.AddCell(cell)
 
