@@ -722,7 +722,7 @@ PrDosyası:
         objApp1.WindowState = Microsoft.Office.Interop.Excel.XlWindowState.xlMaximized
         objSheet11.Range("A1").Select()
         ' The workbook is saved and then left open and visible for the user to review.
-        objBook1.SaveAs(xdosyaadı)
+        objBook1.SaveAs(xdosyaadı, Microsoft.Office.Interop.Excel.XlFileFormat.xlExcel8)
         objBook1.Application.Visible = True
         Me.Cursor = Cursors.Default
         Exit Sub
