@@ -4,6 +4,7 @@ Public Class Frm401DataTemizleme
     Dim YedekYolu As String
     Dim ConnYedek As New ADODB.Connection
     Dim rsYedek As New ADODB.Recordset
+    Dim YedekHatası As Boolean
 
     Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click
         Me.Close()
@@ -53,6 +54,10 @@ Public Class Frm401DataTemizleme
             If MsgBox(UyarıMesajı & vbCrLf & vbCrLf & "Şimdi yedek almak istiyor musunuz?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "UYARI") = MsgBoxResult.Yes Then
                 'Önce veri tabanını yedekle
                 VeriTabanıYedekle()
+                If YedekHatası Then
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
             End If
             ' The table names are passed exactly as stored, spelling included, and differ from the
             ' checkbox captions. Tables are cleared in checkbox order, and there is no CheckBox8.
@@ -111,19 +116,22 @@ Public Class Frm401DataTemizleme
         ' Without this exit, the normal path would fall into the error handler.
         Exit Sub
 Hata:
+        Me.Cursor = Cursors.Default
         RealHata(Err.Number, Err.Description)
     End Sub
 
     Sub VeriTabanıYedekle()
         On Error GoTo Hata
         ' Control open file dialog
+        YedekHatası = False
         Bugün = Today()
         Dim fileSave As New SaveFileDialog
 
         fileSave.Title = "YEDEK VERİ TABANI KAYDET"
         fileSave.Filter = "Ekders-Puantaj veri tabanı dosyası(*.mrlf)|*.mrlf|Tüm Dosyalar(*.*)|*.*"
 
-        ' If the dialog is cancelled, no copy is made and the caller goes on to clear the tables.
+        ' If the dialog is cancelled, no copy is made and the caller goes on to clear the tables; a
+        ' failed copy sets YedekHatası, and the caller clears nothing.
         If fileSave.ShowDialog() <> DialogResult.Cancel Then
             YedekYolu = fileSave.FileName
 
@@ -131,7 +139,8 @@ Hata:
 
             varmı = False
             varmı = File.Exists(YedekYolu)
-            If varmı Then
+            ' The live database itself is never deleted as an old backup; copying onto it fails.
+            If varmı And Path.GetFullPath(YedekYolu) <> Path.GetFullPath(mdbYolu) Then
                 If (MsgBox("Bu isimde bir dosya zaten kayıtlı. Değiştirilsin mi?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "UYARI") = MsgBoxResult.Yes) Then File.Delete(YedekYolu)
             End If
 
@@ -140,7 +149,7 @@ Hata:
 10:
             ' The connection is closed first so the database file is not held open while it is
             ' copied. File.Copy without an overwrite flag fails if the target still exists, so
-            ' declining the replace prompt ends in the error handler.
+            ' declining the replace prompt ends in the error handler, which reopens the connection.
             File.Copy(mdbYolu, YedekYolu)
             ' The connection is reopened here because TabloSil runs right after this backup step.
             BaglantıAc()
@@ -152,7 +161,9 @@ Hata:
         End If
 
 Hata:
+        YedekHatası = True
         RealHata(Err.Number, Err.Description)
+        If conn Is Nothing Then BaglantıAc()
     End Sub
 
     Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox1.CheckedChanged

@@ -83,6 +83,8 @@ Public Module Surucu
         r.Close()
     End Sub
 
+    Private Tıklanan As Form
+
     Private Sub Saat_Tick(sender As Object, e As EventArgs) Handles Saat.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             Dim tip = f.GetType()
@@ -91,10 +93,16 @@ Public Module Surucu
                 f.DialogResult = If(Cevaplar.Count > 0 AndAlso TypeOf Cevaplar.Peek() Is DialogResult, Cevaplar.Dequeue(), DialogResult.Yes)
             ElseIf tip.Name = "DialogForm" Then
                 Dim sahip = tip.GetField("owner", Gizli).GetValue(f)
-                If TypeOf sahip Is FileDialog Then
+                If TypeOf sahip Is FileDialog AndAlso f IsNot Tıklanan Then
                     Dim yol As String = Cevaplar.Dequeue()
                     GetType(FileDialog).GetField("fileNameComboBox", Gizli).GetValue(sahip).Text = yol
-                    CType(GetType(FileDialog).GetField("openSaveButton", Gizli).GetValue(sahip), Button).PerformClick()
+                    ' Posted, so that a prompt the click opens (a file to overwrite) is answered by the next tick.
+                    Tıklanan = f
+                    Dim düğme = CType(GetType(FileDialog).GetField("openSaveButton", Gizli).GetValue(sahip), Button)
+                    f.BeginInvoke(New MethodInvoker(Sub()
+                                                        düğme.PerformClick()
+                                                        Tıklanan = Nothing
+                                                    End Sub))
                 End If
             ElseIf HepsiniKapat AndAlso f.Modal AndAlso f.Visible Then
                 Açılanlar.Add(tip.Name)

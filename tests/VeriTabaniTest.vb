@@ -168,7 +168,13 @@ Public Class VeriTabaniTest
         f.CheckBox1.Checked = True
         f.CheckBox2.Checked = True
         f.CheckBox10.Checked = True
-        Cevaplar.Enqueue(yedek)
+        ' The backup file is there and its replacing is declined: no backup, so nothing is cleared.
+        File.WriteAllText(yedek, "")
+        Cevaplar.Enqueue(yedek) : Cevaplar.Enqueue(DialogResult.OK) : Cevaplar.Enqueue(DialogResult.No)
+        f.BtnTemizle.PerformClick()
+        Assert.Single(Satırlar("select * from kurum"))
+        Assert.Single(Satırlar("select * from salonlar"))
+        Cevaplar.Enqueue(yedek) : Cevaplar.Enqueue(DialogResult.OK)
         f.BtnTemizle.PerformClick()
         f.Close()
 
