@@ -12,6 +12,7 @@ Public Class Frm403GeriYükleme
 
     Private Sub BtnGeriYükle_Click(sender As Object, e As EventArgs) Handles BtnGeriYükle.Click
         Dim Sorgu As String, bsonuc As DialogResult
+        Dim Kapalı As Boolean = False
         On Error GoTo L0
         Dim Dosyala As String
         Dim OpenYedekDialog As New OpenFileDialog
@@ -25,10 +26,12 @@ Public Class Frm403GeriYükleme
         YedekYolu = Dosyala
 
         BaglantıKapat()
-        ' The live file is deleted first because File.Copy here does not overwrite; the connection
-        ' stays closed across both steps.
-        File.Delete(mdbYolu) : File.Copy(YedekYolu, mdbYolu)
+        Kapalı = True
+        ' The live file is overwritten in place by the copy, unless it is the chosen file itself;
+        ' the connection stays closed across this step.
+        If Path.GetFullPath(YedekYolu) <> Path.GetFullPath(mdbYolu) Then File.Copy(YedekYolu, mdbYolu, True)
         BaglantıAc()
+        Kapalı = False
         ' Runs only after the connection is reopened on the restored file.
         TablolarınKontrolü()
         Dim bilgimesaji As New AutoMessage("BİLGİ", "Veritabanı GERİ YÜKLEME İşlemi Tamamlandı.", 0, 1)
@@ -37,6 +40,7 @@ Public Class Frm403GeriYükleme
         Exit Sub
 L0:
         RealHata(Err.Number, Err.Description)
+        If Kapalı Then BaglantıAc()
     End Sub
 
     Private Sub Frm403GeriYükleme_Load(sender As Object, e As EventArgs) Handles MyBase.Load

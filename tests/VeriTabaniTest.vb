@@ -215,6 +215,10 @@ Public Class VeriTabaniTest
         c.Close()
 
         Dim f As New Frm403GeriYükleme : f.Show()
+        ' The live database chosen as its own backup stays as it is.
+        Cevaplar.Enqueue(mdbYolu)
+        f.BtnGeriYükle.PerformClick()
+        Assert.Equal("ŞİMDİKİ OKUL", Satırlar("select * from kurum").Single()("okuladı"))
         Cevaplar.Enqueue(yedek)
         f.BtnGeriYükle.PerformClick()
         f.Close()
