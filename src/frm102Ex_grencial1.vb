@@ -30,6 +30,7 @@ Public Class frm102ExÖgrencial1
     Dim SınavTürü As String
     Dim SınavAdı As String
     Dim Sayaç As Integer = 0
+    Dim Okunuyor As Boolean = False
     Private xlApp As Excel.Application
     Private xlWorkbook As Excel.Workbook
     Private xlSheet As Excel.Worksheet
@@ -68,6 +69,7 @@ Public Class frm102ExÖgrencial1
     End Sub
 
     Private Sub BtnGöster_Click(sender As System.Object, e As System.EventArgs) Handles BtnGöster.Click
+        If Okunuyor Then Exit Sub
         KurumBilgileriYükleme()
         ' KurumSınavAdı is written as SınavAdı on every row, so reading stops when it is empty.
         If KurumSınavAdı = "" Then
@@ -77,19 +79,24 @@ Public Class frm102ExÖgrencial1
 
         ' Each layout has its own reader. All of them fill the same eight grid columns, which
         ' BtnDataAktar saves.
-        If RadioButton1.Checked = True Then
-            eOkulListe()
-        ElseIf RadioButton2.Checked = True Then
-            SiraliListe()
-        ElseIf RadioButton3.Checked = True Then
-            If RBtnPedagoji.Checked = True Then
-                emesemListeiŞ()
-            Else
-                emesemListe()
+        Okunuyor = True
+        Try
+            If RadioButton1.Checked = True Then
+                eOkulListe()
+            ElseIf RadioButton2.Checked = True Then
+                SiraliListe()
+            ElseIf RadioButton3.Checked = True Then
+                If RBtnPedagoji.Checked = True Then
+                    emesemListeiŞ()
+                Else
+                    emesemListe()
+                End If
+            ElseIf RadioButton4.Checked = True Then
+                emesemListe2()
             End If
-        ElseIf RadioButton4.Checked = True Then
-            emesemListe2()
-        End If
+        Finally
+            Okunuyor = False
+        End Try
 
     End Sub
 
@@ -139,7 +146,9 @@ Public Class frm102ExÖgrencial1
         Next
 
         workbook.Close()
+        workbook = Nothing
         excelApp.Quit()
+        excelApp = Nothing
 
         If List1.Items.Count > 0 Then
             ' Selecting the first sheet raises SelectedIndexChanged. That copies its name into the
@@ -151,6 +160,8 @@ Public Class frm102ExÖgrencial1
 
 HataVariable:
         RealHata(Err.Number, Err.Description)
+        If workbook IsNot Nothing Then workbook.Close(False)
+        If excelApp IsNot Nothing Then excelApp.Quit()
     End Sub
 
     ''' <summary>
@@ -172,6 +183,7 @@ HataVariable:
 
     Private Sub BtnDataAktar_Click(sender As System.Object, e As System.EventArgs) Handles BtnDataAktar.Click
         On Error GoTo HataVariable
+        If Okunuyor Then Exit Sub
 
         Me.Cursor = Cursors.WaitCursor
 
@@ -228,6 +240,14 @@ HataVariable:
         Exit Sub
 HataVariable:
         RealHata(Err.Number, Err.Description)
+        If rs IsNot Nothing Then
+            If rs.State = ObjectStateEnum.adStateOpen Then
+                If rs.EditMode = EditModeEnum.adEditAdd Then rs.CancelUpdate()
+                rs.Close()
+            End If
+            rs = Nothing
+        End If
+        Me.Cursor = Cursors.Default
     End Sub
     ''' <summary>
     ''' Reads the e-okul layout from row 2. The class comes from heading rows; student rows give the
@@ -246,9 +266,8 @@ HataVariable:
         Dim objWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets(ExSayfa), Microsoft.Office.Interop.Excel.Worksheet)
         Dim xlRange As Excel.Range = objWorksheet.UsedRange
 
-        ' myLastRow is the row count of UsedRange but is used as the last row number. The two
-        ' match only when the used range starts at row 1.
-        myLastRow = xlRange.Rows.Count
+        ' myLastRow is the last row number of UsedRange, counted from the row where it starts.
+        myLastRow = xlRange.Row + xlRange.Rows.Count - 1
         myLastColumn = xlRange.Columns.Count
         Dim Say As Integer = 0
 
@@ -281,11 +300,15 @@ OgrenciDongu1:
                 Else
 ' Inner loop over one class block. It runs while column 9 is non-empty. On the first row where
 ' column 9 is empty it jumps back to the outer check without advancing Satır, so that same row is
-' examined again as a possible heading.
+' examined again as a possible heading, or skipped when its column 1 holds 3 characters or fewer.
 OgrenciDongu:
                     xlRange = objWorksheet.Cells(Satır, 9)
 
                     If xlRange.Value2 Is Nothing Then
+                        xlRange = objWorksheet.Cells(Satır, 1)
+                        If xlRange.Value2 IsNot Nothing AndAlso xlRange.Value2.ToString.Length <= 3 Then
+                            GoTo OgrenciAtla
+                        End If
                         GoTo OgrenciDongu1
                     End If
 
@@ -349,6 +372,7 @@ OgrenciDongu:
                     GoTo OgrenciDongu
                 End If
             End If
+OgrenciAtla:
             Satır += 1
 
             If Satır > myLastRow Then
@@ -365,7 +389,7 @@ ExitSub:
             BtnDataAktar.Enabled = True
         End If
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
 
         objWorksheet = Nothing
@@ -398,7 +422,7 @@ ExitSub:
         Dim objWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets(ExSayfa), Microsoft.Office.Interop.Excel.Worksheet)
         Dim xlRange As Excel.Range = objWorksheet.UsedRange
 
-        myLastRow = xlRange.Rows.Count
+        myLastRow = xlRange.Row + xlRange.Rows.Count - 1
         myLastColumn = xlRange.Columns.Count
         Dim Say As Integer = 0
 
@@ -491,7 +515,7 @@ ExitSub:
             BtnDataAktar.Enabled = True
         End If
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
 
         objWorksheet = Nothing
@@ -546,7 +570,7 @@ ExitSub:
         Dim objWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets(ExSayfa), Microsoft.Office.Interop.Excel.Worksheet)
         Dim xlRange As Excel.Range = objWorksheet.UsedRange
 
-        myLastRow = xlRange.Rows.Count
+        myLastRow = xlRange.Row + xlRange.Rows.Count - 1
         myLastColumn = xlRange.Columns.Count
         Dim Say As Integer = 0
 
@@ -648,7 +672,7 @@ ExitSub:
             BtnDataAktar.Enabled = True
         End If
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
 
         objWorksheet = Nothing
@@ -673,7 +697,7 @@ ExitSub:
         Dim objWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets(ExSayfa), Microsoft.Office.Interop.Excel.Worksheet)
         Dim xlRange As Excel.Range = objWorksheet.UsedRange
 
-        myLastRow = xlRange.Rows.Count
+        myLastRow = xlRange.Row + xlRange.Rows.Count - 1
         myLastColumn = xlRange.Columns.Count
         Dim Say As Integer = 0
 
@@ -811,7 +835,7 @@ ExitSub:
             BtnDataAktar.Enabled = True
         End If
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
 
         objWorksheet = Nothing
@@ -841,7 +865,7 @@ ExitSub:
         Dim objWorksheet As Microsoft.Office.Interop.Excel.Worksheet = CType(xlWorkbook.Worksheets(ExSayfa), Microsoft.Office.Interop.Excel.Worksheet)
         Dim xlRange As Excel.Range = objWorksheet.UsedRange
 
-        myLastRow = xlRange.Rows.Count
+        myLastRow = xlRange.Row + xlRange.Rows.Count - 1
         myLastColumn = xlRange.Columns.Count
         Dim Say As Integer = 0
 
@@ -902,6 +926,7 @@ OgrenciDongu1:
 
                 xlRange = objWorksheet.Cells(Satır, 7)
                 If xlRange.Value2 IsNot Nothing Then
+                    If CType(objWorksheet.Cells(Satır, 6), Excel.Range).Value2 Is Nothing Then SınıfAdı = ""
                     SınıfAdı &= "-" & xlRange.Value2.ToString.Trim
                 End If
 
@@ -969,7 +994,7 @@ ExitSub:
             BtnDataAktar.Enabled = True
         End If
 
-        xlWorkbook.Close(True, Nothing, Nothing)
+        xlWorkbook.Close(False, Nothing, Nothing)
         xlApp.Quit()
 
         objWorksheet = Nothing

@@ -22,7 +22,8 @@ Public Class ExcelTest
         Sayfa(k, "eokul", "ÖĞRENCİ LİSTESİ", "9. Sınıf / A Şubesi", "1|1001|ALİ YILMAZ||||||9|MATEMATİK",
               "||||||||9|FİZİK", "2|1002|AYŞE KARA||||||9|TÜRK DİLİ VE" & vbLf & "EDEBİYATI", "",
               "10. Sınıf / B Şubesi", "1|1101|CAN DEMİR||||||10|BİYOLOJİ")
-        Sayfa(k, "sirali", "10-A|1201|DENİZ ŞAHİN|10|MATEMATİK", "", "10-B||EMRE ÖZ|10|DİN KÜLTÜRÜ  VE" & vbTab & "AHLAK BİLGİSİ" & ChrW(160))
+        ' A blank first row: the sheet's used range starts at row 2, and its last row is still read.
+        Sayfa(k, "sirali", "", "10-A|1201|DENİZ ŞAHİN|10|MATEMATİK", "", "10-B||EMRE ÖZ|10|DİN KÜLTÜRÜ  VE" & vbTab & "AHLAK BİLGİSİ" & ChrW(160))
         Sayfa(k, "kalfalik", "ADAY LİSTESİ", "", "S.No|TC|Aday No|Adı Soyadı|||Meslek||Sınıf", "1||3001|FATMA ÇELİK|||ELEKTRİK||ELEKTRİK 11")
         Sayfa(k, "ustalik", "S.No|TC||Aday No|Adı Soyadı|||Meslek|Sınıf", "1|||4001|GÜL AK|||MOBİLYA|MOBİLYA 12")
         Sayfa(k, "pedagoji", "ADAY LİSTESİ", "", "S.No|Aday No|Adı Soyadı|||Ders", "1|5001|HASAN UÇAR|||İŞ PEDAGOJİSİ")
