@@ -599,7 +599,7 @@ sonraki:
         With GridÖgretmenler
             ÖgretmenKod = .Rows(.CurrentCell.RowIndex).Cells(2).Value
             ÖgretmenAd = .Rows(.CurrentCell.RowIndex).Cells(3).Value
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
                 .Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 If Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue) = True Then
@@ -678,7 +678,7 @@ sonraki:
     End Sub
     Private Sub GridTanımlanan_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridTanımlanan.CellClick
         With GridTanımlanan
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
                 .Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 If Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue) = True Then
@@ -690,7 +690,7 @@ sonraki:
     End Sub
     Private Sub GridKom_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridKom.CellClick
         With GridKom
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
                 .Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 If Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue) = True Then
@@ -702,7 +702,7 @@ sonraki:
     Private Sub GridGöz_CellClick(sender As Object, e As DataGridViewCellEventArgs) Handles GridGöz.CellClick
 
         With GridGöz
-            If e.ColumnIndex = 1 Then
+            If e.ColumnIndex = 1 AndAlso e.RowIndex >= 0 Then
                 .Item(e.ColumnIndex, e.RowIndex).Style.BackColor = .Item(1, e.RowIndex).Style.BackColor
                 .Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 If Convert.ToBoolean(.Rows(e.RowIndex).Cells(e.ColumnIndex).EditedFormattedValue) = True Then
