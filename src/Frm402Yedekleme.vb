@@ -20,10 +20,10 @@ Public Class Frm402Yedekleme
         If SaveYedekDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Dosyala = SaveYedekDialog.FileName
         onay = False
-        If File.Exists(Dosyala) Then
+        If File.Exists(Dosyala) And Path.GetFullPath(Dosyala) <> Path.GetFullPath(mdbYolu) Then
             ' File.Copy below is called without overwrite and would throw if the target exists, so
             ' the old file is deleted only after the user answers Yes; No leaves it untouched and
-            ' exits.
+            ' exits. The live database itself is never deleted; copying onto it fails.
             If MsgBox("Bu isimde bir dosya zaten kayıtlı. Değiştirilsin mi?", vbYesNo + vbQuestion, "UYARI") = vbYes Then File.Delete(Dosyala) Else Exit Sub
         End If
         YedekYolu = Dosyala
@@ -39,6 +39,7 @@ Public Class Frm402Yedekleme
         Exit Sub
 L0:
         RealHata(Err.Number, Err.Description)
+        If conn Is Nothing Then BaglantıAc()
     End Sub
 
     Private Sub BtnKapat_Click(sender As Object, e As EventArgs) Handles BtnKapat.Click

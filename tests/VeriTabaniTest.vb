@@ -200,6 +200,12 @@ Public Class VeriTabaniTest
         Assert.Empty(Mesajlar)
         Assert.Equal({"YEDEKLENEN OKUL"}, DosyadanOku(yedek, "select * from kurum", "okuladı"))
         Assert.Single(Satırlar("select * from kurum"))
+        ' The live database chosen as the backup file is not deleted, and the program goes on.
+        f = New Frm402Yedekleme : f.Show()
+        Cevaplar.Enqueue(mdbYolu) : Cevaplar.Enqueue(DialogResult.OK)
+        f.BtnYedekle.PerformClick()
+        f.Close()
+        Assert.Single(Satırlar("select * from kurum"))
     End Sub
 
     <Fact>
