@@ -281,7 +281,7 @@ Partial Public Class Frm202TutanakCizelge
                     cell.BorderWidth = 0.3F
                     table1.AddCell(cell)
 
-                    Yazi = GridÖgrenciler.Rows(i).Cells(1).Value & ""  'adı soyadı
+                    Yazi = GridÖgrenciler.Rows(i).Cells(1).Value & ""  'sınıfı
                     cell = New PdfPCell(New Phrase(Yazi.ToString, Font7))
                     cell.HorizontalAlignment = Element.ALIGN_LEFT
                     cell.VerticalAlignment = Element.ALIGN_MIDDLE
@@ -289,7 +289,7 @@ Partial Public Class Frm202TutanakCizelge
                     cell.BorderWidth = 0.3F
                     table1.AddCell(cell)
 
-                    Yazi = GridÖgrenciler.Rows(i).Cells(2).Value & ""  'sınıfı
+                    Yazi = GridÖgrenciler.Rows(i).Cells(2).Value & ""  'okul No
                     cell = New PdfPCell(New Phrase(Yazi.ToString, Font8))
                     cell.HorizontalAlignment = Element.ALIGN_LEFT
                     cell.VerticalAlignment = Element.ALIGN_MIDDLE
@@ -297,7 +297,7 @@ Partial Public Class Frm202TutanakCizelge
                     cell.BorderWidth = 0.3F
                     table1.AddCell(cell)
 
-                    Yazi = GridÖgrenciler.Rows(i).Cells(3).Value & ""  'okul No
+                    Yazi = GridÖgrenciler.Rows(i).Cells(3).Value & ""  'adı soyadı
                     cell = New PdfPCell(New Phrase(Yazi.ToString, Font8))
                     cell.HorizontalAlignment = Element.ALIGN_LEFT
                     cell.VerticalAlignment = Element.ALIGN_MIDDLE
