@@ -53,7 +53,7 @@ hatayakala:
 
             ' --- Kayıtlar Alınır
             rs = New ADODB.Recordset
-            rs.Open("select * from Ögrenciler", conn, 2, 3)
+            rs.Open("select * from Ögrenciler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             Dim K As Integer
             If rs.EOF And rs.BOF Then
             Else

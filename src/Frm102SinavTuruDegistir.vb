@@ -55,7 +55,7 @@ Public Class Frm102SinavTuruDegistir
         rs = New Recordset
         ' The list is derived, not stored: one row per distinct level, course and exam type across
         ' all student records.
-        rs.Open("select * from Ögrenciler", conn, 3, 3)
+        rs.Open("select * from Ögrenciler", conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs.EOF And rs.BOF Then
             GoTo a
         Else
@@ -117,7 +117,7 @@ a:      rs.Close()
             .Rows.Clear()
 
             rs = New Recordset
-            rs.Open("select * from Ögrenciler", conn, 3, 3)
+            rs.Open("select * from Ögrenciler", conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then
                 GoTo a
             Else
@@ -210,7 +210,7 @@ a:          rs.Close()
     Sub ÖgretmenSınavTürüDegistir(xSeviye As String, xDersAdı As String, xSınavTürü As String, xYeniSınavTürü As String)
         Dim Sorgu As String = "select * from ÖgretmenGörevleri where dersseviye='" & SqlMetin(xSeviye) & "' and dersadı='" & SqlMetin(xDersAdı) & "' and sınavtürü='" & SqlMetin(xSınavTürü) & "'"
         rs0 = New Recordset
-        rs0.Open(Sorgu, conn, 3, 3)
+        rs0.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs0.EOF And rs0.BOF Then
             GoTo A
         Else
@@ -232,19 +232,19 @@ A:      rs0.Close()
         ' changed.
         Sorgu = "update Ögrenciler set sınavtürü='" & SqlMetin(xYeniSınavTürü) & "' where seviye='" & SqlMetin(xSeviye) & "' and ders='" & SqlMetin(xDersAdı) & "' and sınavtürü='" & SqlMetin(xSınavTürü) & "'"
         rs0 = New Recordset
-        rs0.Open(Sorgu, conn, 3, 3)
+        rs0.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         rs0 = Nothing
 
         ' Teacher assignments and the timetable name the columns dersseviye and dersadı, where
         ' student records use seviye and ders.
         Sorgu = "update ÖgretmenGörevleri set sınavtürü='" & SqlMetin(xYeniSınavTürü) & "' where dersseviye='" & SqlMetin(xSeviye) & "' and dersadı='" & SqlMetin(xDersAdı) & "' and sınavtürü='" & SqlMetin(xSınavTürü) & "'"
         rs0 = New Recordset
-        rs0.Open(Sorgu, conn, 3, 3)
+        rs0.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         rs0 = Nothing
 
         Sorgu = "update SınavProgramı set sınavtürü='" & SqlMetin(xYeniSınavTürü) & "' where dersseviye='" & SqlMetin(xSeviye) & "' and dersadı='" & SqlMetin(xDersAdı) & "' and sınavtürü='" & SqlMetin(xSınavTürü) & "'"
         rs0 = New Recordset
-        rs0.Open(Sorgu, conn, 3, 3)
+        rs0.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
         rs0 = Nothing
     End Sub
     ''' <summary>
@@ -282,7 +282,7 @@ A:      rs0.Close()
 
                         Dim Sorgu As String = "select * from Ögrenciler where seviye='" & SqlMetin(Seviye) & "' and ders='" & SqlMetin(DersAdı) & "' and sınavtürü='" & SqlMetin(SınavTürü) & "'"
                         rs1 = New Recordset
-                        rs1.Open(Sorgu, conn, 3, 3)
+                        rs1.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
                         If rs1.EOF And rs1.BOF Then
                             GoTo c
                         Else
@@ -292,7 +292,7 @@ A:      rs0.Close()
                                 ' call AddNew; only the fields listed here are carried over.
                                 Sorgu = "select * from Ögrenciler"
                                 rs = New Recordset
-                                rs.Open(Sorgu, conn, 3, 3)
+                                rs.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
                                 rs.AddNew()
                                 rs.Fields("sınıf").Value = rs1.Fields("sınıf").Value & ""
                                 rs.Fields("okulno").Value = rs1.Fields("okulno").Value & ""
@@ -340,7 +340,7 @@ x:
 
                         Dim Sorgu As String = "delete from Ögrenciler where seviye='" & SqlMetin(Seviye) & "' and ders='" & SqlMetin(DersAdı) & "' and sınavtürü='" & SqlMetin(SınavTürü) & "'"
                         rs = New Recordset
-                        rs.Open(Sorgu, conn, 3, 3)
+                        rs.Open(Sorgu, conn, ADODB.CursorTypeEnum.adOpenStatic, ADODB.LockTypeEnum.adLockOptimistic)
                     End If
                 Next
             End With

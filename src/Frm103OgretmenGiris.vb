@@ -62,7 +62,7 @@ hatayakala:
             ' --- Kayıtlar Alınır
             rs = New ADODB.Recordset
             ' Cursor type 2 and lock type 3 are ADO's dynamic cursor and optimistic locking.
-            rs.Open("select * from Ögretmenler", conn, 2, 3)
+            rs.Open("select * from Ögretmenler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             Dim K As Integer
             ' EOF and BOF both true means the table is empty, so the grid stays empty.
             If rs.EOF And rs.BOF Then
@@ -128,7 +128,7 @@ hatayakala:
 
     Sub YeniKayıt()
         rs0 = New ADODB.Recordset
-        rs0.Open("select * from Ögretmenler", conn, 2, 3)
+        rs0.Open("select * from Ögretmenler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         rs0.AddNew()
         rs0.Fields("kod").Value = ÖgrtKod
         rs0.Fields("adsoyad").Value = ÖgrtAd
@@ -168,7 +168,7 @@ hatayakala:
         End If
         Sql = "update Ögretmenler set kod='" + SqlMetin(ÖgrtKod) + "', adsoyad='" + SqlMetin(ÖgrtAd) + "', branş='" + SqlMetin(ÖgrtBranş) + "', görev='" + SqlMetin(ÖgrtGörev) + "', kadro='" + SqlMetin(ÖgrtKadro) + "' where kod='" + SqlMetin(EskiKod) + "' and adsoyad='" + SqlMetin(EskiAd) + "'"
         rs0 = New ADODB.Recordset
-        rs0.Open(Sql, conn, 2, 3)
+        rs0.Open(Sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         ÖgretmenYükle()
         ' --- KAYIT GÜNCELLENDİ MESAJI
         Dim DR As DialogResult
@@ -215,17 +215,17 @@ hatayakala:
                     ' --- Bu öğretmen öğretmenlikten silinir
                     Sql = "delete from Ögretmenler where kod='" + SqlMetin(ÖgrtKod) + "' and adsoyad='" + SqlMetin(ÖgrtAd) + "'"
                     rs = New ADODB.Recordset
-                    rs.Open(Sql, conn, 2, 3)
+                    rs.Open(Sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
                     ' --- Tüm üyelikten ve gözcülükten silinir
                     Sql = "delete from otoders where kod='" + SqlMetin(ÖgrtKod) + "' and adsoyad='" + SqlMetin(ÖgrtAd) + "'"
                     rs = New ADODB.Recordset
-                    rs.Open(Sql, conn, 2, 3)
+                    rs.Open(Sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
                     ' --- Tüm Görevlendirmelerden silinir
                     Sql = "delete from ÖgretmenGörevleri where kod='" + SqlMetin(ÖgrtKod) + "' and adsoyad='" + SqlMetin(ÖgrtAd) + "'"
                     rs = New ADODB.Recordset
-                    rs.Open(Sql, conn, 2, 3)
+                    rs.Open(Sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 End If
             Next C
         End With

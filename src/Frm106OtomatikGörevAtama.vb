@@ -142,7 +142,7 @@ Public Class Frm106OtomatikGörevAtama
             .Rows.Clear()
 
             rs = New ADODB.Recordset
-            rs.Open("select * from Ögrenciler", conn, 2, 3)
+            rs.Open("select * from Ögrenciler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             ' EOF and BOF both true means the recordset is empty.
             If rs.EOF And rs.BOF Then
                 ' kayıt yoksa hiçbirşey yapma
@@ -228,7 +228,7 @@ devam1:
             .Columns(5).HeaderText = Yıl & vbNewLine & "AKTİF YIL GÖREV SAYISI"
 
             rs = New ADODB.Recordset
-            rs.Open("select * from Ögretmenler", conn, 2, 3)
+            rs.Open("select * from Ögretmenler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then
                 ' kayıt yoksa hiçbirşey yapma
 
@@ -265,7 +265,7 @@ devam1:
             Cmd.Parameters.Append(Cmd.CreateParameter("kod", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, xÖgrtKod))
             Cmd.Parameters.Append(Cmd.CreateParameter("adsoyad", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, xÖgrtAdSoyad))
             rs0 = New ADODB.Recordset
-            rs0.Open(Cmd, , 2, 3)
+            rs0.Open(Cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs0.EOF And rs0.BOF Then
                 ' kayıt yoksa hiçbirşey yapma
 
@@ -488,7 +488,7 @@ sonraki:
             Üyeler = ""
 
             rs = New ADODB.Recordset
-            rs.Open("select * from ÖgretmenGörevleri", conn, 2, 3)
+            rs.Open("select * from ÖgretmenGörevleri", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
             For d As Integer = 0 To .Rows.Count - 1
                 If .Rows(d).Cells(1).Value = True Then
@@ -520,7 +520,7 @@ sonraki:
         With GridÇakışma
             .Rows.Clear()
             rs = New ADODB.Recordset
-            rs.Open("select * from ÖgretmenGörevleri", conn, 2, 3)
+            rs.Open("select * from ÖgretmenGörevleri", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then
                 ' kayıt yoksa hiçbirşey yapma
             Else
@@ -557,7 +557,7 @@ sonraki:
         ' aktif sınav tarihinde görevi olan öğretmenleri görev türüne göre renklendir
         ' renkleri her seferinde düzeltir
         rs = New ADODB.Recordset
-        rs.Open("select * from ÖgretmenGörevleri", conn, 2, 3)
+        rs.Open("select * from ÖgretmenGörevleri", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs.EOF And rs.BOF Then
             ' kayıt yoksa hiçbirşey yapma
         Else

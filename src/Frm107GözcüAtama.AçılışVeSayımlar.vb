@@ -89,7 +89,7 @@ Partial Public Class Frm107GözcüAtama
                 .Rows(S).Cells(8).Value = Val(.Rows(S).Cells(6).Value) + Val(.Rows(S).Cells(7).Value)
             Next
             rs = New ADODB.Recordset
-            rs.Open("select * from ÖgretmenGörevleri", conn, 2, 3)
+            rs.Open("select * from ÖgretmenGörevleri", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             For S = 0 To .Rows.Count - 1
                 GS = 0 : ÜS = 0 : TP = 0
                 ' With an empty table the remaining rows keep the empty counts and the 0 total set
@@ -140,7 +140,7 @@ Partial Public Class Frm107GözcüAtama
                 " and adsoyad='" & Replace(.Rows(S).Cells(3).Value & "", "'", "''") & "'" &
                 " and görevadı='" & "KOMİSYON ÜYESİ" & "')"
                 rs0 = New ADODB.Recordset
-                rs0.Open(s1, conn, 2, 3)
+                rs0.Open(s1, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 ÜS = Val(rs0.Fields(0).Value)
                 rs0.Close()
                 rs0 = Nothing
@@ -148,7 +148,7 @@ Partial Public Class Frm107GözcüAtama
                 " and adsoyad='" & Replace(.Rows(S).Cells(3).Value & "", "'", "''") & "'" &
                 " and görevadı='" & "GÖZCÜ" & "')"
                 rs0 = New ADODB.Recordset
-                rs0.Open(s2, conn, 2, 3)
+                rs0.Open(s2, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 GS = Val(rs0.Fields(0).Value)
                 rs0.Close()
                 rs0 = Nothing
@@ -168,7 +168,7 @@ Partial Public Class Frm107GözcüAtama
                 .Rows(S).Cells(7).Value = ""
             Next
             rs = New ADODB.Recordset
-            rs.Open("select * from ÖgretmenGörevleri", conn, 2, 3)
+            rs.Open("select * from ÖgretmenGörevleri", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             For S = 0 To .Rows.Count - 1
                 DrsGS = 0
                 ' With an empty table the loop stops here and every session count stays an empty

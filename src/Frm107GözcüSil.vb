@@ -51,7 +51,7 @@ Public Class Frm107GözcüSil
             sorgu = "select * from ÖgretmenGörevleri where sınavtarihi='" & Replace(SnvTrh, "'", "''") & "' and sınavsaati='" & Replace(SnvSat, "'", "''") & "' and görevadı='" & GörevAdı & "'"
 
             rs = New ADODB.Recordset
-            rs.Open(sorgu, conn, 2, 3)
+            rs.Open(sorgu, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
             ' With both EOF and BOF true the recordset is empty and no rows are added.
             If rs.EOF And rs.BOF Then
@@ -108,7 +108,7 @@ Public Class Frm107GözcüSil
                     ' teacher and duty, so reordering grid columns changes what is deleted.
                     sorgu = "delete from ÖgretmenGörevleri where sınavtarihi='" & Replace(SnvTrh, "'", "''") & "' and sınavsaati='" & Replace(SnvSat, "'", "''") & "' and dersadı='" & Replace(.Rows(k).Cells(2).Value & "", "'", "''") & "' and dersseviye='" & Replace(.Rows(k).Cells(3).Value & "", "'", "''") & "' and sınavtürü='" & Replace(.Rows(k).Cells(4).Value & "", "'", "''") & "' and adsoyad='" & Replace(.Rows(k).Cells(6).Value & "", "'", "''") & "' and görevadı='" & Replace(.Rows(k).Cells(7).Value & "", "'", "''") & "'"
                     rs = New ADODB.Recordset
-                    rs.Open(sorgu, conn, 2, 3)
+                    rs.Open(sorgu, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
                 End If
             Next

@@ -40,7 +40,7 @@ Partial Public Class Frm204PuanCizelgeleri
         With GridTarih
             rs = New ADODB.Recordset
             Dim ssql As String = "select * from Tarihler"
-            rs.Open(ssql, conn, 2, 3)
+            rs.Open(ssql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then
             Else
                 rs.MoveFirst()
@@ -107,7 +107,7 @@ Partial Public Class Frm204PuanCizelgeleri
         cmd.CommandText = sspx
         cmd.Parameters.Append(cmd.CreateParameter("sınavkodu", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, xSinavKodu & ""))
         rs1 = New ADODB.Recordset
-        rs1.Open(cmd, , 2, 3)
+        rs1.Open(cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         TarihSınavSay = Val(rs1.Fields(0).Value)
         rs1.Close() : rs1 = Nothing
     End Function
@@ -184,7 +184,7 @@ Partial Public Class Frm204PuanCizelgeleri
             cmd.ActiveConnection = conn
             cmd.CommandText = ssql
             cmd.Parameters.Append(cmd.CreateParameter("sınavkodu", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, 255, SınavKodu & ""))
-            rs.Open(cmd, , 2, 3)
+            rs.Open(cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then
             Else
                 rs.MoveFirst()

@@ -118,7 +118,7 @@ Public Class Frm205ÖgrenciSinavPrg
             .Rows.Clear()
             Dim sql As String = "select * from Ögrenciler"
             rs = New ADODB.Recordset
-            rs.Open(sql, conn, 2, 3)
+            rs.Open(sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             ' An empty table skips straight to closing the recordset and leaves the grid empty.
             If rs.EOF And rs.BOF Then GoTo a1
             rs.MoveFirst()
@@ -200,7 +200,7 @@ a1:         rs.Close()
                 ' SQL string.
                 Dim sql As String = "select * from Ögrenciler where sınıf='" & Replace(ÖgrSınıf, "'", "''") & "' and okulno='" & Replace(ÖgrNo, "'", "''") & "' and adsoyad='" & Replace(ÖgrAd, "'", "''") & "'"
                 rs = New ADODB.Recordset
-                rs.Open(sql, conn, 2, 3)
+                rs.Open(sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 ' A student with no matching records keeps empty exam cells.
                 If rs.EOF And rs.BOF Then GoTo sonSayfa
                 rs.MoveFirst()
@@ -231,7 +231,7 @@ sonSayfa:       rs.Close()
         With GridTarih
             rs = New ADODB.Recordset
             Dim sql As String = "select * from Tarihler"
-            rs.Open(sql, conn, 2, 3)
+            rs.Open(sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             If rs.EOF And rs.BOF Then GoTo a1
             rs.MoveFirst()
             Do While Not rs.EOF
