@@ -254,8 +254,6 @@ A:      rs0.Close()
     Private Sub BtnEkle_Click(sender As Object, e As EventArgs) Handles BtnEkle.Click
         SeçSınavTürü = ListSinavTurleri.SelectedItem.ToString
         If MsgBox("Seçili sınavların sınav türleri " & SeçSınavTürü & " olarak EKLENECEK. Devam edelim mi?", MsgBoxStyle.Question + vbYesNo, "ONAY") = MsgBoxResult.Yes Then
-            Dim Form As New Form
-            Form = Frm102OgrenciDers
             Dim Eklenen As String = ""
 
             With GridSınavlar
@@ -313,7 +311,6 @@ c:                      rs1.Close()
 d:
                     End If
                 Next
-x:
             End With
             SınavYükle()
 
