@@ -140,7 +140,7 @@ Hata:
             varmı = False
             varmı = File.Exists(YedekYolu)
             ' The live database itself is never deleted as an old backup; copying onto it fails.
-            If varmı And Path.GetFullPath(YedekYolu) <> Path.GetFullPath(mdbYolu) Then
+            If varmı And Not CanlıVeritabanı(YedekYolu) Then
                 If (MsgBox("Bu isimde bir dosya zaten kayıtlı. Değiştirilsin mi?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "UYARI") = MsgBoxResult.Yes) Then File.Delete(YedekYolu)
             End If
 

@@ -20,7 +20,7 @@ Public Class Frm402Yedekleme
         If SaveYedekDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Dosyala = SaveYedekDialog.FileName
         onay = False
-        If File.Exists(Dosyala) And Path.GetFullPath(Dosyala) <> Path.GetFullPath(mdbYolu) Then
+        If File.Exists(Dosyala) And Not CanlıVeritabanı(Dosyala) Then
             ' File.Copy below is called without overwrite and would throw if the target exists, so
             ' the old file is deleted only after the user answers Yes; No leaves it untouched and
             ' exits. The live database itself is never deleted; copying onto it fails.

@@ -12,7 +12,6 @@ Public Class Frm403GeriYükleme
 
     Private Sub BtnGeriYükle_Click(sender As Object, e As EventArgs) Handles BtnGeriYükle.Click
         Dim Sorgu As String, bsonuc As DialogResult
-        Dim Kapalı As Boolean = False
         On Error GoTo L0
         Dim Dosyala As String
         Dim OpenYedekDialog As New OpenFileDialog
@@ -20,18 +19,16 @@ Public Class Frm403GeriYükleme
         OpenYedekDialog.Filter = "Valrotix veri tabanı dosyası(*.mrlf)|*.mrlf|Tüm Dosyalar(*.*)|*.*"
 10:     If OpenYedekDialog.ShowDialog() = DialogResult.Cancel Then Exit Sub
         Dosyala = OpenYedekDialog.FileName
-        ' An empty file name shows the dialog again instead of going on to delete the live
+        ' An empty file name shows the dialog again instead of going on to overwrite the live
         ' database.
         If Dosyala = "" Then GoTo 10
         YedekYolu = Dosyala
 
         BaglantıKapat()
-        Kapalı = True
         ' The live file is overwritten in place by the copy, unless it is the chosen file itself;
         ' the connection stays closed across this step.
-        If Path.GetFullPath(YedekYolu) <> Path.GetFullPath(mdbYolu) Then File.Copy(YedekYolu, mdbYolu, True)
+        If Not CanlıVeritabanı(YedekYolu) Then File.Copy(YedekYolu, mdbYolu, True)
         BaglantıAc()
-        Kapalı = False
         ' Runs only after the connection is reopened on the restored file.
         TablolarınKontrolü()
         Dim bilgimesaji As New AutoMessage("BİLGİ", "Veritabanı GERİ YÜKLEME İşlemi Tamamlandı.", 0, 1)
@@ -40,7 +37,7 @@ Public Class Frm403GeriYükleme
         Exit Sub
 L0:
         RealHata(Err.Number, Err.Description)
-        If Kapalı Then BaglantıAc()
+        If conn Is Nothing Then BaglantıAc()
     End Sub
 
     Private Sub Frm403GeriYükleme_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -64,6 +64,11 @@ Module merlifmodul
         conn.Open(mdbYolu)
     End Sub
 
+    ''' <summary>True when yol names the live database file, which a backup or restore must not delete or overwrite.</summary>
+    Public Function CanlıVeritabanı(ByVal yol As String) As Boolean
+        Return Path.GetFullPath(yol) = Path.GetFullPath(mdbYolu)
+    End Function
+
     ''' <summary>Closes the connection so the database file can be copied or replaced.</summary>
     Public Sub BaglantıKapat()
         If conn IsNot Nothing Then conn.Close()
