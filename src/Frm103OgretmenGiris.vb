@@ -61,7 +61,6 @@ hatayakala:
 
             ' --- Kayıtlar Alınır
             rs = New ADODB.Recordset
-            ' Cursor type 2 and lock type 3 are ADO's dynamic cursor and optimistic locking.
             rs.Open("select * from Ögretmenler", conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             Dim K As Integer
             ' EOF and BOF both true means the table is empty, so the grid stays empty.
