@@ -264,9 +264,8 @@ l2:
 
             SQLstr = "select * from ÖgretmenGörevleri where sınavtarihi=? and sınavsaati=?"
             rs = New ADODB.Recordset
-            ' Arguments 2 and 3 are adOpenDynamic and adLockOptimistic. Every query in this form
-            ' uses the same pair.
-            rs.Open(SqlKomutu(SQLstr, xSınavTarihi, xSınavSaati), , 2, 3)
+            ' Every query in this form uses the same cursor and lock pair.
+            rs.Open(SqlKomutu(SQLstr, xSınavTarihi, xSınavSaati), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
             ' EOF and BOF both true means no rows.
             If Not (rs.EOF And rs.BOF) Then
                 rs.MoveFirst()
@@ -372,7 +371,7 @@ l1:
 
         SQLstr = "select * from ÖgretmenGörevleri where dersseviye=? and dersadı=? and sınavtürü=?"
         rs1 = New ADODB.Recordset
-        rs1.Open(SqlKomutu(SQLstr, xSeviye, xDers, xTür), , 2, 3)
+        rs1.Open(SqlKomutu(SQLstr, xSeviye, xDers, xTür), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         If rs1.EOF And rs1.BOF Then
             rs1.Close()
             rs1 = Nothing
@@ -447,7 +446,7 @@ l1:
         Dim dsString As String = "select * from otoders where dersadı=?"
 
         rs = New ADODB.Recordset
-        rs.Open(SqlKomutu(dsString, SınavDersAdı), , 2, 3)
+        rs.Open(SqlKomutu(dsString, SınavDersAdı), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
         If Not (rs.EOF And rs.BOF) Then
             rs.MoveFirst()
@@ -489,7 +488,7 @@ l1:
         SQLstr = "select * from Ögretmenler where adsoyad=?"
 
         rs0 = New ADODB.Recordset
-        rs0.Open(SqlKomutu(SQLstr, xAdSoyad), , 2, 3)
+        rs0.Open(SqlKomutu(SQLstr, xAdSoyad), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
 
         If rs0.EOF And rs0.BOF Then
             rs0.Close()
@@ -516,7 +515,7 @@ l1:
         SQLstr = "SELECT COUNT(*) FROM (SELECT DISTINCT sınavkodu FROM ÖgretmenGörevleri where kod=? and adsoyad=?)"
 
         rs0 = New ADODB.Recordset
-        rs0.Open(SqlKomutu(SQLstr, xKod, xAdSoyad), , 2, 3)
+        rs0.Open(SqlKomutu(SQLstr, xKod, xAdSoyad), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
         ÖgrGörevSayTümü = Val(rs0.Fields(0).Value)
         rs0.Close()
         rs0 = Nothing
@@ -576,7 +575,7 @@ l1:
         GörevAdı = "GÖZCÜ"
         SQLstr = "delete from ÖgretmenGörevleri where adsoyad=? and dersseviye=? and dersadı=? and sınavtürü=?"
         rs = New ADODB.Recordset
-        rs.Open(SqlKomutu(SQLstr, xÖgrtAd, xSeviye, xDers, xTürü), , 2, 3)
+        rs.Open(SqlKomutu(SQLstr, xÖgrtAd, xSeviye, xDers, xTürü), , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
     End Sub
 
     ''' <summary>
