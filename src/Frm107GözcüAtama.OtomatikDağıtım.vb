@@ -130,7 +130,6 @@ l1:
 
         With GridTarih
             For trh = 0 To .Rows.Count - 1
-                ÖgrtBitti = False
                 RowindTRH = trh
                 .Rows(RowindTRH).Selected = True
                 .CurrentCell = .Rows(RowindTRH).Cells(1)
@@ -144,6 +143,7 @@ l1:
                 If GridDers.Rows.Count > 0 Then
                     Cursor = Cursors.WaitCursor
                     For y = 0 To GridDers.Rows.Count - 1
+                        ÖgrtBitti = False
                         SınavDersAdı = GridDers.Rows(y).Cells(2).Value
                         SınavDersSeviye = GridDers.Rows(y).Cells(3).Value
                         SınavDersTürü = GridDers.Rows(y).Cells(4).Value
@@ -164,7 +164,7 @@ l1:
 l0:
                                     sy += 1
                                     If sy > 50 Then GoTo l3
-                                    If ÖgrtBitti = True Then GoTo l2
+                                    If ÖgrtBitti = True Then Exit For
 
                                     SeçilenleriTemizle()
                                     Application.DoEvents()
@@ -199,7 +199,6 @@ l3:
                         DersYükle()
                         Application.DoEvents()
                     Next
-l2:
                 End If
                 Sayımlar()
                 Cursor = Cursors.Default

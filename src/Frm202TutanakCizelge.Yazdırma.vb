@@ -201,9 +201,6 @@ Tryagain:
         Try
             If File.Exists(dosyafile) Then
 
-                Dim mProcess As Process = Process.Start(dosyafile)
-                mProcess.Kill()
-
                 File.Delete(dosyafile)
             End If
         Catch ex As Exception

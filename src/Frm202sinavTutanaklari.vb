@@ -342,16 +342,13 @@ DvmÖgr:
         Dim FNm As String = "sinavtutanagi"
         Dim PDF As String
 
-        ' Picks the output name. An existing file is opened, the started process killed and the
-        ' file deleted. If any step throws, the next number is tried. This covers a file still
-        ' locked by a viewer, and Process.Start returning Nothing because a running viewer took
-        ' the file. Example: a locked sinavtutanagi0.pdf gives sinavtutanagi1.pdf.
+        ' Picks the output name. An existing file is deleted; if that throws, as for a file still
+        ' locked by a viewer, the next number is tried. Example: a locked sinavtutanagi0.pdf gives
+        ' sinavtutanagi1.pdf.
         Do
 10:         PDF = Application.StartupPath & "\" & FNm & FNo & ".pdf"
             Try
                 If System.IO.File.Exists(PDF) = True Then
-                    Dim proc As Process = Process.Start(PDF)
-                    proc.Kill()
                     IO.File.Delete(PDF)
                 End If
 
@@ -1103,9 +1100,6 @@ DvmÖgr:
 10:         PDF = Application.StartupPath & "\" & FNm & FNo & ".pdf"
             Try
                 If System.IO.File.Exists(PDF) = True Then
-                    Dim proc As Process = Process.Start(PDF)
-
-                    proc.Kill()
                     IO.File.Delete(PDF)
                 End If
             Catch ex As Exception
@@ -1610,8 +1604,6 @@ DvmÖgr:
 10:         PDF = Application.StartupPath & "\" & FNm & FNo & ".pdf"
             Try
                 If System.IO.File.Exists(PDF) = True Then
-                    Dim proc As Process = Process.Start(PDF)
-                    proc.Kill()
                     IO.File.Delete(PDF)
                 End If
 
@@ -1929,8 +1921,6 @@ DvmÖgr:
 10:         PDF = Application.StartupPath & "\" & FNm & FNo & ".pdf"
             Try
                 If System.IO.File.Exists(PDF) = True Then
-                    Dim proc As Process = Process.Start(PDF)
-                    proc.Kill()
                     IO.File.Delete(PDF)
                 End If
 
@@ -2291,8 +2281,6 @@ DvmÖgr:
 10:         PDF = Application.StartupPath & "\" & FNm & FNo & ".pdf"
             Try
                 If System.IO.File.Exists(PDF) = True Then
-                    Dim proc As Process = Process.Start(PDF)
-                    proc.Kill()
                     IO.File.Delete(PDF)
                 End If
 

@@ -50,13 +50,9 @@ Public Class Frm203Tutanaklar2
         ' tutanakgelmeyenögrenci0.pdf, then tutanakgelmeyenögrenci1.pdf.
         PdfDosyaAdı = Application.StartupPath & "\" & PDFyol & RaporNum & ".pdf"
         Try
-            ' An existing file is opened, the process that opened it is killed, and the file is
-            ' deleted. Any exception along the way (a locked file, or no process returned to Kill)
-            ' moves on to the next number. So the loop only ends on a name that is absent or was
-            ' just deleted.
+            ' An existing file is deleted. An exception (a locked file) moves on to the next
+            ' number. So the loop only ends on a name that is absent or was just deleted.
             If System.IO.File.Exists(PdfDosyaAdı) = True Then
-                Dim Yukle As Process = System.Diagnostics.Process.Start(PdfDosyaAdı)
-                Yukle.Kill()
                 System.IO.File.Delete(PdfDosyaAdı)
             End If
         Catch ex As Exception
@@ -306,8 +302,6 @@ Public Class Frm203Tutanaklar2
         PdfDosyaAdı = Application.StartupPath & "\" & PDFyol & RaporNum & ".pdf"
         Try
             If System.IO.File.Exists(PdfDosyaAdı) = True Then
-                Dim Yukle As Process = System.Diagnostics.Process.Start(PdfDosyaAdı)
-                Yukle.Kill()
                 System.IO.File.Delete(PdfDosyaAdı)
             End If
         Catch ex As Exception
@@ -529,8 +523,6 @@ Public Class Frm203Tutanaklar2
         PdfDosyaAdı = Application.StartupPath & "\" & PDFyol & RaporNum & ".pdf"
         Try
             If System.IO.File.Exists(PdfDosyaAdı) = True Then
-                Dim Yukle As Process = System.Diagnostics.Process.Start(PdfDosyaAdı)
-                Yukle.Kill()
                 System.IO.File.Delete(PdfDosyaAdı)
             End If
         Catch ex As Exception

@@ -21,11 +21,8 @@ Partial Public Class Frm204PuanCizelgeleri
 10:         DosyaYolu = Application.StartupPath & "\" & dosya & DosyaNo & ".pdf"
             Try
                 If File.Exists(DosyaYolu) Then
-                    ' An existing file is opened with its associated program and that process is
-                    ' killed before the delete. If Start, Kill or Delete throws, the catch moves
-                    ' on to the next number instead of reusing this name.
-                    Dim Ac As System.Diagnostics.Process = System.Diagnostics.Process.Start(DosyaYolu)
-                    Ac.Kill()
+                    ' If Delete throws, the catch moves on to the next number instead of reusing
+                    ' this name.
                     File.Delete(DosyaYolu)
                 End If
                 Exit While
@@ -435,6 +432,7 @@ Partial Public Class Frm204PuanCizelgeleri
             belge.Close()
             raporAkışı.Close()
         Catch ex As Exception
+            raporAkışı.Close()
             MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo ÇıkınSub
         End Try

@@ -16,8 +16,6 @@ SWDosyaAdı:
 10:     RaporKonum1 = Application.StartupPath & "\" & yazıbul & "" & MyCount & ".pdf"
         Try
             If System.IO.File.Exists(RaporKonum1) = True Then
-                Dim islem As Process = Process.Start(RaporKonum1)
-                islem.Kill()
                 File.Delete(RaporKonum1)
             End If
 
@@ -463,6 +461,7 @@ SWDosyaAdı:
             booklet.Close()
             raporAkışı.Close()
         Catch ex As Exception
+            raporAkışı.Close()
             MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo SonrakiAdım
         End Try

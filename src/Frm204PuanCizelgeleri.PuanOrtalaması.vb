@@ -23,14 +23,11 @@ Partial Public Class Frm204PuanCizelgeleri
         '**********************
         '******** Klasöredeki Dosyaya uygun numara vermek *
 10:     Ds1 = Application.StartupPath & "\" & RprString & Sayı & ".pdf"
-        ' Any failure to open, stop or delete the file goes back to label 10 with the next number,
+        ' Any failure to delete the file goes back to label 10 with the next number,
         ' e.g. ortalamapuancizelgesi0.pdf, then ortalamapuancizelgesi1.pdf. The loop ends only on
         ' a name that does not exist or that could be deleted.
         Try
             If System.IO.File.Exists(Ds1) Then
-                Dim oProcess As Process
-                oProcess = Process.Start(Ds1)
-                oProcess.Kill()
                 System.IO.File.Delete(Ds1)
             End If
         Catch ex As Exception
@@ -396,6 +393,7 @@ Cikis:  Try
             document.Close()
             raporAkışı.Close()
         Catch ex As Exception
+            raporAkışı.Close()
             MsgBox("Belge oluşturulamadı. (Sözlü sınav yok)", MsgBoxStyle.Information, "UYARI")
             GoTo 100
         End Try

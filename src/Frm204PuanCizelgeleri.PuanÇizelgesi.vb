@@ -228,8 +228,8 @@ Partial Public Class Frm204PuanCizelgeleri
         Dim reportpath As String
         ReportName = "puancizelgesi"
 
-        ' Finds a usable output name. An existing file is opened, its process killed and the file
-        ' deleted. If any of that throws, the counter moves to the next name, so a locked
+        ' Finds a usable output name. An existing file is deleted. If that throws, the counter
+        ' moves to the next name, so a locked
         ' "puancizelgesi0.pdf" leads to "puancizelgesi1.pdf". The loop exits only when the name is
         ' free or was freed.
         While True
@@ -238,8 +238,6 @@ Partial Public Class Frm204PuanCizelgeleri
 
             Try
                 If System.IO.File.Exists(reportpath) = True Then
-                    Dim proc As Process = Process.Start(reportpath)
-                    proc.Kill()
                     System.IO.File.Delete(reportpath)
                 End If
             Catch ex As Exception
@@ -597,9 +595,16 @@ Partial Public Class Frm204PuanCizelgeleri
 
         GridTarihAlias = Nothing
 
-        ' The document must be closed before PdfReader opens the same file below.
-        doc.Close()
-        raporAkışı.Close()
+        ' The document must be closed before PdfReader opens the same file below. With no page
+        ' (no ticked date has a course) Close throws: the file is closed and nothing is opened.
+        Try
+            doc.Close()
+            raporAkışı.Close()
+        Catch ex As Exception
+            raporAkışı.Close()
+            MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
+            GoTo 100
+        End Try
 
         If DemoBoolean = False Then
 

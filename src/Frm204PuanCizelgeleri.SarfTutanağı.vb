@@ -31,14 +31,10 @@ Tekrar1:
         ' sarftutanagi1.pdf after a failed attempt.
         Dim PDf1 As String = Application.StartupPath & "\" & PdfAdını & PdfNoyu & ".pdf"
         Try
-            ' If an older file with this number exists, it is opened, the started process is
-            ' killed and the file deleted. Any exception in these steps, such as the file still
-            ' being held open, moves on to the next number and tries again.
+            ' If an older file with this number exists, it is deleted. An exception, such as the
+            ' file still being held open, moves on to the next number and tries again.
             Dim Fayvar As Boolean = System.IO.File.Exists(PDf1)
             If Fayvar = True Then
-                Dim myProcess As Process
-                myProcess = Process.Start(PDf1)
-                myProcess.Kill()
                 System.IO.File.Delete(PDf1)
             End If
         Catch ex As Exception
@@ -411,8 +407,16 @@ Yenile:
             End If
         Next trht
 
-        doc.Close()
-        raporAkışı.Close()
+        ' With no page (no ticked date has a course) Close throws: the file is closed and nothing
+        ' is opened.
+        Try
+            doc.Close()
+            raporAkışı.Close()
+        Catch ex As Exception
+            raporAkışı.Close()
+            MsgBox("Belge oluşturulamadı. (Sınav yok)", MsgBoxStyle.Information, "UYARI")
+            GoTo 100
+        End Try
 
         '**********************************************
         'RAPORLARI DEMO OLARAK ÇALIŞIRKEN BASTIRMIYORUZ
@@ -491,7 +495,7 @@ Yenile:
         '**********************************************
         '**********************************************
         ROline = 100
-        Me.Cursor = Cursors.Default
+100:    Me.Cursor = Cursors.Default
     End Sub
 
     ''' <summary>

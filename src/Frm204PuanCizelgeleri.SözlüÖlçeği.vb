@@ -20,7 +20,7 @@ Partial Public Class Frm204PuanCizelgeleri
         Dim Path As String
 
 ' Each pass tries the next numbered name: sözlüsinavölcegi0.pdf, then 1, 2, and so on. Any
-' exception from the open, kill or delete steps moves on to the next number. The loop only goes on
+' exception from the delete moves on to the next number. The loop only goes on
 ' while that block throws, so it ends at the first name that does not exist yet or could be
 ' removed.
 TekrarA:
@@ -29,8 +29,6 @@ TekrarA:
 
         Try
             If File.Exists(Path) = True Then
-                Dim numProc As Process = System.Diagnostics.Process.Start(Path)
-                numProc.Kill()
                 File.Delete(Path)
             End If
         Catch ex As Exception
@@ -514,6 +512,7 @@ TekrarA:
             doc.Close()
             raporAkışı.Close()
         Catch ex As Exception
+            raporAkışı.Close()
             MsgBox("Belge oluşturulamadı. (Sınav yok)", vbInformation, "UYARI")
             GoTo TekrarL
         End Try

@@ -126,7 +126,7 @@ Public Class Frm205ÖgrenciSinavPrg
                 ' Linear scan of the rows already added; a match skips this record as a duplicate.
                 For sayi As Integer = 0 To .Rows.Count - 1 Step 1
                     If .Rows(sayi).Cells(3).Value = rs.Fields("sınıf").Value & "" And
-                    .Rows(sayi).Cells(1).Value = rs.Fields("okulno").Value & "" Then GoTo a2
+                    .Rows(sayi).Cells(1).Value = Val(rs.Fields("okulno").Value & "") Then GoTo a2
                 Next
                 xSira = .Rows.Count
                 Dim Satir() As String = {xSira.ToString}
@@ -197,8 +197,9 @@ a1:         rs.Close()
                 ÖgrAd = .Rows(sira).Cells(2).Value
                 ÖgrSınıf = .Rows(sira).Cells(3).Value
                 ' Single quotes are doubled so names containing an apostrophe still form a valid
-                ' SQL string.
-                Dim sql As String = "select * from Ögrenciler where sınıf='" & Replace(ÖgrSınıf, "'", "''") & "' and okulno='" & Replace(ÖgrNo, "'", "''") & "' and adsoyad='" & Replace(ÖgrAd, "'", "''") & "'"
+                ' SQL string. The grid holds the school number's value (0303 shows as 303), so
+                ' okulno is matched by Val below.
+                Dim sql As String = "select * from Ögrenciler where sınıf='" & Replace(ÖgrSınıf, "'", "''") & "' and adsoyad='" & Replace(ÖgrAd, "'", "''") & "'"
                 rs = New ADODB.Recordset
                 rs.Open(sql, conn, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
                 ' A student with no matching records keeps empty exam cells.
@@ -208,7 +209,7 @@ a1:         rs.Close()
                     For sutun = 4 To .ColumnCount - 1 Step 1
                         ' An exam lands in the column whose date, day and time headers all match
                         ' this record.
-                        If .Rows(0).Cells(sutun).Value = rs.Fields("sınavtarihi").Value & " " & rs.Fields("sınavgünü").Value & "" And
+                        If Val(rs.Fields("okulno").Value & "") = Val(ÖgrNo) And .Rows(0).Cells(sutun).Value = rs.Fields("sınavtarihi").Value & " " & rs.Fields("sınavgünü").Value & "" And
                     .Rows(1).Cells(sutun).Value = rs.Fields("sınavsaati").Value & "" Then
                             ' Cell text is "seviye-ders", a line break, then the exam type in
                             ' brackets. A second exam in the same slot overwrites the first.
@@ -298,8 +299,6 @@ a4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
         Try
             dosya = System.IO.File.Exists(DosyaAdı)
             If dosya = True Then
-                Dim mz As System.Diagnostics.Process = Process.Start(DosyaAdı)
-                mz.Kill()
                 System.IO.File.Delete(DosyaAdı)
             End If
         Catch ex As Exception
@@ -594,8 +593,6 @@ l4:     Dim DosyaAdı As String = Application.StartupPath & "\" & RaporAdı & ı
         Try
             dosya = System.IO.File.Exists(DosyaAdı)
             If dosya = True Then
-                Dim mz As System.Diagnostics.Process = Process.Start(DosyaAdı)
-                mz.Kill()
                 System.IO.File.Delete(DosyaAdı)
             End If
         Catch ex As Exception : ısayi += 1 : GoTo l4

@@ -83,7 +83,7 @@ Public Class Frm206ÖgrenciElPrg
                         ' school number appear several times. Only the first such row makes a list
                         ' entry, and this inner scan makes loading grow with the square of the row
                         ' count.
-                        If .Rows(n).Cells(2).Value = rs.Fields("sınıf").Value & "" And .Rows(n).Cells(3).Value = rs.Fields("okulno").Value & "" Then GoTo bos
+                        If .Rows(n).Cells(2).Value = rs.Fields("sınıf").Value & "" And .Rows(n).Cells(3).Value = Val(rs.Fields("okulno").Value & "") Then GoTo bos
                     Next
                     ' a is the row count before adding, so it is the new row's zero-based index.
                     ' The number put in column 0 here is replaced after the sort.
@@ -179,6 +179,7 @@ bos:
     End Sub
     Private Sub BtnSatırSil_Click(sender As Object, e As EventArgs) Handles BtnSatırSil.Click
         With GridAciklama
+            If .CurrentCell Is Nothing Then Exit Sub
             Dim mesaj As String = "Seçili satır silinecek. Emin misiniz?"
             Dim sonuc As MsgBoxResult = MsgBox(mesaj, MsgBoxStyle.YesNo + MsgBoxStyle.Question, "SİLME ONAYI")
             ' Only removes the row from the grid. The stored notes change when OK is pressed.
@@ -314,19 +315,18 @@ bos:
         End With
     End Sub
     ''' <summary>
-    ''' Lists every Ögrenciler row for the current Okulno and AdSoyad, looking up the room for each
-    ''' row. Column 9 holds the hidden sort key.
+    ''' Lists every Ögrenciler row for the current Okulno (matched by Val, as the grid holds it) and
+    ''' AdSoyad, looking up the room for each row. Column 9 holds the hidden sort key.
     ''' </summary>
     Public Sub ÖgrenciDersYükle()
         With GridDersler
             .Rows.Clear()
 
             'ders
-            Dim sqlcümle As String = "select * from Ögrenciler where okulno=? and adsoyad=?"
+            Dim sqlcümle As String = "select * from Ögrenciler where adsoyad=?"
             Dim cmd As New ADODB.Command
             cmd.ActiveConnection = conn
             cmd.CommandText = sqlcümle
-            cmd.Parameters.Append(cmd.CreateParameter("okulno", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(Okulno)), Okulno & ""))
             cmd.Parameters.Append(cmd.CreateParameter("adsoyad", ADODB.DataTypeEnum.adVarWChar, ADODB.ParameterDirectionEnum.adParamInput, Math.Max(1, Len(AdSoyad)), AdSoyad & ""))
             rs = New ADODB.Recordset
             rs.Open(cmd, , ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
@@ -334,7 +334,7 @@ bos:
             Else
                 rs.MoveFirst()
                 Do While Not rs.EOF
-
+                    If Val(rs.Fields("okulno").Value & "") <> Val(Okulno) Then GoTo bos
                     Dim a = .Rows.Count + 1 : Dim row() As String = {a.ToString}
                     .Rows.Add(row)
                     .Rows(a - 1).Cells(0).Value = a 'sıra no 
@@ -422,10 +422,6 @@ bos:
             sPath = Application.StartupPath & "\" & sDosya & dno & ".pdf"
             Try
                 If (System.IO.File.Exists(sPath)) Then
-                    Dim dProses As Process
-                    dProses = Process.Start(sPath)
-                    dProses.Kill()
-
                     System.IO.File.Delete(sPath)
                 End If
             Catch ex As Exception

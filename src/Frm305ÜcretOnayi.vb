@@ -156,9 +156,6 @@ PrDosyası:
             ' Delete the file if it exists.
 
             If IO.File.Exists(xSayfaAdi) Then
-                Dim prc As Process
-                prc = Process.Start(xSayfaAdi)
-                prc.Kill()
                 IO.File.Delete(xSayfaAdi)
             End If
         Catch ex As Exception

@@ -258,15 +258,13 @@ DevamAlaEtiketi:
         Dim ÜstSınır As Integer
         Dim İSTENEN As String
         ' This finds a usable name imzasirküsü0.pdf, imzasirküsü1.pdf and so on. If the existing
-        ' file cannot be opened, stopped and deleted, any exception moves on to the next number.
+        ' file cannot be deleted, the exception moves on to the next number.
         ' Example: if imzasirküsü0.pdf cannot be deleted, imzasirküsü1.pdf is used.
         Do
             ÜstSınır = 10
             İSTENEN = Application.StartupPath & "\" & PDFADI & I & ".pdf"
             Try
                 If File.Exists(İSTENEN) Then
-                    Dim tam = System.Diagnostics.Process.Start(İSTENEN)
-                    tam.Kill()
                     File.Delete(İSTENEN)
                 End If
             Catch ex As Exception

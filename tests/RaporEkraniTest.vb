@@ -230,10 +230,15 @@ Public Class RaporEkraniTest
     <Fact>
     Public Sub OgrenciTopluProgram_OgrencileriOturumlaraGoreGosterir()
         Veri()
+        ' School numbers with leading zeros or letters are read by their value, as the grid shows them.
+        Öğrenci("11-C", "0303", "CAN ÖZ", "11", "KİMYA", "UYGULAMALI", "3", "09.07.2024", "SALI", "09:00")
+        Öğrenci("11-C", "404A", "DENİZ AK", "10", "FİZİK", "YAZILI", "2", "17.06.2024", "PAZARTESİ", "13:00")
         Dim f As New Frm205ÖgrenciSinavPrg
         f.Show()
         Dim g = f.GridProgram
-        Assert.Equal(4, g.Rows.Count)
+        Assert.Equal("3|303|CAN ÖZ|11-C|||11-KİMYA/[UYGULAMALI]", Satır(g, 4))
+        Assert.Equal("4|404|DENİZ AK|11-C||10-FİZİK/[YAZILI]|", Satır(g, 5))
+        Assert.Equal(6, g.Rows.Count)
         Assert.Equal("SIRA NO|OKUL NO|ADI SOYADI|SINIFI|17.06.2024 PAZARTESİ|17.06.2024 PAZARTESİ|09.07.2024 SALI", Satır(g, 0))
         Assert.Equal("||||09:00|13:00|09:00", Satır(g, 1))
         Assert.Equal("1|101|ALİ YILMAZ|9-A|" & Mat & "/[YAZILI]||11-KİMYA/[UYGULAMALI]", Satır(g, 2))
@@ -253,16 +258,27 @@ Public Class RaporEkraniTest
         Assert.Equal("1|17.06.2024|PAZARTESİ|09:00|9|MATEMATİK|YAZILI|SORUMLULUK|A SALONU", Satır(f.GridDersler, 0, 0, 8))
         Assert.Equal("2|17.06.2024|PAZARTESİ|13:00|10|FİZİK|YAZILI|SORUMLULUK|B SALONU", Satır(f.GridDersler, 1, 0, 8))
 
+        ' Delete with no note row asks nothing and removes nothing.
+        f.BtnSatırSil.PerformClick()
+        Assert.Empty(Mesajlar)
         f.BtnSatırEkle.PerformClick()
         f.GridAciklama.CurrentCell.Value = "Sınava kimlik ile geliniz."
         f.BtnAciklamaKaydet.PerformClick()
         Assert.Contains("Açıklamalar kaydedildi.", Mesajlar)
         f.Close()
 
+        ' School numbers with leading zeros or letters: the first listed student's exams are found, not
+        ' those of a namesake with another number.
+        Öğrenci("0-C", "0303", "CAN ÖZ", "11", "KİMYA", "UYGULAMALI", "3", "09.07.2024", "SALI", "09:00")
+        Öğrenci("0-D", "404A", "CAN ÖZ", "10", "FİZİK", "YAZILI", "2", "17.06.2024", "PAZARTESİ", "13:00")
         Dim f2 As New Frm206ÖgrenciElPrg
         f2.Show()
         Assert.Equal(1, f2.GridAciklama.Rows.Count)
         Assert.Equal("1|Sınava kimlik ile geliniz.", Satır(f2.GridAciklama, 0))
+        Assert.Equal(4, f2.GridÖgrenci.Rows.Count)
+        Assert.Equal("1|0-C|303|CAN ÖZ|1", Satır(f2.GridÖgrenci, 0, 0, 0) & "|" & Satır(f2.GridÖgrenci, 0, 2, 5))
+        Assert.Equal("1|09.07.2024|SALI|09:00|11|KİMYA|UYGULAMALI|SORUMLULUK|A SALONU", Satır(f2.GridDersler, 0, 0, 8))
+        Assert.Equal(1, f2.GridDersler.Rows.Count)
         f2.Close()
     End Sub
 

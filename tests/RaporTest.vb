@@ -72,8 +72,12 @@ Public Class RaporTest
         VeriKur()
         Dim f As New Frm202TutanakCizelge : f.Show()
         f.CBoxRaporSeç.Checked = True
+        ' An earlier run's output file is replaced, not passed over for the next number.
+        Dim önceki = Path.Combine(Application.StartupPath, "sinav-evraklari0.pdf")
+        File.WriteAllText(önceki, "eski")
         Dim metin = Yazdır(AddressOf f.YazdirPDF)
         f.Close()
+        Assert.False(File.Exists(önceki))
         İçerir(metin, "KUMLUCA KAYMAKAMLIĞI", "ZEYTİNLİ LİSESİ", "2023-2024", "ALİ YILMAZ", "VELİ KAYA", "9-EDEBİYAT", "10-İNGİLİZCE",
                "Ayşe Başkanoğlu", "Zeki Üyeoğlu", "Gül Gözcüoğlu",
                "SINAV EVRAK ZARFI", "SINAV TUTANAĞI", "ÜNİTE VE SÜRE TUTANAĞI", "SINAV SORU TUTANAĞI",
@@ -132,6 +136,32 @@ Public Class RaporTest
         f.Close()
         İçerir(metin, "KUMLUCA KAYMAKAMLIĞI", "ZEYTİNLİ LİSESİ", "KUMLUCA İLÇE MİLLİ EĞİTİM MÜDÜRLÜĞÜNE", "İlhan Memoğlu",
                "Mehmet Müdüroğlu", "Zeki Üyeoğlu EDEBİYAT 1 2", "Gül Gözcüoğlu İNGİLİZCE 1 2")
+    End Sub
+
+    <Fact>
+    Public Sub PuanCizelgeleri_OncekiDosyaYerine_SinavsizTarihteUyarir()
+        VeriKur()
+        Dim önceki = Path.Combine(Application.StartupPath, "puancizelgesi0.pdf")
+        File.WriteAllText(önceki, "eski")
+        Dim f As New Frm204PuanCizelgeleri : f.Show()
+        İçerir(Yazdır(AddressOf f.PDFpuanCizelgesi), "ZEYTİNLİ LİSESİ", "PUAN / NOT ÇİZELGESİ", "ALİ YILMAZ", "VELİ KAYA")
+        Assert.False(File.Exists(önceki))
+        f.Close()
+
+        ' The ticked dates have no courses: no page, a message, and the emptied file is closed.
+        Temizle("Ögrenciler")
+        Dim f2 As New Frm204PuanCizelgeleri : f2.Show()
+        For Each rapor In {New Action(AddressOf f2.PDFpuanCizelgesi), AddressOf f2.PDFPuanOrtalama, AddressOf f2.PDFÖlcekSözlü,
+                           AddressOf f2.PDFSarfTutanak, AddressOf f2.PDFÖlcekKonuşma, AddressOf f2.PDFÖlcekDinleme}
+            rapor()
+            Assert.Equal(Cursors.Default, f2.Cursor)
+        Next
+        f2.Close()
+        Assert.Equal(6, Mesajlar.Where(Function(m) m.StartsWith("Belge oluşturulamadı.")).Count())
+        For Each dosya In {"puancizelgesi0.pdf", "ortalamapuancizelgesi0.pdf", "sözlüsinavölcegi0.pdf", "sarftutanagi0.pdf",
+                           "konuşmasinavölcegi0.pdf", "dinlemesinavölcegi0.pdf"}
+            File.Open(Path.Combine(Application.StartupPath, dosya), FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+        Next
     End Sub
 
     <Fact>
