@@ -206,16 +206,18 @@ a1:         rs.Close()
                 If rs.EOF And rs.BOF Then GoTo sonSayfa
                 rs.MoveFirst()
                 Do While Not rs.EOF
+                    If Val(rs.Fields("okulno").Value & "") <> Val(ÖgrNo) Then GoTo a3
                     For sutun = 4 To .ColumnCount - 1 Step 1
                         ' An exam lands in the column whose date, day and time headers all match
                         ' this record.
-                        If Val(rs.Fields("okulno").Value & "") = Val(ÖgrNo) And .Rows(0).Cells(sutun).Value = rs.Fields("sınavtarihi").Value & " " & rs.Fields("sınavgünü").Value & "" And
+                        If .Rows(0).Cells(sutun).Value = rs.Fields("sınavtarihi").Value & " " & rs.Fields("sınavgünü").Value & "" And
                     .Rows(1).Cells(sutun).Value = rs.Fields("sınavsaati").Value & "" Then
                             ' Cell text is "seviye-ders", a line break, then the exam type in
                             ' brackets. A second exam in the same slot overwrites the first.
                             .Rows(sira).Cells(sutun).Value = rs.Fields("seviye").Value & "-" & rs.Fields("ders").Value & "" & Chr(13) + Chr(10) & "[" & rs.Fields("sınavtürü").Value & "]"
                         End If
                     Next
+a3:
                     rs.MoveNext()
                 Loop
 sonSayfa:       rs.Close()
